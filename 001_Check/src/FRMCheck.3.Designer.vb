@@ -1,0 +1,50 @@
+Partial Class FRMCheck
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BTNSHBargashty2Pardakhtani As System.Windows.Forms.Button
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CMCheckSHViewSanad As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents LBLRas As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents VCheckMBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents BTNPrintCheckM As System.Windows.Forms.Button
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents BTNPrintCheckSH As System.Windows.Forms.Button
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents TXTCheckSHSearch As System.Windows.Forms.TextBox
+    Friend WithEvents LBLSHSelectedSum As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents LBLSHCountOFSelected As System.Windows.Forms.Label
+    Friend WithEvents CMA_CheckM_GroupSelection As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CM_CheckM_SelectAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CM_CheckM_DESelectAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CM_CheckM_SelectInvert As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMAPayamak_Send As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMASH As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Send_SMS As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents CHBToDate As System.Windows.Forms.CheckBox
+    Private WithEvents ChbFromdate As System.Windows.Forms.CheckBox
+    Friend WithEvents TXTCheckDateYear2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TXTCheckDateMonth2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TXTCheckDateDay2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TXTCheckDateYear1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TXTCheckDateMonth1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TXTCheckDateDay1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckMSelected As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents IDCheckM As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DGCheckMPoshtNomreh As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NumberDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DateCheck As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DateCheckM As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DateSanadCheckM As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DGSTCheckM As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CustomerFullname As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CheckMDateBargashtORVosol As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CheckMDateToPlace As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CheckMPlace As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BankNameDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DGCheckMPrice As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents View_SanadNO As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,54 @@
+Partial Class FRMCheck
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents sar_vosolshode As System.Windows.Forms.TabPage
+    Friend WithEvents sar_batelshode As System.Windows.Forms.TabPage
+    Friend WithEvents sar_naghdshode As System.Windows.Forms.TabPage
+    Friend WithEvents sar_vagozarshode As System.Windows.Forms.TabPage
+    Friend WithEvents sar_kharjshode As System.Windows.Forms.TabPage
+    Friend WithEvents sar_bargashti As System.Windows.Forms.TabPage
+    Friend WithEvents sar_mojod As System.Windows.Forms.TabPage
+    Friend WithEvents sar_koli As System.Windows.Forms.TabPage
+    Friend WithEvents TCCheckM As System.Windows.Forms.TabControl
+    Friend WithEvents TCCheckKoli As System.Windows.Forms.TabControl
+    Friend WithEvents TPCheckA As System.Windows.Forms.TabPage
+    Friend WithEvents TPCheckSH As System.Windows.Forms.TabPage
+    Friend WithEvents DS As DSCheck2
+    Friend WithEvents SqlCommand1 As System.Data.SqlClient.SqlCommand
+    Friend WithEvents CheckSHNumber As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CheckSHBankName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CMA As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents SP2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CMAKharjKardan As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMAPreviewReception As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMAPreviewPardakht As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SP1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CMAAddNewCheck As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMAGirandeInfo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMAPardazandeInfo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SP3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CMAVagozar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMABargasht As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMANaghd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMABatel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMAVosool As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMAOdat As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMAConvertBargashty2Ghabl As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMAConvertVagozar2Mojood As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMAConvertNaghd2Mojood As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMAConvertVosol2Vagozar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMAConvertBatel2Mojood As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMAAddNewAvale2re As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMACheck As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VCheckSHBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DGCheckM As System.Windows.Forms.DataGridView
+    Friend WithEvents DGCheckSH As System.Windows.Forms.DataGridView
+    Friend WithEvents TCCheckSH As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents LBLMCountOFSelected As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,280 @@
+using System.Data.SqlClient;
+
+namespace CheckMain.Bussinesse
+{
+	/// <summary>
+	/// Plain value holder for a print layout. The class itself does no database access, and each
+	/// property keeps exactly what its setter stores.
+	/// </summary>
+	public class ClsBardasht
+	{
+		// Class Members
+		#region Class Members
+
+        #region Database Columns
+        
+		private int _ID;
+		/// <summary>
+		/// String fields default to empty strings, so their getters return "" rather than null
+		/// before anything is set.
+		/// </summary>
+		private string _Name="";
+		private int _Width;
+		private int _Height;
+        /// <summary>
+        /// Image is typed object and starts as an empty string instead of a byte array, so callers
+        /// must check its type before casting.
+        /// </summary>
+        private object _Image = "";
+        private string _PathImage = "";
+        private int _DateBardashtID;
+        private int _NumberHesabID;
+        private int _SumKolNumID;
+        private int _SumKolTextID;
+        private int _NameBankID;
+        private int _KodShobeID;
+        private int _ShobeID;
+        private int _SeriID;
+        private int _BardashtKonnandeID;
+        private int _TypeHesab;
+        private int _KodMeli;
+        private string _Address = "";
+        private int _Zip;
+        private int _Tel;
+		#endregion
+        #endregion
+		#region Construct Class
+
+		public ClsBardasht()
+		{
+
+		}
+
+		public ClsBardasht( int ID)
+		{
+
+		}
+		#endregion
+        #region Menbers
+        public int ID
+        {
+            get
+            {
+                return _ID;
+            }
+        }
+        public string Name
+        {
+            set
+            {
+                // Name holds the result of CurrencyTextBox.Text.FixString, so the value read back
+                // may differ from the one assigned.
+                _Name = CurrencyTextBox.Text.FixString( value );
+            }
+            get
+            {
+                return _Name;
+            }
+        }
+        public int Width
+        {
+            get
+            {
+                return _Width;
+            }
+            set
+            {
+                _Width = value;
+            }
+        }
+        public int Height
+        {
+            get
+            {
+                return _Height;
+            }
+            set
+            {
+                _Height = value;
+            }
+        }
+        public object Image
+        {
+            get
+            {
+                return _Image;
+            }
+            set
+            {
+                _Image = value;
+            }
+        }
+        public string PathImage
+        {
+            set
+            {
+                // The path goes through FixString as well before it is stored.
+                _PathImage = CurrencyTextBox.Text.FixString(value);
+            }
+            get
+            {
+                return _PathImage;
+            }
+        }
+        public int NumberHesabID
+        {
+            get
+            {
+                return _NumberHesabID;
+            }
+            set
+            {
+                _NumberHesabID = value;
+            }
+        }
+        public int NameHesabID
+        {
+            get
+            {
+                return _NumberHesabID;
+            }
+            set
+            {
+                _NumberHesabID = value;
+            }
+        }
+        public int SumKolNumID
+        {
+            get
+            {
+                return _SumKolNumID;
+            }
+            set
+            {
+                _SumKolNumID = value;
+            }
+        }
+        public int SumKolTextID
+        {
+            get
+            {
+                return _SumKolTextID;
+            }
+            set
+            {
+                _SumKolTextID = value;
+            }
+        }
+        public int NameBankID
+        {
+            get
+            {
+                return _NameBankID;
+            }
+            set
+            {
+                _NameBankID = value;
+            }
+        }
+        public int KodShobeID
+        {
+            get
+            {
+                return _KodShobeID;
+            }
+            set
+            {
+                _KodShobeID = value;
+            }
+        }
+        public int ShobeID
+        {
+            get
+            {
+                return _ShobeID;
+            }
+            set
+            {
+                _ShobeID = value;
+            }
+        }
+        public int SeriID
+        {
+            get
+            {
+                return _SeriID;
+            }
+            set
+            {
+                _SeriID = value;
+            }
+        }
+        public int BardashtKonnandeID
+        {
+            get
+            {
+                return _BardashtKonnandeID;
+            }
+            set
+            {
+                _BardashtKonnandeID = value;
+            }
+        }
+        /// <summary>
+        /// Stored as int, so leading zeros are lost (0012 reads back as 12) and values above
+        /// 2,147,483,647 cannot be stored.
+        /// </summary>
+        public int KodMeli
+        {
+            get
+            {
+                return _KodMeli;
+            }
+            set
+            {
+                _KodMeli = value;
+            }
+        }
+        /// <summary>
+        /// KodMeli's int limits apply here too: 01234 is kept and returned as 1234.
+        /// </summary>
+        public int Zip
+        {
+            get
+            {
+                return _Zip;
+            }
+            set
+            {
+                _Zip = value;
+            }
+        }
+        public string Address
+        {
+            set
+            {
+                _Address = CurrencyTextBox.Text.FixString( value );
+            }
+            get
+            {
+                return _Address;
+            }
+        }
+        /// <summary>
+        /// Leading zeros are dropped here as well, and values above 2,147,483,647 do not fit in an
+        /// int.
+        /// </summary>
+        public int Tel
+        {
+            get
+            {
+                return _Tel;
+            }
+            set
+            {
+                _Tel = value;
+            }
+        }
+        #endregion
+    }
+}

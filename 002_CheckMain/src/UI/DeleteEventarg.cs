@@ -1,0 +1,21 @@
+using System;
+
+namespace CheckMain.UI
+{
+    /// <summary>
+    /// Event data for a delete notification, carrying the record's read-only ID.
+    /// </summary>
+    internal class DeleteEventarg : EventArgs
+    {
+        int _ID;
+        public DeleteEventarg(int ID)
+        {
+                _ID = ID;
+        }
+        public int ID
+        {
+            get { return _ID; }
+            
+        }
+    }
+}

@@ -1,0 +1,14 @@
+Public Class Form2
+
+    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+        ' Reassigning Text raises TextChanged again. The repeat pass finds no CR LF pair to
+        ' replace.
+        TextBox1.Text = TextBox1.Text.Replace(vbCrLf, vbCr)
+    End Sub
+
+    Private Sub Form2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The string is converted to a Date using the current culture.
+        MessageBox.Show(CLSTime.Int2Time(CLSTime.Diff(Date.Now, "2014/12/17 17:20")))
+        CLSTime.Int2Time(CLSTime.Diff(Date.Now, "2014/12/17 17:20"))
+    End Sub
+End Class
