@@ -196,9 +196,8 @@ Public Class CLSCalendar
     End Function
 
     ''' <summary>
-    ''' Month adds Days times the length of the starting month, e.g. 2 months from a 31-day month
-    ''' adds 62 days. Year keeps month and day and shifts only the year. An unparsable DateSH starts
-    ''' from today.
+    ''' Month and Year keep the day, or take the last day of the new month where it is shorter. An
+    ''' unparsable DateSH starts from today.
     ''' </summary>
     Public Function AddToShamsiDate(ByVal Days As Integer, ByVal DateSH As String, ByVal Part As ENPartDate) As String
 
@@ -209,18 +208,9 @@ Public Class CLSCalendar
             Case ENPartDate.Day
                 daysAdd = (Days)
             Case ENPartDate.Month
-                Dim Cal As CLSCalendar = New CLSCalendar()
-                Cal.Shamsi2Miladi(DateSH)
-                daysAdd = Days * (Cal.EndDayOfMonth(Cal.M, Cal.Y))
+                Return Miladi2Shamsi(New PersianCalendar().AddMonths(dt, Days))
             Case ENPartDate.Year
-                Dim Cal As CLSCalendar = New CLSCalendar()
-                Cal.Shamsi2Miladi(DateSH)
-
-                Try
-                    Return String.Concat(New String() {(Cal.Y + Days).ToString, "/", Format(Cal.M, "00").ToString, "/", Format(Cal.D, "00").ToString})
-                Catch ex As Exception
-                    Return Cal.Miladi2Shamsi(dt.AddYears(Days))
-                End Try
+                Return Miladi2Shamsi(New PersianCalendar().AddYears(dt, Days))
         End Select
 
         dt = dt.AddDays(daysAdd)

@@ -237,7 +237,9 @@ Public Class CurrencyTextBox
             Return Str
         End Get
         Set(ByVal value As String)
-            If Val(value) < 1000000000000000 Then
+            ' Written only when it differs: Mono compares a new text with the overridden Text, which
+            ' drops the grouping, so an unchanged grouped text would raise TextChanged again.
+            If Val(value) < 1000000000000000 AndAlso MyBase.Text <> value Then
                 MyBase.Text = value
             End If
         End Set
@@ -253,6 +255,10 @@ Public Class CurrencyTextBox
         Adadi = 2
         HorofiBaRial = 3
         None = 4
+        ' Names other parts' designers set, each for the member above that shows what it names.
+        Toman = HorofiBaRial
+        IranCurrency = HorofiBaRial
+        EnglishDark = AdadiFormatN0
     End Enum
 
 #End Region

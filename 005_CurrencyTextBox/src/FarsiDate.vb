@@ -12,6 +12,10 @@ Public Class FarsiDate
     Public Enum ENFarsyDateStyle As Short
         none = 0
         DisplayToolTip = 1
+        ' Names other parts' designers set: Persian shows the date in words, the others nothing more.
+        Persian = DisplayToolTip
+        numbers = none
+        Isoformat = none
     End Enum
     WithEvents TT As ToolTip
     Private _FarsyDateStyle As ENFarsyDateStyle = ENFarsyDateStyle.DisplayToolTip
@@ -285,11 +289,11 @@ Friend Class FD
             ' A shortcut key replaces ChangeDate's result and works from the unchanged text, so
             ' the arrow edit is discarded.
             Case Is = _AddDayWithStepKey
-                res = cls1.AddToShamsiDate(_Day, txt, CLSCalendar.ENPartDate.Day)
+                res = cls1.AddToShamsiDate(_DayStep, txt, CLSCalendar.ENPartDate.Day)
             Case Is = _AddMonthWithStepKey
-                res = cls1.AddToShamsiDate(_Month, txt, CLSCalendar.ENPartDate.Month)
+                res = cls1.AddToShamsiDate(_MonthStep, txt, CLSCalendar.ENPartDate.Month)
             Case Is = _AddYearWithStepKey
-                res = cls1.AddToShamsiDate(_Year, txt, CLSCalendar.ENPartDate.Year)
+                res = cls1.AddToShamsiDate(_YearStep, txt, CLSCalendar.ENPartDate.Year)
             Case Is = _ClearKey  'Keys.Space
                 res = ""
             Case Is = _TodayKey ' Keys.Escape
