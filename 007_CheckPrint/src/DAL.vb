@@ -124,6 +124,7 @@ Public Class DAL
         Dim fs As New FileStream(fileName, FileMode.Open, FileAccess.Read)
         Dim br As New BinaryReader(fs)
         Dim arr As Byte() = br.ReadBytes(Convert.ToInt32(br.BaseStream.Length))
+        br.Close()
         Return arr
     End Function
     ''' <summary>

@@ -39,6 +39,8 @@ Public Class FRMDesigner
         ' The stored layout text is loaded into the report before it is wrapped, so the designer
         ' opens on the saved layout.
         _str = DAL.getInfo(ID)
+        ' getInfo has told the user that the ID is unknown; Load then closes the dialog.
+        If _str.ID = 0 Then Exit Sub
         R.LoadFromString(_str.RPT)
         _clsPrint = New CLSPrit(R)
         Me.TXTName.Text = _str.Name
@@ -142,6 +144,6 @@ Public Class FRMDesigner
     End Sub
 
     Private Sub FRMDesigner_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        If _clsPrint Is Nothing Then Me.Close()
     End Sub
 End Class

@@ -102,12 +102,12 @@ Public Class FRMDesignerMain
     End Sub
 
     ''' <summary>
-    ''' Gives 0 when the tree is empty. Otherwise it gives the selected node's key as an Integer.
+    ''' Gives 0 when no node is selected. Otherwise it gives the selected node's key as an Integer.
     ''' Setting 12 selects the node keyed "12".
     ''' </summary>
     Private Property ID() As Integer
         Get
-            If TV.Nodes.Count = 0 Then Return 0
+            If TV.SelectedNode Is Nothing Then Return 0
             Return TV.SelectedNode.Name
         End Get
         Set(ByVal Value As Integer)

@@ -105,11 +105,6 @@ Public Class FRMPrint
         ' replace it.
         TXTDarVajhe.DataSource = DAL.DS.DarVajhe
         TXTDarVajhe.Text = _darVajhe
-        For Each f As Form In Application.OpenForms
-            If f.Focused Then
-                MsgBox(f.Name)
-            End If
-        Next
     End Sub
 
     Private Sub TXTDarVajhe_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXTDarVajhe.GotFocus

@@ -71,6 +71,10 @@ Public Class FrmCheckStykeSelector
     End Sub
 
     Private Sub FrmCheckStykeSelector_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        With New DAL
+            .Reset()
+        End With
+        AddHandler PictureBox1.DataBindings("Image").Format, AddressOf Pic_Format
         Dim dv As New DataView(DAL.DS.CheckTemplate)
         dv.Sort = "name"
         Me.CheckTemplateBindingSource.DataSource = dv
@@ -80,9 +84,6 @@ Public Class FrmCheckStykeSelector
             Me.DGrid.CurrentCell = DGrid(Me.DGTitle.Index, CLSSettings.LastRowIndex)
         Catch ex As Exception
         End Try
-        With New DAL
-            .Reset()
-        End With
     End Sub
 
     Private Sub BTNPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNPrint.Click
@@ -133,6 +134,13 @@ Public Class FrmCheckStykeSelector
         ' A template with no stored picture leaves the box empty, so the default preview is put
         ' back.
         If IsNothing(PictureBox1.Image) Then PictureBox1.Image = My.Resources.CheckTemp
+    End Sub
+
+    ''' <summary>
+    ''' A template without a picture has a null Pic, which is no Image: the default preview is shown.
+    ''' </summary>
+    Private Sub Pic_Format(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If IsDBNull(e.Value) Then e.Value = My.Resources.CheckTemp
     End Sub
 
     Private Sub search()
