@@ -339,25 +339,7 @@ Public Class CurrencyTextBox
             End If
         Catch ex As Exception
         End Try
-        ' The caret moves a second time here. The Try is there because SelectionStart cannot be
-        ' negative: at position 0, subtracting 1 throws.
-        If e.KeyCode = Keys.Left Then
-
-            Try
-                Me.SelectionStart = Me.SelectionStart - 1
-            Catch ex As Exception
-
-            End Try
-        End If
-
-        If e.KeyCode = Keys.Right Then
-
-            Try
-                Me.SelectionStart = Me.SelectionStart + 1
-            Catch ex As Exception
-
-            End Try
-        End If
+        ' Left and Right pass unhandled, so the box itself moves the caret one place.
 
         ' With HandleKeydown set, every key except Left and Right is marked handled.
         If _HandleKeydown Then
