@@ -47,11 +47,15 @@ namespace Stimulsoft.Report
             foreach (DataTable table in Tables())
             {
                 var page = new TabPage(table.TableName);
-                page.Controls.Add(new DataGridView { Dock = DockStyle.Fill, DataSource = table, ReadOnly = true });
+                page.Controls.Add(new DataGridView { Dock = DockStyle.Fill, DataSource = table, ReadOnly = true, AllowUserToAddRows = false });
                 tabs.TabPages.Add(page);
             }
             form.Controls.Add(tabs);
             form.Controls.Add(new TextBox { Dock = DockStyle.Top, Height = 200, Multiline = true, ReadOnly = true, ScrollBars = ScrollBars.Both, Text = _template });
+            var close = new Button { Text = "Close", Dock = DockStyle.Bottom };
+            close.Click += (s, e) => form.Close();
+            form.Controls.Add(close);
+            form.CancelButton = close;
             if (modal)
             {
                 form.ShowDialog();
