@@ -16,10 +16,8 @@ namespace CheckMain {
         /// <summary>
         ///Represents strongly named DataRow class.
         ///</summary>
-        [global::System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")]
         public partial class BardashtRow : global::System.Data.DataRow {
             
-            private BardashtDataTable tableBardasht;
 
             [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
             public void SetAddressNull() {

@@ -21,6 +21,13 @@ Public Class CLSCalendar
         Dim objCal As New CLSCalendar
         Return objCal.Miladi2Shamsi(DateParm)
     End Function
+    ''' <summary>
+    ''' For a date that may be unset (CheckMain's CLSCheckM); Nothing gives "".
+    ''' </summary>
+    Public Shared Function MiladiToShamsi(ByVal DateParm As DateTime?) As String
+        If Not DateParm.HasValue Then Return ""
+        Return MiladiToShamsi(DateParm.Value)
+    End Function
     Public Function Today() As String
         Return Miladi2Shamsi(Now.Date)
     End Function

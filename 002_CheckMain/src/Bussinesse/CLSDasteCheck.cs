@@ -10,6 +10,7 @@ namespace CheckMain.Bussinesse
     class CLSDasteCheck
     {
         private int _Number;
+        private int _LoadedNumber;
         public int Number
         {
             get { return _Number; }
@@ -62,6 +63,7 @@ namespace CheckMain.Bussinesse
             if (ds.DasteCheck.Count > 0)
             {
                 this._Number=ds.DasteCheck[0].Number;
+                _LoadedNumber = _Number;
                  if(!ds.DasteCheck[0].IsBankIDNull()){this.BankID=ds.DasteCheck[0].BankID;}
                  if(!ds.DasteCheck[0].IsBankNameNull()){BankName=ds.DasteCheck[0].BankName;}
                  if(!ds.DasteCheck[0].IsSTNull()){ST=ds.DasteCheck[0].ST;}
@@ -70,8 +72,8 @@ namespace CheckMain.Bussinesse
             return true;
         }
         /// <summary>
-        /// Always inserts, with no update path. Saving a loaded book again runs another insert with
-        /// the same Number.
+        /// Inserts a new book; a loaded book is updated in its row, found by the Number it was
+        /// loaded with.
         /// </summary>
         public bool Save()
         {
@@ -82,9 +84,18 @@ namespace CheckMain.Bussinesse
                 myCmd.Parameters.AddWithValue("@BankName", BankName);
                 myCmd.Parameters.AddWithValue("@ST", ST);
                 myCmd.Parameters.AddWithValue("@STName", STName);
+            if (_LoadedNumber == 0)
+            {
                 myCmd.CommandText = "Insert into DasteCheck ([Number],[BankID],[BankName],[ST],[STName])";
                 myCmd.CommandText += "values (@Number,@BankID,@BankName,@ST,@STName)";
                 myCmd.ExecuteNonQuery();
+            }
+            else
+            {
+                myCmd.Parameters.AddWithValue("@LoadedNumber", _LoadedNumber);
+                myCmd.CommandText = "Update DasteCheck set [Number]=@Number,[BankID]=@BankID,[BankName]=@BankName,[ST]=@ST,[STName]=@STName Where [Number]=@LoadedNumber";
+                myCmd.ExecuteNonQuery();
+            }
             return true;
         }
         /// <summary>

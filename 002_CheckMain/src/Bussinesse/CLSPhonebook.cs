@@ -429,6 +429,14 @@ namespace CheckMain.Bussinesse
                 {
                     this.DateM = ds.PhoneBook[0].DateM;
                 }
+                if (!ds.PhoneBook[0].IsSTNull())
+                {
+                    this.st = ds.PhoneBook[0].ST;
+                }
+                if (!ds.PhoneBook[0].IsDescriptionNull())
+                {
+                    this.Description = ds.PhoneBook[0].Description;
+                }
             }
             return true;
         }

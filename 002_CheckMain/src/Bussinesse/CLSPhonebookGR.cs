@@ -46,7 +46,7 @@ namespace CheckMain.Bussinesse
             OleDbCommand cmd = new OleDbCommand("Select * from PhoneBookGRP where ID=@ID", CheckSettings.Connection.OLEDBCN());
             cmd.Parameters.AddWithValue("@ID", ID);
             OleDbDataAdapter da = new OleDbDataAdapter(cmd);
-            CheckSettings.DS ds = new CheckSettings.DS();
+            DS ds = new DS();
             da.Fill(ds.PhoneBookGRP);
             if (ds.PhoneBookGRP.Count > 0) {
                 _ID = ds.PhoneBookGRP[0].ID;

@@ -37,7 +37,7 @@ namespace CheckMain.Bussinesse
             OleDbCommand cmd = new OleDbCommand("Select * from Yaddasht where ID=@ID", CheckSettings.Connection.OLEDBCN());
             cmd.Parameters.AddWithValue("@ID", ID);
             OleDbDataAdapter da = new OleDbDataAdapter(cmd);
-            CheckSettings.DS ds = new CheckSettings.DS();
+            DS ds = new DS();
             da.Fill(ds.Yaddasht);
             if (ds.Yaddasht.Count > 0) {
                 _ID = ds.Yaddasht[0].ID;
