@@ -46,7 +46,7 @@ namespace CheckRPT
             this.Type = Type;
         }
         /// <summary>
-        /// Read-only and never assigned in this class, so instances built here always report ID 0.
+        /// Read-only; getInfo and GetAll set it from the stored row.
         /// </summary>
         public int ID
         {
@@ -158,6 +158,7 @@ namespace CheckRPT
             dv.RowFilter = "ID=" + ID;
             if (dv.Count == 1)
             {
+                res._ID = ID;
                 res.Name = dv[0]["Name"].ToString();
                 // An empty or DBNull picture converts to an empty string and is skipped, leaving
                 // Pic null.
@@ -239,12 +240,13 @@ namespace CheckRPT
         public static List<ClsRPTForms> GetAll(int Type)
         {
             List<ClsRPTForms> res = new List<ClsRPTForms>();
-            // Null columns keep the defaults of a new instance, and each result has ID 0.
+            // Null columns keep the defaults of a new instance.
             for (int i = 0; i <= DS.CheckTemplate.Rows.Count - 1; i++)
             {
                 if (DS.CheckTemplate[i].Type == Type)
                 {
                     ClsRPTForms inf = new ClsRPTForms();
+                    inf._ID = DS.CheckTemplate[i].ID;
                     if (!DS.CheckTemplate[i].IsNameNull())
                         inf.Name = DS.CheckTemplate[i].Name;
                     if (!DS.CheckTemplate[i].IsPicNull())
