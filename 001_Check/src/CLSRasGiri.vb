@@ -29,6 +29,7 @@ Public Class CLSRasGiri
         If Settings.VersionManagment.Code = VersionC.Card Then Return 0
         Dim Days As Decimal = 0.0
         _TotalSum = 0.0
+        _TotalItem = 0
         If IsNothing(List) OrElse List.Count = 0 Then Return 0
         For Each x As Object In List
             If TypeOf x Is Reception.ReceptionCheck Then

@@ -47,6 +47,7 @@ Public Class CLSCheckA2re
         ' are kept together.
         myTransaction.Commit()
         Cn.Close()
+        Return True
     End Function
     ''' <summary>
     ''' Update has no guard, so str.ID must name an existing cheque. Status and Aval2re are not sent
@@ -81,13 +82,13 @@ Public Class CLSCheckA2re
         Cmd.Parameters.Add("@IDCheck", SqlDbType.Int).Value = str.ID
         Cmd.Parameters.Add("@ReceptionDate", SqlDbType.DateTime).Value = str.STRA2re.ReceptionDate
         Cmd.Parameters.Add("@HesabID", SqlDbType.Int).Value = str.STRA2re.HID
-        ' This is always Bank here, whatever STRA2re.HType holds.
-        Cmd.Parameters.Add("@HesabType", SqlDbType.SmallInt).Value = Hesab.HesabType.Bank
+        Cmd.Parameters.Add("@HesabType", SqlDbType.SmallInt).Value = str.STRA2re.HType
 
 
         Cmd.ExecuteNonQuery()
 
         myTransaction.Commit()
         Cn.Close()
+        Return True
     End Function
 End Class

@@ -40,6 +40,7 @@ Public Class CLSCheckSHA2re
 
         myTransaction.Commit()
         Cn.Close()
+        Return True
     End Function
     ''' <summary>
     ''' This expects str.ID of an existing cheque. Status and Aval2re are not sent.
@@ -70,13 +71,13 @@ Public Class CLSCheckSHA2re
         Cmd.Parameters.Add("@IDCheck", SqlDbType.Int).Value = str.ID
         Cmd.Parameters.Add("@PardakhtDate", SqlDbType.DateTime).Value = str.STRA2re.PardakhtDate
         Cmd.Parameters.Add("@HesabID", SqlDbType.Int).Value = str.STRA2re.HID
-        ' This is always Bank here, not STRA2re.HType.
-        Cmd.Parameters.Add("@HesabType", SqlDbType.SmallInt).Value = Hesab.HesabType.Bank
+        Cmd.Parameters.Add("@HesabType", SqlDbType.SmallInt).Value = str.STRA2re.HType
 
 
         Cmd.ExecuteNonQuery()
 
         myTransaction.Commit()
         Cn.Close()
+        Return True
     End Function
 End Class

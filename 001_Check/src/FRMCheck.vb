@@ -1176,7 +1176,7 @@ Partial Public Class FRMCheck
         '
         Me.TXTCheckDateYear2.Font = New System.Drawing.Font("Arial Narrow", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TXTCheckDateYear2.Location = New System.Drawing.Point(184, 15)
-        Me.TXTCheckDateYear2.Maximum = New Decimal(New Integer() {1400, 0, 0, 0})
+        Me.TXTCheckDateYear2.Maximum = New Decimal(New Integer() {1500, 0, 0, 0})
         Me.TXTCheckDateYear2.Minimum = New Decimal(New Integer() {1387, 0, 0, 0})
         Me.TXTCheckDateYear2.Name = "TXTCheckDateYear2"
         Me.TXTCheckDateYear2.Size = New System.Drawing.Size(60, 29)
@@ -1212,7 +1212,7 @@ Partial Public Class FRMCheck
         '
         Me.TXTCheckDateYear1.Font = New System.Drawing.Font("Arial Narrow", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TXTCheckDateYear1.Location = New System.Drawing.Point(392, 17)
-        Me.TXTCheckDateYear1.Maximum = New Decimal(New Integer() {1400, 0, 0, 0})
+        Me.TXTCheckDateYear1.Maximum = New Decimal(New Integer() {1500, 0, 0, 0})
         Me.TXTCheckDateYear1.Minimum = New Decimal(New Integer() {1387, 0, 0, 0})
         Me.TXTCheckDateYear1.Name = "TXTCheckDateYear1"
         Me.TXTCheckDateYear1.Size = New System.Drawing.Size(60, 29)

@@ -20,7 +20,8 @@ Partial Public Class FRMCheck
     ''' search text. It then refreshes the totals and the action menus.
     ''' </summary>
     Private Sub UpdateDataCheckM()
-
+        ' The date boxes raise ValueChanged inside InitializeComponent, before the binding source can filter.
+        If Not CType(VCheckMBindingSource, System.ComponentModel.ISupportInitializeNotification).IsInitialized Then Exit Sub
 
         ' The optional columns are hidden first, so each status tab shows only the columns it
         ' turns on below.
@@ -285,7 +286,7 @@ Partial Public Class FRMCheck
         Me.SP2.Visible = True
         Me.sp4.Visible = True
 
-        If DGCheckM.RowCount > 0 Then
+        If DGCheckM.RowCount > 0 AndAlso Not IsNothing(DGCheckM.CurrentRow) Then
             ' The status that picks the menu items comes from CLSCheckM.GetCheckST for this ID,
             ' not from the grid row.
             Dim IDCheckM As Integer = DGCheckM.Item(Me.IDCheckM.Index, DGCheckM.CurrentRow.Index).Value
