@@ -2,7 +2,7 @@ Partial Public Class FRMCheck
     Inherits System.Windows.Forms.Form
 
     Private Sub PrintFormeVagozari(ByVal bankID As Integer, ByVal list As List(Of STRCheck))
-        If IsNothing(list.Count) Then
+        If IsNothing(list) Then
             Exit Sub
         End If
         ' An empty batch returns before the account dialog, so nothing is printed.

@@ -52,7 +52,7 @@ Partial Public Class FRMCheck
                 ' checkList {5, 9} gives "Status=1 And ID not in (5,9)". When checkList is
                 ' Nothing, nothing is appended.
                 Dim checkFilterlist As String = ""
-                If Not IsNothing(checkList) Then
+                If Not IsNothing(checkList) AndAlso checkList.Length > 0 Then
 
                     For Each ID As Integer In checkList
 

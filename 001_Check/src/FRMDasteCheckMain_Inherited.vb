@@ -19,7 +19,7 @@ Public Class FRMDasteCheckMain_Inherited
 
 #Region "Form And Controls Events"
 
-    Public Overrides Sub DGrid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DGrid.KeyDown
+    Public Overrides Sub DGrid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If e.KeyCode = Keys.Enter Then
             ' Marked handled so the grid does not also act on Enter.
             e.Handled = True
@@ -27,7 +27,7 @@ Public Class FRMDasteCheckMain_Inherited
         End If
     End Sub
 
-    Public Overrides Sub DGrid_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGrid.DoubleClick
+    Public Overrides Sub DGrid_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
         Me.BTNSelect.PerformClick()
     End Sub
 
