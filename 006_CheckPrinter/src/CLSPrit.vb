@@ -39,7 +39,7 @@ Public Class CLSPrit
 
             Dim i As Integer = 1
 
-            While (File.Exists("rpt" + i.ToString()))
+            While (File.Exists(temp1 + "\rpt" + i.ToString()))
                 i += 1
             End While
             Return temp1 + "\rpt" + i.ToString()

@@ -9,6 +9,7 @@ Public Class FRMPrintCheck
     ''' set before printing, previewing or designing.
     ''' </summary>
     Public Sub New(ByVal DateM As DateTime, ByVal Price As Decimal, ByVal DarVajh As String, ByVal rpt As Stimulsoft.Report.StiReport)
+        InitializeComponent()
         _DateM = DateM
         _Price = Price
         _DarVajh = DarVajh
@@ -16,6 +17,7 @@ Public Class FRMPrintCheck
     End Sub
 
     Public Sub New()
+        InitializeComponent()
         _DarVajh = "حامـــــــل"
         _DateM = Now
         _Price = 92500000
@@ -37,7 +39,7 @@ Public Class FRMPrintCheck
                 Catch ex As Exception
                 End Try
             Next
-            Do While (System.IO.File.Exists("rpt" & intI.ToString()))
+            Do While (System.IO.File.Exists(strTempPath & "\rpt" & intI.ToString()))
                 intI += 1
             Loop
             Return strTempPath & "\rpt" & intI.ToString()

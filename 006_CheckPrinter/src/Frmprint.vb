@@ -32,6 +32,7 @@ Public Class FRMPrint
         InitializeComponent()
         _PrintType = PrintType
         _DV = Dv
+        _DS.Tables.Add(Dv.ToTable(Dv.Table.TableName))
         ' Only this constructor sets a paper size; the others keep the enum's default value.
         _Paper = ENPrinterType.RecieptPrinter8cm
     End Sub
@@ -50,8 +51,8 @@ Public Class FRMPrint
 #Region "Method"
 
     ''' <summary>
-    ''' All three handlers give the wrappers _DS; a form built with a DataView passes the empty
-    ''' DataSet from the field initializer.
+    ''' All three handlers give the wrappers _DS; a form built with a DataView holds the view's rows
+    ''' there.
     ''' </summary>
     Public Sub BtnDesign_Click(sender As Object, e As EventArgs) Handles BtnDesign.Click
         Try
@@ -106,6 +107,9 @@ Public Class FRMPrint
         Try
             Select Case _PrintType
                 Case FRMCheck
+                    Dim cp As ClsCheck
+                    cp = New ClsCheck(_Paper, _DS)
+                    cp.Print()
                 Case FRMCheckM
                     Dim cpCheckM As ClsCheckM
                     cpCheckM = New ClsCheckM(_Paper, _DS)
