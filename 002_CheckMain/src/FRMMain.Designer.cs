@@ -641,6 +641,7 @@ namespace CheckMain
             this.BtnDesignVagozari.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top;
             this.BtnDesignVagozari.Name = "BtnDesignVagozari";
             this.BtnDesignVagozari.Text = "طراحی فرم واگذاری چک";
+            this.BtnDesignVagozari.Click += new System.EventHandler(this.BtnFormVagozari_Click);
             // 
             // BtnDesignVariz
             // 
@@ -649,6 +650,7 @@ namespace CheckMain
             this.BtnDesignVariz.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top;
             this.BtnDesignVariz.Name = "BtnDesignVariz";
             this.BtnDesignVariz.Text = "طراحی فرم واریز نقدی";
+            this.BtnDesignVariz.Click += new System.EventHandler(this.BtnVaNaghdi_Click);
             // 
             // BtnDesignBardasht
             // 
@@ -657,6 +659,7 @@ namespace CheckMain
             this.BtnDesignBardasht.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top;
             this.BtnDesignBardasht.Name = "BtnDesignBardasht";
             this.BtnDesignBardasht.Text = "طراحی فرم برداشت نقدی";
+            this.BtnDesignBardasht.Click += new System.EventHandler(this.BtnBarNaghdi_Click);
             // 
             // sideBarPanelItem6
             // 

@@ -16,6 +16,7 @@ public class UCCheckDar : UserControl
             RefreshLabel();
             SetBTN();
             TCCheckM.SelectedTab = this.Mojod;
+            checkMBindingSource.Filter = "ST=1";
             BtnBargashtDaryafti.Visible = true;
             BtnBatelDaryafti.Visible = true;
             BtnNaghd.Visible = true;
@@ -126,7 +127,7 @@ public class UCCheckDar : UserControl
         public void LoadData()
         {
             DGridDaryaftani.Focus();
-            DGridDaryaftani.Font = FontKolForms._FontProgram;
+            DGridDaryaftani.Font = FontKolForms.FontProgram;
             try
             {
                 dS.CheckM.Clear();
@@ -214,9 +215,9 @@ public class UCCheckDar : UserControl
                 }
             }
             LBLCountALL.Text = Calendar.CLSAdad.Adad(Convert.ToDouble(DGridDaryaftani.RowCount)) + " فقره ";
-            LBLPriceAll.Text = string.Format(SumAmount.ToString(), "NO") + "ریال";
+            LBLPriceAll.Text = SumAmount.ToString("N0") + " ریال";
             LBLCountSelect.Text = Calendar.CLSAdad.Adad(Convert.ToDouble(checkCount)) + " فقره ";
-            LBLPriceSelect.Text = string.Format(SumCheckAmount.ToString(), "N0") + " ریال";
+            LBLPriceSelect.Text = SumCheckAmount.ToString("N0") + " ریال";
         }
 
         //Function

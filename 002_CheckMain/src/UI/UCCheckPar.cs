@@ -17,9 +17,10 @@ namespace CheckMain.UI
             BTN();
             // Runs before any data is loaded, so the labels start at zero.
             RefreshLabel();
-            // Moving off the default first tab raises SelectedIndexChanged, which sets the ST=1
-            // filter and shows the payable buttons.
+            // Before the handle exists the tab change raises no SelectedIndexChanged, so the ST=1
+            // filter and the payable buttons are set here.
             TCCheckSH.SelectedTab = pardakhtani;
+            checkSHBindingSource.Filter = "ST=1";
             BtnBatel.Visible = true;
             BtnBargasht.Visible = true;
             BtnElamPardakht.Visible = true;
@@ -29,7 +30,7 @@ namespace CheckMain.UI
         public void LoadData()
         {
             DGridPardakhtani.Focus();
-            DGridPardakhtani.Font = Bussinesse.FontKolForms._FontProgram;
+            DGridPardakhtani.Font = Bussinesse.FontKolForms.FontProgram;
             try
             {
                 // The table is cleared first so Fill does not add to the rows of the previous
