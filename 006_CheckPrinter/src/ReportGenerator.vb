@@ -7,6 +7,9 @@ Public Enum STIType
     Check
     CheckM
     CheckSH
+    ' 001's received- and issued-cheque lists (Print.STIType there), on the CheckM and CheckSH layouts.
+    CheckList
+    CheckSHList
 End Enum
 
 ''' <summary>
@@ -20,11 +23,15 @@ Public Class ReportGenerator
         Select Case Type
             Case STIType.Check
                 Check.GetSTI(_rpt, Paper)
-            Case STIType.CheckM
+            Case STIType.CheckM, STIType.CheckList
                 CheckM.GetSTI(_rpt, Paper)
-            Case STIType.CheckSH
+            Case STIType.CheckSH, STIType.CheckSHList
                 CheckSH.GetSTI(_rpt, Paper)
         End Select
+    End Sub
+    ''' <summary>001's lists, on A4 paper.</summary>
+    Public Sub New(ByVal Type As STIType)
+        Me.New(Type, ENPrinterType.AllA4Printers)
     End Sub
     Public Sub New(ByVal Type As STIType, ByVal Paper As ENPrinterType, ByVal DS As DataSet)
         Me.New(Type, Paper)

@@ -78,7 +78,8 @@ Public Class PrintTests
 
     <Fact>
     Public Sub EachListAndPaperGetsItsOwnLayout()
-        For Each Type As STIType In [Enum].GetValues(GetType(STIType))
+        ' CheckList and CheckSHList (001's lists) print on the CheckM and CheckSH layouts.
+        For Each Type As STIType In {STIType.Check, STIType.CheckM, STIType.CheckSH}
             For Each Paper As Printcls.ENPrinterType In [Enum].GetValues(GetType(Printcls.ENPrinterType))
                 Dim Gen As New ReportGenerator(Type, Paper, ReceivedCheques())
                 Dim Name As String = Type.ToString() + "_" + {"A4", "A5", "8cm"}(Paper)
