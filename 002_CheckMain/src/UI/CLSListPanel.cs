@@ -1,0 +1,134 @@
+using System;
+using System.Drawing;
+using System.Text;
+using System.Windows.Forms;
+
+namespace CheckMain.UI
+{
+    /// <summary>
+    /// What the list panels of persons, banks, users, notes and chequebooks share: the search box
+    /// that filters the grid, and the Yes/No asked before a delete.
+    /// </summary>
+    internal static class CLSListPanel
+    {
+        /// <summary>
+        /// Filters on each given column with like. An empty search removes the filter.
+        /// </summary>
+        public static void Search(BindingSource source, string text, params string[] columns)
+        {
+            string st = CurrencyTextBox.Text.FixString(text);
+            if (string.IsNullOrEmpty(st))
+            {
+                source.Filter = "";
+                return;
+            }
+            st = Escape(st);
+            string filter = "";
+            foreach (string column in columns)
+            {
+                filter += (filter == "" ? "" : " or ") + column + " like '%" + st + "%'";
+            }
+            source.Filter = filter;
+        }
+
+        /// <summary>
+        /// A quote is doubled and [, ], * and % are put in brackets, so that like matches what
+        /// was typed; 50% gives 50[%].
+        /// </summary>
+        static string Escape(string value)
+        {
+            StringBuilder sb = new StringBuilder();
+            foreach (char c in value)
+            {
+                sb.Append(c == '\'' ? "''" : "[]*%".IndexOf(c) >= 0 ? "[" + c + "]" : c.ToString());
+            }
+            return sb.ToString();
+        }
+
+        /// <summary>
+        /// No is the default button, so Enter deletes nothing.
+        /// </summary>
+        public static bool AskDelete(string text)
+        {
+            return MessageBox.Show(text, "", MessageBoxButtons.YesNo, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign) == DialogResult.Yes;
+        }
+
+        /// <summary>
+        /// Joins a panel's search box to its grid: the box is yellow while it has the focus; Enter
+        /// or Down moves to the grid; Escape clears a non-empty search first, and a second Escape
+        /// on an empty box moves to the grid. A letter or digit typed in the grid starts a new
+        /// search holding just that character.
+        /// </summary>
+        public static void Join(TextBox search, DataGridView grid)
+        {
+            search.Enter += (s, e) => { search.BackColor = Color.Yellow; search.SelectAll(); };
+            search.Leave += (s, e) => search.BackColor = Color.White;
+            search.KeyDown += (s, e) =>
+            {
+                if (e.KeyCode == Keys.Return || e.KeyCode == Keys.Down || (e.KeyCode == Keys.Escape && search.Text == ""))
+                {
+                    grid.Focus();
+                }
+                else if (e.KeyCode == Keys.Escape)
+                {
+                    search.Text = "";
+                }
+            };
+            grid.KeyPress += (s, e) =>
+            {
+                if (CurrencyTextBox.Text.IsStringOrNumber(e.KeyChar))
+                {
+                    search.Focus();
+                    search.Text = e.KeyChar.ToString();
+                    search.SelectionStart = 999;
+                }
+            };
+        }
+
+        /// <summary>
+        /// The ID in the given column of the grid's current row, or 0 when the grid has no rows.
+        /// </summary>
+        public static int SelectedID(DataGridView grid, DataGridViewColumn column)
+        {
+            if (grid.RowCount == 0 || grid.CurrentRow == null)
+            {
+                return 0;
+            }
+            return Convert.ToInt32(grid[column.Index, grid.CurrentRow.Index].Value);
+        }
+
+        /// <summary>
+        /// A picker hands its choice on: it raises Selected and answers OK to the modal form that
+        /// holds it, if any.
+        /// </summary>
+        public static void Choose(UserControl panel, EventHandler selected)
+        {
+            if (selected != null)
+            {
+                selected(panel, EventArgs.Empty);
+            }
+            Form form = panel.FindForm();
+            if (form != null && form.Modal)
+            {
+                form.DialogResult = DialogResult.OK;
+            }
+        }
+
+        /// <summary>
+        /// In SelectMode the Exit button answers Cancel to the modal form that holds the panel;
+        /// otherwise it hides the panel, as the cheque lists do.
+        /// </summary>
+        public static void Exit(UserControl panel, bool selectMode)
+        {
+            Form form = panel.FindForm();
+            if (selectMode && form != null && form.Modal)
+            {
+                form.DialogResult = DialogResult.Cancel;
+            }
+            else
+            {
+                panel.Hide();
+            }
+        }
+    }
+}
