@@ -22,8 +22,12 @@ Namespace Settings
     Public Enum VersionC
         Card = 1
     End Enum
+    ''' <summary>
+    ''' The edition the host was bought as. The stand-in hands over the restricted Card edition;
+    ''' only a test's own call sets another.
+    ''' </summary>
     Public Class VersionManagment
-        Public Shared Code As Integer
+        Public Shared Code As Integer = VersionC.Card
     End Class
 
     ''' <summary>SMS account and message settings.</summary>

@@ -1,5 +1,15 @@
 Public Class CLSRasGiriTests
+    Implements IDisposable
     Private ReadOnly Start As Date = New Date(2024, 3, 20)
+
+    ' The host stand-in hands over the Card edition, which has no ras; these tests set another.
+    Public Sub New()
+        Settings.VersionManagment.Code = 0
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Settings.VersionManagment.Code = Settings.VersionC.Card
+    End Sub
 
     Private Function Cheque(ByVal Price As Decimal, ByVal Days As Integer) As STRCheck
         Return New STRCheck With {.Price = Price, .DateCheck = Start.AddDays(Days).ToString}
@@ -36,12 +46,8 @@ Public Class CLSRasGiriTests
     <Fact>
     Public Sub CardEditionHasNoRas()
         Settings.VersionManagment.Code = Settings.VersionC.Card
-        Try
-            Dim Ras As New CLSRasGiri With {.StartDate = Start}
-            Assert.Equal(0, Ras.CalCulateRas(New List(Of STRCheck) From {Cheque(100, 10)}))
-        Finally
-            Settings.VersionManagment.Code = 0
-        End Try
+        Dim Ras As New CLSRasGiri With {.StartDate = Start}
+        Assert.Equal(0, Ras.CalCulateRas(New List(Of STRCheck) From {Cheque(100, 10)}))
     End Sub
 
     <Fact>
