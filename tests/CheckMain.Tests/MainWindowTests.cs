@@ -1,0 +1,230 @@
+using System;
+using System.IO;
+using System.Linq;
+using System.Reflection;
+using System.Windows.Forms;
+using CheckMain;
+using CheckMain.Bussinesse;
+using CheckMain.Forms;
+using CheckMain.UI;
+using Xunit;
+
+/// <summary>
+/// The cheque lists with their dialogs, and the main window, on a fresh database, used through
+/// their own buttons, dialogs and Yes/No.
+/// </summary>
+public class MainWindowTests : FreshDatabase
+{
+    static T Find<T>(Control root, string name) where T : Control
+    {
+        return (T)root.Controls.Find(name, true)[0];
+    }
+
+    static void Type(Control root, string name, string text)
+    {
+        Find<Control>(root, name).Text = text;
+    }
+
+    static void Click(Control root, string name)
+    {
+        Find<Button>(root, name).PerformClick();
+    }
+
+    /// <summary>
+    /// Runs act on the next modal window (a dialog or a message box), from inside its own loop.
+    /// </summary>
+    static void OnDialog(Action<Form> act)
+    {
+        Timer timer = new Timer { Interval = 50 };
+        timer.Tick += (s, e) =>
+        {
+            Form form = Application.OpenForms.Cast<Form>().LastOrDefault(f => f.Modal && f.Visible);
+            if (form == null) { return; }
+            timer.Dispose();
+            act(form);
+        };
+        timer.Start();
+    }
+
+    /// <summary>
+    /// Picks the first row of the list that the dialog's button opens in SelectMode.
+    /// </summary>
+    static void Pick(Form dialog, string button)
+    {
+        OnDialog(picker => Click(picker, "BtnSelect"));
+        Click(dialog, button);
+    }
+
+    /// <summary>
+    /// Ticks the grid's first row by a click in its check box column.
+    /// </summary>
+    static void Tick(DataGridView grid, string column)
+    {
+        grid.CurrentCell = grid[column, 0];
+        typeof(Control).GetMethod("OnClick", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(grid, new object[] { EventArgs.Empty });
+    }
+
+    static string[] Listed(DataGridView grid, string column)
+    {
+        return grid.Rows.Cast<DataGridViewRow>().Select(r => r.Cells[column].FormattedValue.ToString()).ToArray();
+    }
+
+    static void ShowTab(Control panel, string tab)
+    {
+        TabPage page = Find<TabPage>(panel, tab);
+        ((TabControl)page.Parent).SelectedTab = page;
+    }
+
+    static T Open<T>(Form window) where T : UserControl, new()
+    {
+        T panel = new T { Dock = DockStyle.Fill };
+        window.Controls.Add(panel);
+        window.Show();
+        typeof(T).GetMethod("LoadData").Invoke(panel, null);
+        return panel;
+    }
+
+    [Fact]
+    public void ReceivedChequeSavedThroughItsDialogIsListedAndMovedBetweenTabs()
+    {
+        new CLSPhonebook { Name = "علی", Family = "رضایی", FullName = "علی رضایی" }.Save();
+        using (Form window = new Form())
+        {
+            UCCheckDar panel = Open<UCCheckDar>(window);
+            DataGridView grid = Find<DataGridView>(panel, "DGridDaryaftani");
+            OnDialog(dialog =>
+            {
+                Type(dialog, "TXTNumber", "778899");
+                Type(dialog, "TXTPrice", "1500000");
+                Type(dialog, "TXTSarresid", "1403/01/01");
+                Pick(dialog, "BtnSelectPardazande");
+                Type(dialog, "TXTBank", "ملت");
+                Click(dialog, "BtnAccept");
+            });
+            panel.BtnAdd_Click(panel, EventArgs.Empty);
+            Assert.Equal(new[] { "778899" }, Listed(grid, "Number"));
+            Assert.Equal(new[] { "علی رضایی" }, Listed(grid, "PardazandeName"));
+            Assert.Equal("1,500,000 ریال", Find<Label>(panel, "LBLPriceAll").Text);
+            CLSCheckM saved = new CLSCheckM(1);
+            Assert.Equal(new object[] { 1500000m, new DateTime(2024, 3, 20), "ملت", ENStatus.mojod }, new object[] { saved.Price, saved.SarresidM.Date, saved.Bank, saved.ST });
+
+            Tick(grid, "DGCheck");
+            OnDialog(box => box.DialogResult = DialogResult.Yes);
+            Click(panel, "BTNVagozar");
+            Assert.Empty(Listed(grid, "Number"));
+            ShowTab(panel, "Vagozar");
+            Assert.Equal(new[] { "واگذار شده" }, Listed(grid, "STName"));
+
+            Tick(grid, "DGCheck");
+            OnDialog(box => box.DialogResult = DialogResult.Yes);
+            Click(panel, "BTNVosol");
+            ShowTab(panel, "VosolShode");
+            Assert.Equal(new[] { "778899" }, Listed(grid, "Number"));
+        }
+    }
+
+    [Fact]
+    public void IssuedChequeSavedThroughItsDialogIsListedEditedAndMovedBetweenTabs()
+    {
+        new CLSPhonebook { Name = "مریم", Family = "احمدی", FullName = "مریم احمدی" }.Save();
+        new CLSBank { Name = "ملی", Shobe = "ونک" }.Save();
+        using (Form window = new Form())
+        {
+            UCCheckPar panel = Open<UCCheckPar>(window);
+            DataGridView grid = Find<DataGridView>(panel, "DGridPardakhtani");
+            OnDialog(dialog =>
+            {
+                Type(dialog, "TXTNumber", "1001");
+                Type(dialog, "TXTPrice", "250000");
+                Pick(dialog, "BtnSelectGirande");
+                Pick(dialog, "BtnSelectBank");
+                Click(dialog, "BtnAccept");
+            });
+            panel.BtnAddp_Click(panel, EventArgs.Empty);
+            Assert.Equal(new[] { "1001" }, Listed(grid, "number"));
+            Assert.Equal(new[] { "مریم احمدی" }, Listed(grid, "girandeNameDataGridViewTextBoxColumn"));
+            Assert.Equal(new[] { "ملیشعبه : ونک" }, Listed(grid, "BankName"));
+            Assert.Equal(1, new CLSCheckSH(1).BankID);
+
+            OnDialog(dialog => { Type(dialog, "TXTPrice", "300000"); Click(dialog, "BtnAccept"); });
+            panel.btnEditP_Click(panel, EventArgs.Empty);
+            Assert.Equal(new[] { "1001" }, Listed(grid, "number"));
+            Assert.Equal(300000m, new CLSCheckSH(1).Price);
+
+            Tick(grid, "DGChecked");
+            OnDialog(box => box.DialogResult = DialogResult.Yes);
+            Click(panel, "BtnElamPardakht");
+            Assert.Empty(Listed(grid, "number"));
+            ShowTab(panel, "pardakht");
+            Assert.Equal(new[] { "پرداخت شده" }, Listed(grid, "sTNameDataGridViewTextBoxColumn"));
+        }
+    }
+
+    [Fact]
+    public void ReceivedChequesPrintWithTheListedRows()
+    {
+        new CLSCheckM { NUmber = "100234", Price = 1500000, ST = ENStatus.mojod }.Save();
+        new CLSCheckM { NUmber = "100235", Price = 2750000, ST = ENStatus.Vagozar }.Save();
+        using (Form window = new Form())
+        {
+            UCCheckDar panel = Open<UCCheckDar>(window);
+            TextWriter output = Console.Out;
+            StringWriter printed = new StringWriter();
+            Console.SetOut(printed);
+            try
+            {
+                OnDialog(dialog => { Click(dialog, "BtnPrint"); dialog.Close(); });
+                Click(panel, "BtnPrintD");
+            }
+            finally
+            {
+                Console.SetOut(output);
+            }
+            Assert.Contains("CheckM: ", printed.ToString());
+            Assert.Contains("100234", printed.ToString());
+            Assert.Contains("100235", printed.ToString());
+        }
+    }
+
+    [Fact]
+    public void ReminderListsOnlyTheNotesWhoseDateHasCome()
+    {
+        new CLSYaddasht { Title = "بیمه", YadavariDateM = DateTime.Today.AddDays(-1) }.Save();
+        new CLSYaddasht { Title = "اجاره", YadavariDateM = DateTime.Today.AddDays(1) }.Save();
+        new CLSYaddasht { Title = "مالیات", YadavariDateM = DateTime.Today }.Save();
+        using (CheckMain.FORMS.FRMYadAvari reminder = new CheckMain.FORMS.FRMYadAvari())
+        {
+            reminder.Show();
+            DataGridView grid = Find<DataGridView>(reminder, "DGYaddasht");
+            Assert.Equal(new[] { "بیمه", "مالیات" }, grid.Rows.Cast<DataGridViewRow>().Select(r => ((System.Data.DataRowView)r.DataBoundItem)["Title"].ToString()));
+        }
+    }
+
+    [Fact]
+    public void FirstUserEntersAndEachRibbonButtonShowsItsPanelUntilEscape()
+    {
+        using (FRMLogin login = new FRMLogin())
+        {
+            OnDialog(dialog => { Type(dialog, "TXTPass", "123"); Click(dialog, "BtnOK"); });
+            Assert.Equal(DialogResult.OK, login.ShowDialog());
+        }
+        using (FRMMain main = new FRMMain())
+        {
+            main.Show();
+            Assert.Equal("مدیر", Find<UCStatuse>(main, "ucStatuse1").tssuser.Text);
+            Control[] panels = { Find<UCMokhatabMain>(main, "ucMokhatabMain1"), Find<UCBankMain>(main, "ucBankMain1"), Find<UCUsers>(main, "ucUsers1"),
+                Find<UCCheckDar>(main, "ucCheckDar1"), Find<UCCheckPar>(main, "ucCheckPar1"), Find<UCDasteCheckMain>(main, "ucDasteCheckMain1"), Find<UCNote>(main, "ucNote1") };
+            string[] ribbon = { "اشخاص", "بانک ها", "کاربران", "چک های دریافتنی", "چک  های پرداختنی", "دسته چک", "یادداشت" };
+            Button[] buttons = main.Controls.Find("panelEx1", true)[0].Controls.OfType<DevComponents.DotNetBar.RibbonBar>()
+                .SelectMany(bar => bar.Controls.Cast<Control>().SelectMany(c => c.Controls.OfType<Button>())).ToArray();
+            for (int i = 0; i < ribbon.Length; i++)
+            {
+                buttons.First(b => b.Text == ribbon[i]).PerformClick();
+                Assert.Equal(new[] { panels[i] }, panels.Where(p => p.Visible));
+            }
+            typeof(Form).GetMethod("OnKeyDown", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(main, new object[] { new KeyEventArgs(Keys.Escape) });
+            Assert.DoesNotContain(panels, p => p.Visible);
+            Assert.True(Find<UCMain>(main, "ucMain1").Visible);
+        }
+    }
+}
