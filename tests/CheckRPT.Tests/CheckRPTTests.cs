@@ -44,6 +44,30 @@ namespace CheckRPT.Tests
             return new BankInfo("0101-77", "جاری", "رضا کریمی", "مرکزی", "120", "1403/04/20", "رضا کریمی", "0912", "0012345678", "11369");
         }
 
+        /// <summary>
+        /// Runs act and closes the first dialog it opens; gives the report preview's text, or null
+        /// when another dialog opened, so a wrong turn fails instead of waiting.
+        /// </summary>
+        static string PreviewOf(Action act)
+        {
+            string shown = null;
+            using (Timer timer = new Timer { Interval = 200 })
+            {
+                timer.Tick += (s, e) =>
+                {
+                    Form opened = Application.OpenForms.Cast<Form>().LastOrDefault(f => f.Modal);
+                    if (opened == null) return;
+                    timer.Stop();
+                    if (opened.Text == "Report preview")
+                        shown = string.Join("\n", opened.Controls.Cast<Control>().Select(c => c.Text));
+                    opened.Close();
+                };
+                timer.Start();
+                act();
+            }
+            return shown;
+        }
+
         [Fact]
         public void Store_AddGetInfoEditDelete_RoundTripsThroughTheFile()
         {
@@ -113,22 +137,50 @@ namespace CheckRPT.Tests
             ClsRPTForms.Add("MELLAT-FORM", "بانک ملت", null, TypeForm.FormVagozari);
             ClsRPTForms.Add("MELLI-VARIZ", "بانک ملی", null, TypeForm.FormVariz);
             ClsRPTForms.Add("MELLI-FORM", "بانک ملی", null, TypeForm.FormVagozari);
-            string shown = null;
-            Timer timer = new Timer { Interval = 200 };
-            timer.Tick += (s, e) =>
-            {
-                // Whatever window opened is closed, so a wrong turn fails instead of waiting.
-                Form opened = Application.OpenForms.Cast<Form>().LastOrDefault();
-                if (opened == null) return;
-                timer.Stop();
-                if (opened.Text == "Report preview")
-                    shown = string.Join("\n", opened.Controls.Cast<Control>().Select(c => c.Text));
-                opened.Close();
-            };
-            timer.Start();
-            CheckRPT.Classes.ReportGenerator.PrintCheckVagozar(TwoCheques(), Header(), "بانك ملي");
-            timer.Dispose();
+            string shown = PreviewOf(() => CheckRPT.Classes.ReportGenerator.PrintCheckVagozar(TwoCheques(), Header(), "بانك ملي"));
             Assert.Contains("MELLI-FORM", shown);
+        }
+
+        [Fact]
+        public void FRMDesignChMain_ListsEachTemplateUnderItsTypeKeyedByID()
+        {
+            ClsRPTForms.Add("R", "ملت", null, TypeForm.FormVagozari);
+            ClsRPTForms.Add("R", "ملی", null, TypeForm.FormVariz);
+            using (Form form = new CheckRPT.Forms.FRMDesignChMain())
+            {
+                form.Show();
+                TreeView tv = (TreeView)form.Controls.Find("TV", true)[0];
+                TreeNode branch = tv.Nodes.Cast<TreeNode>().Single(n => (TypeForm)n.Tag == TypeForm.FormVagozari);
+                TreeNode node = Assert.Single(branch.Nodes.Cast<TreeNode>());
+                Assert.Equal("ملت", node.Text);
+                Assert.Equal(IdOf("ملت", TypeForm.FormVagozari).ToString(), node.Name);
+            }
+        }
+
+        [Fact]
+        public void FRMSelect_SearchesWithinItsTypeAndPreviewsTheChoice()
+        {
+            ClsRPTForms.Add("VAGOZARI-MELLAT", "فرم ملت", null, TypeForm.FormVagozari);
+            ClsRPTForms.Add("VAGOZARI-MELLI", "فرم ملی", null, TypeForm.FormVagozari);
+            ClsRPTForms.Add("VARIZ-MELLI", "فرم ملی", null, TypeForm.FormVariz);
+            int saved = CheckSettings.CLSSettings.LastRowIndex;
+            try
+            {
+                using (Form form = new CheckRPT.Forms.FRMSelect(TypeForm.FormVagozari))
+                {
+                    form.Show();
+                    DataGridView grid = (DataGridView)form.Controls.Find("DGrid", true)[0];
+                    Assert.Equal(2, grid.RowCount);
+                    form.Controls.Find("TXTSearch", true)[0].Text = "ملي";
+                    Assert.Equal(1, grid.RowCount);
+                    string shown = PreviewOf(() => ((Button)form.Controls.Find("BTNPreview", true)[0]).PerformClick());
+                    Assert.Contains("VAGOZARI-MELLI", shown);
+                }
+            }
+            finally
+            {
+                CheckSettings.CLSSettings.LastRowIndex = saved;
+            }
         }
     }
 }

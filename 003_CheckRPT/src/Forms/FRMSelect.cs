@@ -80,6 +80,9 @@ namespace CheckRPT.Forms
             _filter = dv.RowFilter;
             dv.Sort = "Name";
             this.CheckTemplateBindingSource.DataSource = dv;
+            // Binding puts the source's own (empty) filter on the view (seen under Mono), so the
+            // type filter is set again through the source.
+            this.CheckTemplateBindingSource.Filter = _filter;
             // The grid is bound only once its source has the template columns; bound before,
             // Mono leaves the bound cells empty.
             this.DGrid.DataSource = this.CheckTemplateBindingSource;
