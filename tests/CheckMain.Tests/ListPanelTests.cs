@@ -12,12 +12,12 @@ using Xunit;
 /// </summary>
 public class ListPanelTests : FreshDatabase
 {
-    static T Find<T>(Control root, string name) where T : Control
+    internal static T Find<T>(Control root, string name) where T : Control
     {
         return (T)root.Controls.Find(name, true)[0];
     }
 
-    static void Type(Control root, string name, string text)
+    internal static void Type(Control root, string name, string text)
     {
         Find<Control>(root, name).Text = text;
     }
@@ -38,7 +38,7 @@ public class ListPanelTests : FreshDatabase
     /// <summary>
     /// Runs act on the next modal window (a dialog or a message box), from inside its own loop.
     /// </summary>
-    static void OnDialog(Action<Form> act)
+    internal static void OnDialog(Action<Form> act)
     {
         Timer timer = new Timer { Interval = 50 };
         timer.Tick += (s, e) =>
@@ -51,7 +51,7 @@ public class ListPanelTests : FreshDatabase
         timer.Start();
     }
 
-    static void Answer(DialogResult answer)
+    internal static void Answer(DialogResult answer)
     {
         OnDialog(box => box.DialogResult = answer);
     }
@@ -59,7 +59,7 @@ public class ListPanelTests : FreshDatabase
     /// <summary>
     /// Shows the panel in a window, as FRMMain does, and loads it.
     /// </summary>
-    static T Open<T>(Form window) where T : UserControl, new()
+    internal static T Open<T>(Form window) where T : UserControl, new()
     {
         T panel = new T { Dock = DockStyle.Fill };
         window.Controls.Add(panel);

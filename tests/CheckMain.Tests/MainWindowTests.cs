@@ -8,42 +8,17 @@ using CheckMain.Bussinesse;
 using CheckMain.Forms;
 using CheckMain.UI;
 using Xunit;
+using static ListPanelTests;
 
 /// <summary>
 /// The cheque lists with their dialogs, and the main window, on a fresh database, used through
-/// their own buttons, dialogs and Yes/No.
+/// their own buttons, dialogs and Yes/No (with the helpers of ListPanelTests).
 /// </summary>
 public class MainWindowTests : FreshDatabase
 {
-    static T Find<T>(Control root, string name) where T : Control
-    {
-        return (T)root.Controls.Find(name, true)[0];
-    }
-
-    static void Type(Control root, string name, string text)
-    {
-        Find<Control>(root, name).Text = text;
-    }
-
     static void Click(Control root, string name)
     {
         Find<Button>(root, name).PerformClick();
-    }
-
-    /// <summary>
-    /// Runs act on the next modal window (a dialog or a message box), from inside its own loop.
-    /// </summary>
-    static void OnDialog(Action<Form> act)
-    {
-        Timer timer = new Timer { Interval = 50 };
-        timer.Tick += (s, e) =>
-        {
-            Form form = Application.OpenForms.Cast<Form>().LastOrDefault(f => f.Modal && f.Visible);
-            if (form == null) { return; }
-            timer.Dispose();
-            act(form);
-        };
-        timer.Start();
     }
 
     /// <summary>
@@ -75,15 +50,6 @@ public class MainWindowTests : FreshDatabase
         ((TabControl)page.Parent).SelectedTab = page;
     }
 
-    static T Open<T>(Form window) where T : UserControl, new()
-    {
-        T panel = new T { Dock = DockStyle.Fill };
-        window.Controls.Add(panel);
-        window.Show();
-        typeof(T).GetMethod("LoadData").Invoke(panel, null);
-        return panel;
-    }
-
     [Fact]
     public void ReceivedChequeSavedThroughItsDialogIsListedAndMovedBetweenTabs()
     {
@@ -109,14 +75,14 @@ public class MainWindowTests : FreshDatabase
             Assert.Equal(new object[] { 1500000m, new DateTime(2024, 3, 20), "ملت", ENStatus.mojod }, new object[] { saved.Price, saved.SarresidM.Date, saved.Bank, saved.ST });
 
             Tick(grid, "DGCheck");
-            OnDialog(box => box.DialogResult = DialogResult.Yes);
+            Answer(DialogResult.Yes);
             Click(panel, "BTNVagozar");
             Assert.Empty(Listed(grid, "Number"));
             ShowTab(panel, "Vagozar");
             Assert.Equal(new[] { "واگذار شده" }, Listed(grid, "STName"));
 
             Tick(grid, "DGCheck");
-            OnDialog(box => box.DialogResult = DialogResult.Yes);
+            Answer(DialogResult.Yes);
             Click(panel, "BTNVosol");
             ShowTab(panel, "VosolShode");
             Assert.Equal(new[] { "778899" }, Listed(grid, "Number"));
@@ -152,7 +118,7 @@ public class MainWindowTests : FreshDatabase
             Assert.Equal(300000m, new CLSCheckSH(1).Price);
 
             Tick(grid, "DGChecked");
-            OnDialog(box => box.DialogResult = DialogResult.Yes);
+            Answer(DialogResult.Yes);
             Click(panel, "BtnElamPardakht");
             Assert.Empty(Listed(grid, "number"));
             ShowTab(panel, "pardakht");

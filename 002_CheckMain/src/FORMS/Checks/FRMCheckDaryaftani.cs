@@ -40,22 +40,50 @@ namespace CheckMain.FORMS.Checks
         }
 
         /// <summary>
-        /// A modal window that holds a list panel in SelectMode; the panel answers OK once a row is
-        /// chosen, and Cancel on its exit button.
+        /// Shows a list panel in SelectMode in a modal window, which the panel answers with OK once
+        /// a row is chosen and with Cancel on its exit button. The panel leaves the window before
+        /// the window is disposed, so that its choice can still be read.
         /// </summary>
-        internal static Form PickerForm(UserControl panel, string title)
+        internal static bool Pick(UserControl panel, Action load, string title)
         {
-            Form form = new Form();
-            form.Text = title;
-            form.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold);
-            form.RightToLeft = RightToLeft.Yes;
-            form.ClientSize = new System.Drawing.Size(760, 450);
-            form.StartPosition = FormStartPosition.CenterParent;
-            form.ShowInTaskbar = false;
-            form.MinimizeBox = false;
-            panel.Dock = DockStyle.Fill;
-            form.Controls.Add(panel);
-            return form;
+            using (Form form = new Form())
+            {
+                form.Text = title;
+                form.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold);
+                form.RightToLeft = RightToLeft.Yes;
+                form.ClientSize = new System.Drawing.Size(760, 450);
+                form.StartPosition = FormStartPosition.CenterParent;
+                form.ShowInTaskbar = false;
+                form.MinimizeBox = false;
+                panel.Dock = DockStyle.Fill;
+                form.Controls.Add(panel);
+                load();
+                bool chosen = form.ShowDialog() == DialogResult.OK;
+                form.Controls.Remove(panel);
+                return chosen;
+            }
+        }
+
+        /// <summary>
+        /// Both cheque dialogs save only with a number and an amount; otherwise the empty box gets
+        /// the focus and a message.
+        /// </summary>
+        internal static bool CheckInput(TextBox number, CurrencyTextBox.CurrencyTextBox price, out decimal value)
+        {
+            value = 0;
+            if (number.Text.Trim() == "")
+            {
+                number.Focus();
+                MessageBox.Show("شماره چک وارد نشده است", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign);
+                return false;
+            }
+            if (!decimal.TryParse(price.Text, out value))
+            {
+                price.Focus();
+                MessageBox.Show("مبلغ چک وارد نشده است", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign);
+                return false;
+            }
+            return true;
         }
 
         private void BtnSelectPardazande_Click(object sender, EventArgs e)
@@ -64,15 +92,12 @@ namespace CheckMain.FORMS.Checks
             {
                 UCMokhatabMain uc = new UCMokhatabMain();
                 uc.SelectMode = true;
-                using (Form frm = PickerForm(uc, "انتخاب پرداخت کننده"))
+                if (Pick(uc, uc.LoadData, "انتخاب پرداخت کننده"))
                 {
-                    uc.LoadData();
-                    if (frm.ShowDialog() == DialogResult.OK)
-                    {
-                        _Check.PardazandehID = uc.SelectedID;
-                        TXTPardazande.Text = uc.SelectedName;
-                    }
+                    _Check.PardazandehID = uc.SelectedID;
+                    TXTPardazande.Text = uc.SelectedName;
                 }
+                uc.Dispose();
             }
             catch (Exception ex)
             {
@@ -83,16 +108,8 @@ namespace CheckMain.FORMS.Checks
         private void BtnAccept_Click(object sender, EventArgs e)
         {
             decimal price;
-            if (TXTNumber.Text.Trim() == "")
+            if (!CheckInput(TXTNumber, TXTPrice, out price))
             {
-                TXTNumber.Focus();
-                MessageBox.Show("شماره چک وارد نشده است", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign);
-                return;
-            }
-            if (!decimal.TryParse(TXTPrice.Text, out price))
-            {
-                TXTPrice.Focus();
-                MessageBox.Show("مبلغ چک وارد نشده است", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign);
                 return;
             }
             try

@@ -40,15 +40,12 @@ namespace CheckMain.FORMS.Checks
             {
                 UCMokhatabMain uc = new UCMokhatabMain();
                 uc.SelectMode = true;
-                using (Form frm = FRMCheckDaryaftani.PickerForm(uc, "انتخاب گیرنده"))
+                if (FRMCheckDaryaftani.Pick(uc, uc.LoadData, "انتخاب گیرنده"))
                 {
-                    uc.LoadData();
-                    if (frm.ShowDialog() == DialogResult.OK)
-                    {
-                        _Check.GirandehID = uc.SelectedID;
-                        TXTGirande.Text = uc.SelectedName;
-                    }
+                    _Check.GirandehID = uc.SelectedID;
+                    TXTGirande.Text = uc.SelectedName;
                 }
+                uc.Dispose();
             }
             catch (Exception ex)
             {
@@ -62,16 +59,13 @@ namespace CheckMain.FORMS.Checks
             {
                 UCBankMain uc = new UCBankMain();
                 uc.SelectMode = true;
-                using (Form frm = FRMCheckDaryaftani.PickerForm(uc, "انتخاب بانک"))
+                if (FRMCheckDaryaftani.Pick(uc, uc.LoadData, "انتخاب بانک"))
                 {
-                    uc.LoadData();
-                    if (frm.ShowDialog() == DialogResult.OK)
-                    {
-                        _Check.BankID = uc.SelectedID;
-                        _Check.BankName = uc.SelectedName;
-                        TXTBank.Text = uc.SelectedName;
-                    }
+                    _Check.BankID = uc.SelectedID;
+                    _Check.BankName = uc.SelectedName;
+                    TXTBank.Text = uc.SelectedName;
                 }
+                uc.Dispose();
             }
             catch (Exception ex)
             {
@@ -82,16 +76,8 @@ namespace CheckMain.FORMS.Checks
         private void BtnAccept_Click(object sender, EventArgs e)
         {
             decimal price;
-            if (TXTNumber.Text.Trim() == "")
+            if (!FRMCheckDaryaftani.CheckInput(TXTNumber, TXTPrice, out price))
             {
-                TXTNumber.Focus();
-                MessageBox.Show("شماره چک وارد نشده است", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign);
-                return;
-            }
-            if (!decimal.TryParse(TXTPrice.Text, out price))
-            {
-                TXTPrice.Focus();
-                MessageBox.Show("مبلغ چک وارد نشده است", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign);
                 return;
             }
             try
