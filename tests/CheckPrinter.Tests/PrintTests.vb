@@ -2,9 +2,19 @@
 
 ''' <summary>
 ''' The layouts and the lists through the report stand-in, whose Print writes the layout's first
-''' line and the registered rows to standard output.
+''' line and the registered rows to standard output. The layouts are written beside the test host
+''' on first use; each test starts and ends without them.
 ''' </summary>
 Public Class PrintTests
+    Implements IDisposable
+
+    Public Sub New()
+        Dispose()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Directory.Exists(ReportPath.ReportPathName) Then Directory.Delete(ReportPath.ReportPathName, True)
+    End Sub
 
     Private Shared Function ReceivedCheques() As DataSet
         Dim Ds As New DataSet("DS")
@@ -77,6 +87,17 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub ChequeListFromAViewPrintsItsRowsOnTheReceiptLayout()
+        Dim View As New DataView(ReceivedCheques().Tables(0), "Price > 2000000", "", DataViewRowState.CurrentRows)
+        Using Frm As New FRMPrint(Printcls.FRMPrintShow.FRMCheck, View)
+            Frm.Show()
+            Dim Output As String = Printed(Sub() CType(Frm.Controls.Find("BtnPrint", True)(0), Button).PerformClick())
+            Assert.StartsWith("StiReport print, copy 1 of 1: Check_8cm ", Output)
+            Assert.Contains("CheckM: 100235, صادرات, 2750000" + Environment.NewLine, Output)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EachListAndPaperGetsItsOwnLayout()
         ' CheckList and CheckSHList (001's lists) print on the CheckM and CheckSH layouts.
         For Each Type As STIType In {STIType.Check, STIType.CheckM, STIType.CheckSH}
@@ -86,6 +107,22 @@ Public Class PrintTests
                 Assert.StartsWith("StiReport print, copy 1 of 1: " + Name + " ", Printed(AddressOf Gen.Print2Printer))
             Next
         Next
+        ' A layout edited on disk wins over the built-in one.
+        File.WriteAllText(ReportPath.ReportPathName + "\" + Check.FolderName + "\Check_A4.mrt", "edited layout")
+        Dim Edited As New ReportGenerator(STIType.Check, Printcls.ENPrinterType.AllA4Printers, ReceivedCheques())
+        Assert.StartsWith("StiReport print, copy 1 of 1: edited layout ", Printed(AddressOf Edited.Print2Printer))
+    End Sub
+
+    <Fact>
+    Public Sub SingleChequePrintsItsAmountAndPayee()
+        Dim R As New Stimulsoft.Report.StiReport()
+        R.LoadFromString("cheque layout")
+        Using Frm As New FRMPrintCheck(New Date(2025, 3, 20), 2500000D, "علی رضایی", R)
+            Frm.Show()
+            Dim Output As String = Printed(Sub() CType(Frm.Controls.Find("BtnAccept", True)(0), Button).PerformClick())
+            Assert.StartsWith("StiReport print, copy 1 of 1: cheque layout :: داده های چک: ", Output)
+            Assert.Contains(", 2500000, علی رضایی", Output)
+        End Using
     End Sub
 
 End Class
