@@ -1,15 +1,25 @@
 ' The tests share DAL's data file beside the test host, so they run one after another.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-Public Class DALTests
+''' <summary>
+''' Each test starts from no data file, as on a first run: DAL.Reset writes the bundled empty one
+''' and loads it. The file is deleted again when the test ends.
+''' </summary>
+Public MustInherit Class FirstRun
+    Implements IDisposable
 
-    ''' <summary>
-    ''' Starts from no data file: DAL.Reset writes the bundled empty one and loads it.
-    ''' </summary>
-    Friend Shared Sub FirstRun()
-        File.Delete(Path.Combine(Application.StartupPath, "CheckPrint.Data"))
+    Protected Sub New()
+        Dispose()
         Call New DAL().Reset()
     End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        File.Delete(Path.Combine(Application.StartupPath, "CheckPrint.Data"))
+    End Sub
+End Class
+
+Public Class DALTests
+    Inherits FirstRun
 
     Private Shared Function Template(ByVal Name As String, ByVal RPT As String) As STRCheckPrint
         Dim T As New STRCheckPrint
@@ -20,7 +30,6 @@ Public Class DALTests
 
     <Fact>
     Public Sub AddGetInfoEditDeleteGoThroughTheFile()
-        FirstRun()
         Dim Pic As Byte() = {1, 2, 3}
         Dim T As STRCheckPrint = Template("بانك ملت", "layout 1")
         T.Pic = Pic
@@ -55,7 +64,6 @@ Public Class DALTests
 
     <Fact>
     Public Sub AddDarVajheKeepsOneOfEachName()
-        FirstRun()
         DAL.AddDarVajhe("علی رضایی")
         DAL.AddDarVajhe("  علی رضایی ")
         DAL.AddDarVajhe("حامل")

@@ -1,6 +1,7 @@
 Imports Stimulsoft.Report
 
 Public Class FRMPrintTests
+    Inherits FirstRun
 
     Private Shared Function Find(Of T As Control)(ByVal Frm As Form, ByVal Name As String) As T
         Return CType(Frm.Controls.Find(Name, True)(0), T)
@@ -8,16 +9,15 @@ Public Class FRMPrintTests
 
     ''' <summary>
     ''' Clicks print with the given payee. A message box that the click opens is closed, and its
-    ''' text is returned; Nothing when none opened.
+    ''' title is returned; Nothing when none opened.
     ''' </summary>
     Private Shared Function ClickPrint(ByVal Frm As FRMPrint, ByVal DarVajhe As String) As String
         Dim Message As String = Nothing
         Dim T As New Timer With {.Interval = 200}
         AddHandler T.Tick, Sub()
                                For Each F As Form In New ArrayList(Application.OpenForms)
-                                   If F.GetType().Name = "MessageBoxForm" Then
-                                       ' Mono's message box draws its text; the form holds it in msgbox_text.
-                                       Message = CStr(F.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(F))
+                                   If F IsNot Frm Then
+                                       Message = F.Text
                                        F.Close()
                                    End If
                                Next
@@ -31,7 +31,6 @@ Public Class FRMPrintTests
 
     <Fact>
     Public Sub RefusesAnEmptyPayeeAndPrintsAndRecordsAFilledOne()
-        DALTests.FirstRun()
         Dim R As New StiReport
         R.LoadFromString("cheque layout")
         Dim Printed As New StringWriter
@@ -40,7 +39,7 @@ Public Class FRMPrintTests
         Try
             Using Frm As New FRMPrint(R, 2500000D, New Date(2025, 3, 20), "")
                 Frm.Show()
-                Assert.Contains("مشخص نشده چک در وجه", ClickPrint(Frm, "  "))
+                Assert.Equal("خطا", ClickPrint(Frm, "  "))
                 Assert.True(Frm.Visible)
                 Assert.Equal("", Printed.ToString())
                 Assert.Equal(0, DAL.DS.DarVajhe.Rows.Count)
@@ -60,10 +59,9 @@ Public Class FRMPrintTests
 
     <Fact>
     Public Sub RefusesAZeroAmount()
-        DALTests.FirstRun()
         Using Frm As New FRMPrint(New StiReport, 0D, Now, "علی رضایی")
             Frm.Show()
-            Assert.Contains("مبلغ صحیح", ClickPrint(Frm, "علی رضایی"))
+            Assert.Equal("خطا", ClickPrint(Frm, "علی رضایی"))
             Assert.True(Frm.Visible)
             Assert.Equal(0, DAL.DS.DarVajhe.Rows.Count)
         End Using

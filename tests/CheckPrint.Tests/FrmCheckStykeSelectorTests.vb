@@ -1,4 +1,5 @@
 Public Class FrmCheckStykeSelectorTests
+    Inherits FirstRun
 
     ''' <summary>
     ''' DAL has loaded the data file before a template was saved to it (by another window or
@@ -6,7 +7,6 @@ Public Class FrmCheckStykeSelectorTests
     ''' </summary>
     <Fact>
     Public Sub ShowsTheTemplatesOfTheDataFileWhenItOpens()
-        DALTests.FirstRun()
         Dim Saved As New DSCheckPrint
         Saved.CheckTemplate.Rows.Add()
         Saved.CheckTemplate(0).Name = "ملت"
