@@ -29,7 +29,7 @@ namespace CheckMain.UI
         public void LoadData()
         {
             DGrid.Focus();
-            DGrid.Font = FontKolForms._FontProgram;
+            DGrid.Font = FontKolForms.FontProgram;
             CLSData.LoadDataBank();
             try
             {

@@ -51,7 +51,7 @@ namespace CheckMain.UI
         public void LoadData()
         {
             DGrid.Focus();
-            DGrid.Font = FontKolForms._FontProgram;
+            DGrid.Font = FontKolForms.FontProgram;
             CLSData.LoadPhonebook_Data();
         }
 

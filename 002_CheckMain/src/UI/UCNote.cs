@@ -27,7 +27,7 @@ namespace CheckMain.UI
         public void LoadData()
         {
             DGrid.Focus();
-            DGrid.Font = FontKolForms._FontProgram;
+            DGrid.Font = FontKolForms.FontProgram;
             try
             {
                 dS.Yaddasht.Clear();

@@ -23,7 +23,7 @@ namespace CheckMain.UI
         public void LoadData()
         {
             DGrid.Focus();
-            DGrid.Font = FontKolForms._FontProgram;
+            DGrid.Font = FontKolForms.FontProgram;
             try
             {
                 dS.UserCheck.Clear();
