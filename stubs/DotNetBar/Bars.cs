@@ -13,19 +13,14 @@ namespace DevComponents.DotNetBar
         internal static TextImageRelation Relation(eImagePosition position) =>
             position == eImagePosition.Top ? TextImageRelation.ImageAboveText : TextImageRelation.TextBeforeImage;
 
-        /// <summary>A button for the item; one with SubItems opens them below it after its own Click.</summary>
+        /// <summary>A button for the item, raising the item's Click.</summary>
         internal static Button Create(BaseItem item, Size size)
         {
             var button = item as ButtonItem;
             var result = new Button { Text = item.Text, Size = size, Image = button?.Image };
             if (button != null)
                 result.TextImageRelation = Relation(button.ImagePosition);
-            result.Click += (s, e) =>
-            {
-                item.RaiseClick();
-                if (item.SubItems.Count > 0)
-                    ShowDropDown(result, item.SubItems);
-            };
+            result.Click += (s, e) => item.RaiseClick();
             return result;
         }
 
@@ -41,16 +36,8 @@ namespace DevComponents.DotNetBar
         {
             var menu = new ContextMenuStrip { RightToLeft = owner.RightToLeft };
             foreach (BaseItem item in items)
-                menu.Items.Add(MenuItem(item));
+                menu.Items.Add(item.Text, (item as ButtonItem)?.Image, (s, e) => item.RaiseClick());
             menu.Show(owner, new Point(0, owner.Height));
-        }
-
-        private static ToolStripMenuItem MenuItem(BaseItem item)
-        {
-            var result = new ToolStripMenuItem(item.Text, (item as ButtonItem)?.Image, (s, e) => item.RaiseClick());
-            foreach (BaseItem sub in item.SubItems)
-                result.DropDownItems.Add(MenuItem(sub));
-            return result;
         }
     }
 
@@ -64,7 +51,6 @@ namespace DevComponents.DotNetBar
         {
             Controls.Add(_buttons);
             Controls.Add(_title);
-            Items.Changed += (s, e) => { if (IsHandleCreated) ShowItems(); };
         }
 
         public SubItemsCollection Items { get; } = new SubItemsCollection();
@@ -104,11 +90,6 @@ namespace DevComponents.DotNetBar
         private SideBarPanelItem _expandedPanel;
         private readonly FlowLayoutPanel _content = new FlowLayoutPanel { FlowDirection = FlowDirection.TopDown, WrapContents = false, AutoScroll = true };
 
-        public SideBar()
-        {
-            Panels.Changed += (s, e) => { if (IsHandleCreated) ShowPanels(); };
-        }
-
         public SubItemsCollection Panels { get; } = new SubItemsCollection();
         public eBorderType BorderStyle { get; set; }
         public eDotNetBarStyle Style { get; set; }
@@ -132,7 +113,7 @@ namespace DevComponents.DotNetBar
             _content.Controls.Clear();
             foreach (BaseItem panel in Panels)
             {
-                var title = new Button { Text = panel.Text, Height = TitleHeight, Tag = panel };
+                var title = new Button { Text = panel.Text, Height = TitleHeight };
                 if ((panel as SideBarPanelItem)?.FontBold == true)
                     title.Font = new Font(Font, FontStyle.Bold);
                 title.Click += (s, e) => ExpandedPanel = panel as SideBarPanelItem;
@@ -140,7 +121,7 @@ namespace DevComponents.DotNetBar
                 if (panel == _expandedPanel)
                 {
                     Controls.Add(_content);
-                    foreach (BaseItem item in panel.SubItems)
+                    foreach (BaseItem item in _expandedPanel.SubItems)
                         _content.Controls.Add(ItemButtons.Create(item, new Size(ClientSize.Width - 24, ItemButtons.Measure(item, Font).Height)));
                 }
             }

@@ -17,12 +17,6 @@ namespace DevComponents.DotNetBar
         private ToolTip _toolTipWindow;
         private bool _arrowPressed;
 
-        public ButtonX()
-        {
-            SetStyle(ControlStyles.SupportsTransparentBackColor, true);
-            SubItems.Changed += (s, e) => Invalidate();
-        }
-
         public eButtonColor ColorTable { get; set; }
         public eDotNetBarStyle Style { get; set; }
         public bool ShowSubItems { get; set; } = true;
@@ -93,15 +87,10 @@ namespace DevComponents.DotNetBar
         }
     }
 
-    /// <summary>A label; it accepts a transparent BackColor.</summary>
+    /// <summary>A label; like Label, it accepts a transparent BackColor.</summary>
     public class LabelX : Label
     {
         private StringAlignment _textAlignment;
-
-        public LabelX()
-        {
-            SetStyle(ControlStyles.SupportsTransparentBackColor, true);
-        }
 
         public ElementStyle BackgroundStyle { get; } = new ElementStyle();
 
@@ -128,14 +117,9 @@ namespace DevComponents.DotNetBar
 
 namespace DevComponents.DotNetBar.Controls
 {
-    /// <summary>A container with its Text as title; it accepts a transparent BackColor.</summary>
+    /// <summary>A container with its Text as title; like GroupBox, it accepts a transparent BackColor.</summary>
     public class GroupPanel : GroupBox
     {
-        public GroupPanel()
-        {
-            SetStyle(ControlStyles.SupportsTransparentBackColor, true);
-        }
-
         public Color CanvasColor { get; set; }
         public eDotNetBarStyle ColorSchemeStyle { get; set; }
         public bool DrawTitleBox { get; set; } = true;
@@ -169,11 +153,6 @@ namespace DevComponents.DotNetBar.Controls
     /// <summary>A check box whose CheckValue is "Y" when checked and "N" when not.</summary>
     public class CheckBoxX : CheckBox
     {
-        public CheckBoxX()
-        {
-            SetStyle(ControlStyles.SupportsTransparentBackColor, true);
-        }
-
         public ElementStyle BackgroundStyle { get; } = new ElementStyle();
         public eDotNetBarStyle Style { get; set; }
 

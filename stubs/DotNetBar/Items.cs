@@ -12,27 +12,18 @@ namespace DevComponents.DotNetBar
     {
         public string Name { get; set; } = "";
         public string Text { get; set; } = "";
-        public SubItemsCollection SubItems { get; } = new SubItemsCollection();
         public event EventHandler Click;
 
         internal void RaiseClick() => Click?.Invoke(this, EventArgs.Empty);
     }
 
-    /// <summary>Items of a bar, a panel or a button; Changed lets the owner show them again.</summary>
+    /// <summary>Items of a bar, a panel or a button.</summary>
     public class SubItemsCollection : Collection<BaseItem>
     {
-        internal event EventHandler Changed;
-
         public void AddRange(BaseItem[] items)
         {
             foreach (BaseItem item in items)
                 Add(item);
-        }
-
-        protected override void InsertItem(int index, BaseItem item)
-        {
-            base.InsertItem(index, item);
-            Changed?.Invoke(this, EventArgs.Empty);
         }
     }
 
@@ -50,6 +41,7 @@ namespace DevComponents.DotNetBar
     /// <summary>A titled panel of a SideBar; its SubItems are the buttons it shows when expanded.</summary>
     public class SideBarPanelItem : BaseItem
     {
+        public SubItemsCollection SubItems { get; } = new SubItemsCollection();
         public bool FontBold { get; set; }
     }
 

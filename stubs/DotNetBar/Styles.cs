@@ -6,7 +6,6 @@ using System.Drawing;
 namespace DevComponents.DotNetBar
 {
     /// <summary>Style of a control's background, title, border or text box frame.</summary>
-    [TypeConverter(typeof(ExpandableObjectConverter))]
     public class ElementStyle
     {
         public string Class { get; set; } = "";
@@ -30,14 +29,12 @@ namespace DevComponents.DotNetBar
     }
 
     /// <summary>A colour given by a part of the colour scheme.</summary>
-    [TypeConverter(typeof(ExpandableObjectConverter))]
     public class ColorEx
     {
         public eColorSchemePart ColorSchemePart { get; set; }
     }
 
     /// <summary>Style of a PanelEx.</summary>
-    [TypeConverter(typeof(ExpandableObjectConverter))]
     public class ItemStyle
     {
         public StringAlignment Alignment { get; set; }
