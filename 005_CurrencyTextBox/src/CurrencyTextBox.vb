@@ -255,8 +255,9 @@ Public Class CurrencyTextBox
         Adadi = 2
         HorofiBaRial = 3
         None = 4
-        ' Names other parts' designers set, each for the member above that shows what it names.
-        Toman = HorofiBaRial
+        ' Names other parts' designers set, each for the member above that shows what it names
+        ' (Toman: the words, since no member writes a Toman suffix).
+        Toman = Horofi
         IranCurrency = HorofiBaRial
         EnglishDark = AdadiFormatN0
     End Enum
