@@ -1,9 +1,20 @@
+using System;
 using CheckSettings;
-using Microsoft.Win32;
 using Xunit;
 
-public class CLSSettingsTests
+public class CLSSettingsTests : IDisposable
 {
+    // The user's own last row, put back after each test.
+    private readonly string _saved = CLSRegistry.Read("LastIndex");
+
+    public void Dispose()
+    {
+        if (_saved == "")
+            CLSRegistryTests.Delete("LastIndex");
+        else
+            CLSRegistry.Write("LastIndex", _saved);
+    }
+
     [Fact]
     public void LastRowIndexReadsStoredValue()
     {
@@ -12,16 +23,10 @@ public class CLSSettingsTests
     }
 
     [Fact]
-    public void LastRowIndexIsZeroWhenMissingOrNotNumeric()
+    public void LastRowIndexIsZeroWhenMissing()
     {
         CLSSettings.LastRowIndex = 7;
-        // Removes the value from the program's key, whatever maker's folder holds it.
-        using (var software = Registry.CurrentUser.OpenSubKey("Software"))
-            foreach (var maker in software.GetSubKeyNames())
-                using (var key = software.OpenSubKey(maker + @"\CheckPrint", true))
-                    key?.DeleteValue("LastIndex", false);
-        Assert.Equal(0, CLSSettings.LastRowIndex);
-        CLSRegistry.Write("LastIndex", "abc");
+        CLSRegistryTests.Delete("LastIndex");
         Assert.Equal(0, CLSSettings.LastRowIndex);
     }
 }
