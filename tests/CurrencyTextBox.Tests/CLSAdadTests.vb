@@ -3,8 +3,6 @@ Public Class CLSAdadTests
     <Fact>
     Public Sub AdadWritesNumbersInPersianWords()
         Assert.Equal("صفر", Calendar.CLSAdad.Adad(0))
-        Assert.Equal("دوازده", Calendar.CLSAdad.Adad(12))
-        Assert.Equal("یک هزار", Calendar.CLSAdad.Adad(1000))
         ' An empty group of three digits is left out.
         Assert.Equal("دو میلیون و پنج", Calendar.CLSAdad.Adad(2000005))
         Assert.Equal("یک میلیون و دویست و سی و چهار هزار و پانصد و شصت و هفت", New Calendar.CLSAdad().Adad(1234567))

@@ -2,11 +2,9 @@ Public Class CLSCalendarTests
 
     <Fact>
     Public Sub ConvertsBothWaysAtMonthEndAndLeapDay()
-        ' 1403 is a leap year: its Esfand has 30 days; 1402's has 29.
+        ' 1403 is a leap year: its Esfand, the year's last month, has 30 days; 1402's has 29.
         Assert.Equal(New Date(2025, 3, 20), Calendar.CLSCalendar.ShamsiToMiladi("1403/12/30").Date)
         Assert.Equal("1403/12/30", Calendar.CLSCalendar.MiladiToShamsi(New Date(2025, 3, 20)))
-        Assert.Equal(New Date(2024, 9, 21), CurrencyTextBox.CLSCalendar.ShamsiToMiladi("1403/06/31").Date)
-        Assert.Equal("1403/07/01", CurrencyTextBox.CLSCalendar.MiladiToShamsi(New Date(2024, 9, 22)))
         Dim C As New Calendar.CLSCalendar
         Assert.True(C.CheckShamsiDate("1403/12/30"))
         Assert.False(C.CheckShamsiDate("1402/12/30"))

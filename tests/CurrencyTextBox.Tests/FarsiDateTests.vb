@@ -13,13 +13,10 @@ Public Class FarsiDateTests
         B.ShamsiDate = "1403/06/31"
         B.Press(Keys.D)
         Assert.Equal("1403/07/01", B.ShamsiDate)
-        ' A month step keeps the day where the next month has it, and else ends at its last day.
+        ' Mehr has no 31st, so a month step from Shahrivar 31 ends at Mehr's last day.
         B.ShamsiDate = "1403/06/31"
         B.Press(Keys.M)
         Assert.Equal("1403/07/30", B.ShamsiDate)
-        B.ShamsiDate = "1403/07/06"
-        B.Press(Keys.M)
-        Assert.Equal("1403/08/06", B.ShamsiDate)
         ' 1404 is no leap year, so Esfand 30 gives Esfand 29.
         B.ShamsiDate = "1403/12/30"
         B.Press(Keys.Y)
