@@ -1,3 +1,6 @@
+' The forms are drawn through libgdiplus, which two test threads at once can crash under Mono.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' The module's rules that stop before the database: nothing qualifies, so nothing is asked or
 ''' written. DefaultCN points at no server here, so a query would fail these tests.
