@@ -96,39 +96,5 @@ namespace CheckMain.UI
             }
             return Convert.ToInt32(grid[column.Index, grid.CurrentRow.Index].Value);
         }
-
-        /// <summary>
-        /// A picker hands its choice on: it raises Selected and answers OK to the modal form that
-        /// holds it, if any.
-        /// </summary>
-        public static void Choose(UserControl panel, EventHandler selected)
-        {
-            if (selected != null)
-            {
-                selected(panel, EventArgs.Empty);
-            }
-            Form form = panel.FindForm();
-            if (form != null && form.Modal)
-            {
-                form.DialogResult = DialogResult.OK;
-            }
-        }
-
-        /// <summary>
-        /// In SelectMode the Exit button answers Cancel to the modal form that holds the panel;
-        /// otherwise it hides the panel, as the cheque lists do.
-        /// </summary>
-        public static void Exit(UserControl panel, bool selectMode)
-        {
-            Form form = panel.FindForm();
-            if (selectMode && form != null && form.Modal)
-            {
-                form.DialogResult = DialogResult.Cancel;
-            }
-            else
-            {
-                panel.Hide();
-            }
-        }
     }
 }
