@@ -1,10 +1,27 @@
+using System;
 using System.Drawing;
+using System.Linq;
 using CheckMain.Bussinesse;
 using CheckSettings;
 using Xunit;
 
-public class FontKolFormsTests
+/// <summary>
+/// Sets the font settings back afterwards, and drops the font read from them.
+/// </summary>
+public class FontKolFormsTests : IDisposable
 {
+    static readonly string[] Settings = { "FontNameForm", "FontSizeForm", "FontItalicForm", "FontBoldForm" };
+    readonly string[] _Saved = Settings.Select(name => CLSRegistry.Read(name)).ToArray();
+
+    public void Dispose()
+    {
+        for (int i = 0; i < Settings.Length; i++)
+        {
+            CLSRegistry.Write(Settings[i], _Saved[i]);
+        }
+        FontKolForms._FontProgram = null;
+    }
+
     [Fact]
     public void ProgramFontIsKeptInTheRegistry()
     {

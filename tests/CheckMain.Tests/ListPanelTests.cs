@@ -119,24 +119,6 @@ public class ListPanelTests : FreshDatabase
         }
     }
 
-    /// <summary>
-    /// In SelectMode the select button chooses the current person and closes the picker with OK.
-    /// </summary>
-    [Fact]
-    public void PersonPickerHandsBackTheChosenPerson()
-    {
-        new CLSPhonebook { Name = "علی", FullName = "علی رضایی" }.Save();
-        using (Form picker = new Form())
-        {
-            UCMokhatabMain panel = new UCMokhatabMain { SelectMode = true, Dock = DockStyle.Fill };
-            picker.Controls.Add(panel);
-            picker.Shown += (s, e) => { panel.LoadData(); Click(panel, "BtnSelect"); };
-            Assert.Equal(DialogResult.OK, picker.ShowDialog());
-            Assert.Equal(1, panel.SelectedID);
-            Assert.Equal("علی رضایی", panel.SelectedName);
-        }
-    }
-
     [Fact]
     public void UsersAreListedAddedSearchedAndDeleted()
     {

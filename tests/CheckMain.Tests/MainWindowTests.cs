@@ -5,7 +5,6 @@ using System.Reflection;
 using System.Windows.Forms;
 using CheckMain;
 using CheckMain.Bussinesse;
-using CheckMain.Forms;
 using CheckMain.UI;
 using Xunit;
 using static ListPanelTests;
@@ -167,13 +166,9 @@ public class MainWindowTests : FreshDatabase
     }
 
     [Fact]
-    public void FirstUserEntersAndEachRibbonButtonShowsItsPanelUntilEscape()
+    public void MainWindowShowsTheUserAndEachRibbonButtonShowsItsPanelUntilEscape()
     {
-        using (FRMLogin login = new FRMLogin())
-        {
-            OnDialog(dialog => { Type(dialog, "TXTPass", "123"); Click(dialog, "BtnOK"); });
-            Assert.Equal(DialogResult.OK, login.ShowDialog());
-        }
+        ClsUser.SelectedUserID = 1;
         using (FRMMain main = new FRMMain())
         {
             main.Show();

@@ -24,13 +24,18 @@ public class UserTests : FreshDatabase
     }
 
     [Fact]
-    public void LoginWithTheRightPasswordSetsTheSelectedUser()
+    public void LoginRefusesAWrongPasswordAndSetsTheSelectedUserOnTheRightOne()
     {
         ClsUser.SelectedUserID = 0;
         using (FRMLogin login = new FRMLogin())
         {
             login.Show();
             Assert.Equal(1, login.CmbUser.SelectedValue);
+            login.TXTPass.Text = "124";
+            ListPanelTests.Answer(System.Windows.Forms.DialogResult.OK);
+            login.BtnOK.PerformClick();
+            Assert.Equal(0, ClsUser.SelectedUserID);
+            Assert.NotEqual(System.Windows.Forms.DialogResult.OK, login.DialogResult);
             login.TXTPass.Text = "123";
             login.BtnOK.PerformClick();
             Assert.Equal(System.Windows.Forms.DialogResult.OK, login.DialogResult);
