@@ -1,5 +1,8 @@
 Imports System.Reflection.Emit
 
+' The controls are built through libgdiplus, which two test threads at once can crash under Mono.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class CurrencyTextBoxTests
 
     ''' <summary>

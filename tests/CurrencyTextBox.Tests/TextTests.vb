@@ -7,4 +7,16 @@ Public Class TextTests
         Assert.Equal("", CurrencyTextBox.Text.FixString(Nothing))
     End Sub
 
+    <Fact>
+    Public Sub FloatPassesDigitsAndSuppressesLettersAndASecondPoint()
+        Dim Box As New TextBox With {.Text = "1.5"}
+        Dim Digit As New KeyEventArgs(Keys.D7), Letter As New KeyEventArgs(Keys.A), Point As New KeyEventArgs(Keys.OemPeriod)
+        For Each Key As KeyEventArgs In {Digit, Letter, Point}
+            CurrencyTextBox.Float(Box, Key)
+        Next
+        Assert.False(Digit.SuppressKeyPress)
+        Assert.True(Letter.SuppressKeyPress)
+        Assert.True(Point.SuppressKeyPress)
+    End Sub
+
 End Class
