@@ -78,8 +78,11 @@ namespace DevComponents.DotNetBar
         {
             _buttons.Controls.Clear();
             int height = Math.Max(24, _buttons.ClientSize.Height - 8);
+            // The buttons stay within the bar, so that they do not slide under the next bar: each
+            // gets at most an equal share of its width, and a longer text wraps.
+            int share = _buttons.ClientSize.Width / Math.Max(1, Items.Count) - 6;
             foreach (BaseItem item in Items)
-                _buttons.Controls.Add(ItemButtons.Create(item, new Size(ItemButtons.Measure(item, Font).Width, height)));
+                _buttons.Controls.Add(ItemButtons.Create(item, new Size(Math.Min(ItemButtons.Measure(item, Font).Width, share), height)));
         }
     }
 
