@@ -43,7 +43,7 @@ Public Class FRMChechSHA2re
 
     Private Sub BTNOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNOK.Click
         If IsNothing(CMBBank.SelectedValue) Then
-            MessageBox.Show("بانک مشخص نسده است.", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
+            MessageBox.Show("بانک مشخص نشده است.", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
             Exit Sub
         End If
         Dim str As New STRPardakhtCheckSH

@@ -56,17 +56,4 @@ Public Class FRMCheckAval2re
         ' The click has already made the row current, so it opens as BTNUpdate does.
         If e.RowIndex >= 0 Then BTNUpdate.PerformClick()
     End Sub
-
-    Private Sub TXTSearch_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXTSearch.TextChanged
-        ' Single quotes are doubled so the text stays inside the filter's string literals.
-        Dim S As String = CurrencyTextBox.Text.FixString(TXTSearch.Text.Trim).Replace("'", "''")
-        Dim Filter As String = "Aval2re = True"
-        If S <> "" Then Filter &= " and (Number like '%" & S & "%' or BankName like '%" & S & "%' or CustomerFullName like '%" & S & "%')"
-        VCheckMBindingSource.Filter = Filter
-        VCheckSHBindingSource.Filter = Filter
-    End Sub
-
-    Private Sub FRMCheckAval2re_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = Keys.Escape Then Me.Close()
-    End Sub
 End Class
