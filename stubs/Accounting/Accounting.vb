@@ -36,7 +36,6 @@ Namespace Hesab.Bussiness
         Public Sub New()
         End Sub
         Public Sub New(ByVal ID As Integer, ByVal type As HesabType)
-            Name = type.ToString & " " & ID
         End Sub
     End Class
 End Namespace
@@ -260,15 +259,11 @@ Namespace Log.[Class]
     Public Class LogStatus
         Public Shared Enanble As Boolean
     End Class
-    ''' <summary>One log entry; Save keeps it in Entries.</summary>
+    ''' <summary>One log entry. The host's log is not rebuilt: Save keeps nothing.</summary>
     Public Class Log
-        Public Shared ReadOnly Entries As New List(Of Log)
-        Public ReadOnly Title As String
         Public Sub New(ByVal ID As Integer, ByVal SanadType As ENSanadType, ByVal Text As String, ByVal Title As String, ByVal LogDate As Date, ByVal UserID As Integer, ByVal Extra As String, ByVal Data As Object, ByVal Action As ENAction, ByVal ParentType As ENSanadType)
-            Me.Title = Title
         End Sub
         Public Sub Save()
-            Entries.Add(Me)
         End Sub
     End Class
 End Namespace
