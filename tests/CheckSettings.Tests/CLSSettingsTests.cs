@@ -23,10 +23,9 @@ public class CLSSettingsTests : IDisposable
     }
 
     [Fact]
-    public void LastRowIndexIsZeroWhenMissing()
+    public void LastRowIndexIsZeroWhenNotNumeric()
     {
-        CLSSettings.LastRowIndex = 7;
-        CLSRegistryTests.Delete("LastIndex");
+        CLSRegistry.Write("LastIndex", "abc");
         Assert.Equal(0, CLSSettings.LastRowIndex);
     }
 }
