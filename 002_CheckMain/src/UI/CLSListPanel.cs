@@ -1,6 +1,5 @@
 using System;
 using System.Drawing;
-using System.Text;
 using System.Windows.Forms;
 
 namespace CheckMain.UI
@@ -22,27 +21,13 @@ namespace CheckMain.UI
                 source.Filter = "";
                 return;
             }
-            st = Escape(st);
+            st = UCCheckPar.EscapeFilterValue(st);
             string filter = "";
             foreach (string column in columns)
             {
                 filter += (filter == "" ? "" : " or ") + column + " like '%" + st + "%'";
             }
             source.Filter = filter;
-        }
-
-        /// <summary>
-        /// A quote is doubled and [, ], * and % are put in brackets, so that like matches what
-        /// was typed; 50% gives 50[%].
-        /// </summary>
-        static string Escape(string value)
-        {
-            StringBuilder sb = new StringBuilder();
-            foreach (char c in value)
-            {
-                sb.Append(c == '\'' ? "''" : "[]*%".IndexOf(c) >= 0 ? "[" + c + "]" : c.ToString());
-            }
-            return sb.ToString();
         }
 
         /// <summary>

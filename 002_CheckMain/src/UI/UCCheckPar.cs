@@ -177,7 +177,7 @@ namespace CheckMain.UI
         /// * and % are wrapped in brackets so LIKE matches them literally. For example, O'Neil
         /// becomes O''Neil and 50% becomes 50[%].
         /// </summary>
-        static string EscapeFilterValue(string value)
+        internal static string EscapeFilterValue(string value)
         {
             StringBuilder sb = new StringBuilder();
             foreach (char c in value)
