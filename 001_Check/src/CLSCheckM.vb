@@ -1,9 +1,10 @@
 Imports System.Data.SqlClient
 Imports Settings.APPSettings
 ''' <summary>
-''' Received cheques: their details and status, and the status changes of the cheque window. Each
-''' change asks the user first, then changes every cheque of the list that is in a status it starts
-''' from, in one transaction; cheques in another status are skipped.
+''' Received cheques: their details and status, and the status changes of the cheque window, made as
+''' CLSCheckChangeSHST makes those of issued cheques: after the user confirms, one stored procedure of
+''' the host's database runs for each cheque of the list that is in a status the change starts from,
+''' all in one transaction; cheques in another status are skipped.
 ''' </summary>
 Public Class CLSCheckM
 
@@ -54,91 +55,103 @@ Public Class CLSCheckM
 
     Public Shared Function VagozarKardan(ByVal List As List(Of STRCheck), ByVal BankID As Integer) As Boolean
         Return Change(List, {ENUMCheck.Mojod}, "مايل به واگذاري چك (یا چکهای) انتخاب شده به بانک هستيد ؟", _
-            "UPDATE ReceptionCheck SET Status=4 WHERE ID=@ID; INSERT INTO BankCheck (IDCheck, IDBank) VALUES (@ID, @Value)", BankID) <> "False"
+            "sp_CheckMVagozar_Insert", Sanad.SanadST.VagozarCheckM, "@BankID", BankID) <> "False"
     End Function
 
     Public Shared Function BargashtZadan(ByVal List As List(Of STRCheck)) As String
         Return Change(List, {ENUMCheck.Mojod, ENUMCheck.kharjshode, ENUMCheck.vagozarshode}, "مايل به اعلام برگشت چك (یا چکهای) انتخاب شده هستيد ؟", _
-            "UPDATE ReceptionCheck SET Status=2 WHERE ID=@ID", 0, True)
+            "sp_CheckMBargasht_Insert", Sanad.SanadST.BargashtCheckM)
     End Function
 
-    ''' <summary>The cash box is kept by the host's voucher; no table of the module holds it.</summary>
     Public Shared Function NaghdKardan(ByVal List As List(Of STRCheck), ByVal SandoghID As Integer) As String
         Return Change(List, {ENUMCheck.Mojod}, "مايل به نقد كردن چك (یا چکهای) انتخاب شده هستيد ؟", _
-            "UPDATE ReceptionCheck SET Status=5 WHERE ID=@ID", 0, True)
+            "sp_CheckMNaghd_Insert", Sanad.SanadST.NaghdCheckM, "@SandoghID", SandoghID)
     End Function
 
+    ''' <summary>As sp_CheckSHEbtal_Insert, voiding takes the user and the date but no voucher.</summary>
     Public Shared Function Ebtal(ByVal List As List(Of STRCheck)) As Boolean
         Return Change(List, {ENUMCheck.Mojod}, "مايل به ابطال چك (یا چکهای) انتخاب شده هستيد ؟", _
-            "UPDATE ReceptionCheck SET Status=6 WHERE ID=@ID") <> "False"
+            "sp_CheckMEbtal_Insert") <> "False"
     End Function
 
     Public Shared Function VosolKardan(ByVal List As List(Of STRCheck)) As String
         Return Change(List, {ENUMCheck.vagozarshode}, "مايل به اعلام وصول چك (یا چکهای) انتخاب شده هستيد ؟", _
-            "UPDATE ReceptionCheck SET Status=7 WHERE ID=@ID", 0, True)
+            "sp_CheckMVosol_Insert", Sanad.SanadST.VosolCheckM)
     End Function
 
-    ''' <summary>A spent cheque that comes back is in hand again and no longer tied to the payment.</summary>
     Public Shared Function OdatKardan(ByVal List As List(Of STRCheck)) As Boolean
         Return Change(List, {ENUMCheck.kharjshode}, "مايل به اعلام عودت چك (یا چکهای) خرج شده هستيد ؟", _
-            "UPDATE ReceptionCheck SET Status=1 WHERE ID=@ID; DELETE FROM PardakhtCheckM WHERE IDCheck=@ID") <> "False"
+            "sp_CheckMOdat_Insert", Sanad.SanadST.OdatCheckM) <> "False"
     End Function
 
-    ''' <summary>
-    ''' A bounced cheque goes back to where it was: deposited if it has a bank, spent if it is tied
-    ''' to a payment, otherwise in hand.
-    ''' </summary>
     Public Shared Function Bargashty2Ghabl(ByVal List As List(Of STRCheck)) As Boolean
         Return Change(List, {ENUMCheck.bargashti}, "مايل به تبديل چك (یا چکهای) برگشتي به وضعيت قبل هستيد ؟", _
-            "UPDATE ReceptionCheck SET Status=CASE WHEN EXISTS (SELECT * FROM BankCheck WHERE IDCheck=@ID) THEN 4 " & _
-            "WHEN EXISTS (SELECT * FROM PardakhtCheckM WHERE IDCheck=@ID) THEN 3 ELSE 1 END WHERE ID=@ID") <> "False"
+            "sp_CheckMBargasht_DeleteRow") <> "False"
     End Function
 
     Public Shared Function Vagozar2Mojood(ByVal List As List(Of STRCheck)) As Boolean
         Return Change(List, {ENUMCheck.vagozarshode}, "مايل به تبديل چك (یا چکهای) واگذار شده به موجود هستيد ؟", _
-            "UPDATE ReceptionCheck SET Status=1 WHERE ID=@ID; DELETE FROM BankCheck WHERE IDCheck=@ID") <> "False"
+            "sp_CheckMVagozar_DeleteRow") <> "False"
     End Function
 
     Public Shared Function Naghd2Mojood(ByVal List As List(Of STRCheck)) As Boolean
         Return Change(List, {ENUMCheck.naghdshode}, "مايل به تبديل چك (یا چکهای) نقد شده به موجود هستيد ؟", _
-            "UPDATE ReceptionCheck SET Status=1 WHERE ID=@ID") <> "False"
+            "sp_CheckMNaghd_DeleteRow") <> "False"
     End Function
 
     Public Shared Function Batel2Mojood(ByVal List As List(Of STRCheck)) As Boolean
         Return Change(List, {ENUMCheck.batelshode}, "مايل به تبديل چك (یا چکهای) باطل شده به موجود هستيد ؟", _
-            "UPDATE ReceptionCheck SET Status=1 WHERE ID=@ID") <> "False"
+            "sp_CheckMEbtal_DeleteRow") <> "False"
     End Function
 
     Public Shared Function Vosol2Vagozar(ByVal List As List(Of STRCheck)) As Boolean
         Return Change(List, {ENUMCheck.vosolshode}, "مايل به تبديل چك (یا چکهای) وصول شده به واگذار شده هستيد ؟", _
-            "UPDATE ReceptionCheck SET Status=4 WHERE ID=@ID") <> "False"
+            "sp_CheckMVosol_DeleteRow") <> "False"
     End Function
 
     ''' <summary>
-    ''' Runs SQL (with @ID, and @Value) for each cheque of the list in one of the statuses FromST.
-    ''' Returns the voucher number when Sanad is True, else "True"; "False" when no cheque qualifies,
-    ''' the user declines or the database refuses, and then nothing is changed.
+    ''' Runs the stored procedure once for each cheque of the list in one of the statuses FromST.
+    ''' An _Insert asks for the date of the change (FRMDateTime) and sends @UserID and @Date; with a
+    ''' voucher type it also sends @SanadNO, one number for the whole list, and @SanadST, and returns
+    ''' that number, else "True". ValueName (@BankID, @SandoghID) goes with Value. A _DeleteRow asks
+    ''' Yes/No and sends only @ID. "False" when no cheque qualifies, the user declines or the
+    ''' database refuses, and then nothing is changed.
     ''' </summary>
-    Private Shared Function Change(ByVal List As List(Of STRCheck), ByVal FromST() As ENUMCheck, ByVal Question As String, ByVal SQL As String, Optional ByVal Value As Integer = 0, Optional ByVal Sanad As Boolean = False) As String
+    Private Shared Function Change(ByVal List As List(Of STRCheck), ByVal FromST() As ENUMCheck, ByVal Question As String, ByVal Procedure As String, Optional ByVal SanadST As Sanad.SanadST = 0, Optional ByVal ValueName As String = "", Optional ByVal Value As Integer = 0) As String
         If IsNothing(List) Then Return "False"
         Dim Items As List(Of STRCheck) = List.FindAll(Function(C) FromST.Contains(C.Status))
         If Items.Count = 0 Then Return "False"
-        If MessageBox.Show(Question, "هشدار", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign) = Windows.Forms.DialogResult.No Then
-            Return "False"
-        End If
 
         Dim Cn As New SqlConnection(DefaultCN)
-        Dim Cm As New SqlCommand(SQL, Cn)
+        Dim Cm As New SqlCommand("[" & Procedure & "]", Cn)
+        Cm.CommandType = CommandType.StoredProcedure
+        If Procedure.EndsWith("_Insert") Then
+            Dim Fm As New FRMDateTime(Question, "هشدار")
+            If Not Fm.ShowDialog = Windows.Forms.DialogResult.OK Then
+                Return "False"
+            End If
+            Cm.Parameters.Add("@UserID", SqlDbType.SmallInt).Value = User.CLSUser.UserID
+            Cm.Parameters.Add("@Date", SqlDbType.DateTime).Value = Fm.DateM
+            If SanadST <> 0 Then
+                Cm.Parameters.Add("@SanadNO", SqlDbType.Int)
+                Cm.Parameters.Add("@SanadST", SqlDbType.SmallInt).Value = SanadST
+            End If
+            If ValueName <> "" Then Cm.Parameters.Add(ValueName, SqlDbType.Int).Value = Value
+        ElseIf MessageBox.Show(Question, "هشدار", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign) = Windows.Forms.DialogResult.No Then
+            Return "False"
+        End If
         Cm.Parameters.Add("@ID", SqlDbType.Int)
-        Cm.Parameters.Add("@Value", SqlDbType.Int).Value = Value
 
         Cn.Open()
         Dim tr As SqlTransaction = Cn.BeginTransaction
         Cm.Transaction = tr
         Try
             Dim Result As String = "True"
-            ' One voucher covers the whole batch.
-            If Sanad Then Result = Global.Sanad.CLSSanad.NextID(tr).ToString
+            If SanadST <> 0 Then
+                ' One voucher covers the list; its number is the one the cheque window shows.
+                Cm.Parameters("@SanadNO").Value = Sanad.CLSSanad.NextID(tr)
+                Result = Cm.Parameters("@SanadNO").Value.ToString
+            End If
             For Each item As STRCheck In Items
                 Cm.Parameters("@ID").Value = item.ID
                 Cm.ExecuteNonQuery()

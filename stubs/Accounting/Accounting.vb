@@ -4,6 +4,11 @@
 Namespace Sanad
     Public Enum SanadST As Short
         PardakhtCheckSH = 1
+        VagozarCheckM = 2
+        BargashtCheckM = 3
+        NaghdCheckM = 4
+        VosolCheckM = 5
+        OdatCheckM = 6
     End Enum
     Public Class CLSSanad
         ''' <summary>The next voucher number, read inside the caller's transaction.</summary>
