@@ -19,3 +19,5 @@ CREATE TABLE Variz (ID INTEGER PRIMARY KEY AUTOINCREMENT, Name TEXT, Image OLEOB
 CREATE TABLE L2F (LName TEXT, FName TEXT);
 -- The first user, so that the program can be entered.
 INSERT INTO UserCheck (NameUser, PassUser, Code, ST, Description) VALUES ('مدیر', '123', 1, 1, '');
+-- The banks that FRMBank's name box suggests.
+INSERT INTO BankSuggest (Name) VALUES ('ملی'), ('ملت'), ('صادرات'), ('تجارت'), ('سپه'), ('کشاورزی'), ('مسکن'), ('رفاه کارگران'), ('پست بانک'), ('توسعه صادرات'), ('صنعت و معدن'), ('توسعه تعاون'), ('اقتصاد نوین'), ('پارسیان'), ('پاسارگاد'), ('کارآفرین'), ('سامان'), ('سینا'), ('سرمایه'), ('شهر'), ('دی'), ('خاورمیانه'), ('ایران زمین'), ('آینده'), ('گردشگری'), ('قرض الحسنه مهر ایران'), ('قرض الحسنه رسالت');

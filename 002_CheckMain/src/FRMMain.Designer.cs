@@ -597,6 +597,7 @@ namespace CheckMain
             this.printFormVagozari.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top;
             this.printFormVagozari.Name = "printFormVagozari";
             this.printFormVagozari.Text = "چاپ فرم واگذاری چک";
+            this.printFormVagozari.Click += new System.EventHandler(this.printFormVagozari_Click);
             // 
             // BtnPrintBardashtNaghd
             // 
@@ -605,6 +606,7 @@ namespace CheckMain
             this.BtnPrintBardashtNaghd.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top;
             this.BtnPrintBardashtNaghd.Name = "BtnPrintBardashtNaghd";
             this.BtnPrintBardashtNaghd.Text = "چاپ فرم برداشت نقدی";
+            this.BtnPrintBardashtNaghd.Click += new System.EventHandler(this.BtnPrintBardashtNaghd_Click);
             // 
             // BtnPrintVarizNaghd
             // 
@@ -613,6 +615,7 @@ namespace CheckMain
             this.BtnPrintVarizNaghd.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top;
             this.BtnPrintVarizNaghd.Name = "BtnPrintVarizNaghd";
             this.BtnPrintVarizNaghd.Text = "چاپ فرم واریز نقدی";
+            this.BtnPrintVarizNaghd.Click += new System.EventHandler(this.BtnPrintVarizNaghd_Click);
             // 
             // sideBarPanelItem5
             // 

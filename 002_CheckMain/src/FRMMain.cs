@@ -263,7 +263,7 @@ namespace CheckMain
 
         private void BtnFormVagozari_Click(object sender, EventArgs e)
         {
-            FRMDesignCheck fm = new FRMDesignCheck();
+            FRMDesignChMain fm = new FRMDesignChMain();
             fm.ShowDialog();
             fm.Dispose();
 
@@ -271,16 +271,37 @@ namespace CheckMain
 
         private void BtnBarNaghdi_Click(object sender, EventArgs e)
         {
-            FRMDesignCheck fm = new FRMDesignCheck();
+            FRMDesignChMain fm = new FRMDesignChMain();
             fm.ShowDialog();
             fm.Dispose();
         }
 
         private void BtnVaNaghdi_Click(object sender, EventArgs e)
         {
-            FRMDesignCheck fm = new FRMDesignCheck();
+            FRMDesignChMain fm = new FRMDesignChMain();
             fm.ShowDialog();
             fm.Dispose();
+        }
+
+        private void printFormVagozari_Click(object sender, EventArgs e)
+        {
+            FRMSelect form = new FRMSelect(CheckPrinter.TypeForm.FormVagozari);
+            form.ShowDialog();
+            form.Dispose();
+        }
+
+        private void BtnPrintBardashtNaghd_Click(object sender, EventArgs e)
+        {
+            FRMSelect form = new FRMSelect(CheckPrinter.TypeForm.FormBardasht);
+            form.ShowDialog();
+            form.Dispose();
+        }
+
+        private void BtnPrintVarizNaghd_Click(object sender, EventArgs e)
+        {
+            FRMSelect form = new FRMSelect(CheckPrinter.TypeForm.FormVariz);
+            form.ShowDialog();
+            form.Dispose();
         }
 
         /// <summary>

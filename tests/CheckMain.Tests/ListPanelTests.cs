@@ -93,9 +93,11 @@ public class ListPanelTests : FreshDatabase
             UCBankMain panel = Open<UCBankMain>(window);
             Assert.Equal(new[] { "ملت" }, Listed(panel, "DGName"));
 
-            OnDialog(dialog => { Type(dialog, "CmbName", "صادرات"); Type(dialog, "TxtShobe", "ونک"); Click(dialog, "BtnAccept"); });
+            object[] suggested = null;
+            OnDialog(dialog => { suggested = Find<ComboBox>(dialog, "CmbName").Items.Cast<object>().ToArray(); Type(dialog, "CmbName", "صادرات"); Type(dialog, "TxtShobe", "ونک"); Click(dialog, "BtnAccept"); });
             panel.BtnAdd_Click_2(panel, new KeyEventArgs(Keys.Insert));
             Assert.Equal(new[] { "ملت", "صادرات" }, Listed(panel, "DGName"));
+            Assert.Contains("ملی", suggested);
 
             SearchAndDeleteFirst(panel, "DGName", "ونک", new[] { "صادرات" }, new[] { "صادرات" });
         }

@@ -166,7 +166,7 @@ public class MainWindowTests : FreshDatabase
     }
 
     [Fact]
-    public void MainWindowShowsTheUserAndEachRibbonButtonShowsItsPanelUntilEscape()
+    public void MainWindowShowsTheUserEachRibbonButtonItsPanelUntilEscapeAndEachSideBarFormButtonItsScreen()
     {
         ClsUser.SelectedUserID = 1;
         using (FRMMain main = new FRMMain())
@@ -186,6 +186,24 @@ public class MainWindowTests : FreshDatabase
             typeof(Form).GetMethod("OnKeyDown", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(main, new object[] { new KeyEventArgs(Keys.Escape) });
             Assert.DoesNotContain(panels, p => p.Visible);
             Assert.True(Find<UCMain>(main, "ucMain1").Visible);
+
+            // The side bar's form buttons: print opens 003's FRMSelect of the button's type, design its FRMDesignChMain.
+            Control sideBar = Find<DevComponents.DotNetBar.SideBar>(main, "sideBar1");
+            string[][] forms = { new[] { "چــــــاپ", "چاپ فرم واگذاری چک", "FRMSelect FormVagozari" }, new[] { "چــــــاپ", "چاپ فرم برداشت نقدی", "FRMSelect FormBardasht" },
+                new[] { "چــــــاپ", "چاپ فرم واریز نقدی", "FRMSelect FormVariz" }, new[] { "طراحی", "طراحی فرم واگذاری چک", "FRMDesignChMain" },
+                new[] { "طراحی", "طراحی فرم واریز نقدی", "FRMDesignChMain" }, new[] { "طراحی", "طراحی فرم برداشت نقدی", "FRMDesignChMain" } };
+            foreach (string[] form in forms)
+            {
+                sideBar.Controls.OfType<Button>().First(b => b.Text == form[0]).PerformClick();
+                string opened = null;
+                OnDialog(dialog =>
+                {
+                    opened = dialog is CheckRPT.Forms.FRMSelect ? "FRMSelect " + typeof(CheckRPT.Forms.FRMSelect).GetField("_type", BindingFlags.NonPublic | BindingFlags.Instance).GetValue(dialog) : dialog.GetType().Name;
+                    dialog.Close();
+                });
+                sideBar.Controls.OfType<FlowLayoutPanel>().Single().Controls.OfType<Button>().First(b => b.Text == form[1]).PerformClick();
+                Assert.Equal(form[2], opened);
+            }
         }
     }
 }
