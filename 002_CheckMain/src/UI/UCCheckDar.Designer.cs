@@ -128,11 +128,13 @@ public class UCCheckDar : UserControl
         {
             DGridDaryaftani.Focus();
             DGridDaryaftani.Font = FontKolForms.FontProgram;
+            DGridDaryaftani.DefaultCellStyle.Font = DGridDaryaftani.Font;
             try
             {
                 dS.CheckM.Clear();
                 OleDbDataAdapter da = new OleDbDataAdapter("select * from CheckM", CheckSettings.Connection.OLEDBCN());
                 da.Fill(dS.CheckM);
+                DGridDaryaftani.PerformLayout();
                 RefreshLabel();
             }
             catch (Exception er)
@@ -1180,9 +1182,9 @@ public class UCCheckDar : UserControl
             dataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft;
             dataGridViewCellStyle2.BackColor = System.Drawing.Color.White;
             dataGridViewCellStyle2.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
-            dataGridViewCellStyle2.ForeColor = System.Drawing.SystemColors.ActiveCaptionText;
+            dataGridViewCellStyle2.ForeColor = System.Drawing.SystemColors.ControlText;
             dataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight;
-            dataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.ActiveCaptionText;
+            dataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.ControlText;
             dataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.False;
             this.DGridDaryaftani.DefaultCellStyle = dataGridViewCellStyle2;
             this.DGridDaryaftani.Dock = System.Windows.Forms.DockStyle.Fill;

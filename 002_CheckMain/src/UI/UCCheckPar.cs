@@ -31,6 +31,7 @@ namespace CheckMain.UI
         {
             DGridPardakhtani.Focus();
             DGridPardakhtani.Font = Bussinesse.FontKolForms.FontProgram;
+            DGridPardakhtani.DefaultCellStyle.Font = DGridPardakhtani.Font;
             try
             {
                 // The table is cleared first so Fill does not add to the rows of the previous
@@ -38,6 +39,7 @@ namespace CheckMain.UI
                 dS.CheckSH.Clear();
                 OleDbDataAdapter DA = new OleDbDataAdapter("select * from CheckSH ", CheckSettings.Connection.OLEDBCN());
                 DA.Fill(dS.CheckSH);
+                DGridPardakhtani.PerformLayout();
                 RefreshLabel();
             }
             catch (Exception ex)

@@ -30,6 +30,7 @@ namespace CheckMain.UI
         {
             DGrid.Focus();
             DGrid.Font = FontKolForms.FontProgram;
+            DGrid.DefaultCellStyle.Font = DGrid.Font;
             CLSData.LoadDataBank();
             try
             {

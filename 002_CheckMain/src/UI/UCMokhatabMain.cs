@@ -23,6 +23,7 @@ namespace CheckMain.UI
         {
             DGrid.Focus();
             DGrid.Font = FontKolForms.FontProgram;
+            DGrid.DefaultCellStyle.Font = DGrid.Font;
             CLSData.LoadPhonebook_Data();
         }
 

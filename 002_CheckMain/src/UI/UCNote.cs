@@ -28,6 +28,7 @@ namespace CheckMain.UI
         {
             DGrid.Focus();
             DGrid.Font = FontKolForms.FontProgram;
+            DGrid.DefaultCellStyle.Font = DGrid.Font;
             try
             {
                 dS.Yaddasht.Clear();
