@@ -104,6 +104,28 @@ namespace DevComponents.DotNetBar
                     : value == StringAlignment.Far ? ContentAlignment.MiddleRight : ContentAlignment.MiddleCenter;
             }
         }
+
+        /// <summary>
+        /// Under RightToLeft the alignment is mirrored, as a label does on Windows: the text starts at
+        /// the right edge. Mono's Label keeps it at the left edge, so a label that its panel pushes past
+        /// the left border showed nothing of its text.
+        /// </summary>
+        protected override void OnPaint(PaintEventArgs e)
+        {
+            if (RightToLeft != RightToLeft.Yes)
+            {
+                base.OnPaint(e);
+                return;
+            }
+            int align = (int)RtlTranslateContent(TextAlign);
+            TextFormatFlags flags = TextFormatFlags.RightToLeft | TextFormatFlags.WordBreak
+                | ((align & 0x111) != 0 ? TextFormatFlags.Left : (align & 0x444) != 0 ? TextFormatFlags.Right : TextFormatFlags.HorizontalCenter)
+                | (align < 0x10 ? TextFormatFlags.Top : align < 0x100 ? TextFormatFlags.VerticalCenter : TextFormatFlags.Bottom);
+            if (Enabled)
+                TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, ForeColor, flags);
+            else
+                ControlPaint.DrawStringDisabled(e.Graphics, Text, Font, BackColor, ClientRectangle, flags);
+        }
     }
 
     /// <summary>A panel.</summary>

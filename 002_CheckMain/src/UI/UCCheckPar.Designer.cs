@@ -295,7 +295,7 @@ namespace CheckMain.UI
             this.LBLPriceAll.BackgroundStyle.Class = "";
             this.LBLPriceAll.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square;
             this.LBLPriceAll.ForeColor = System.Drawing.Color.DarkRed;
-            this.LBLPriceAll.Location = new System.Drawing.Point(72, 30);
+            this.LBLPriceAll.Location = new System.Drawing.Point(111, 30);
             this.LBLPriceAll.Name = "LBLPriceAll";
             this.LBLPriceAll.Size = new System.Drawing.Size(162, 23);
             this.LBLPriceAll.TabIndex = 11;
@@ -311,7 +311,7 @@ namespace CheckMain.UI
             this.LBLPriceSelect.BackgroundStyle.Class = "";
             this.LBLPriceSelect.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square;
             this.LBLPriceSelect.ForeColor = System.Drawing.Color.DarkRed;
-            this.LBLPriceSelect.Location = new System.Drawing.Point(72, 2);
+            this.LBLPriceSelect.Location = new System.Drawing.Point(111, 2);
             this.LBLPriceSelect.Name = "LBLPriceSelect";
             this.LBLPriceSelect.Size = new System.Drawing.Size(162, 23);
             this.LBLPriceSelect.TabIndex = 10;
@@ -361,7 +361,7 @@ namespace CheckMain.UI
             this.labelX15.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square;
             this.labelX15.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
             this.labelX15.ForeColor = System.Drawing.SystemColors.ActiveCaptionText;
-            this.labelX15.Location = new System.Drawing.Point(240, 32);
+            this.labelX15.Location = new System.Drawing.Point(279, 32);
             this.labelX15.Name = "labelX15";
             this.labelX15.Size = new System.Drawing.Size(102, 23);
             this.labelX15.TabIndex = 7;
@@ -377,9 +377,9 @@ namespace CheckMain.UI
             this.LBLCountSelect.BackgroundStyle.Class = "";
             this.LBLCountSelect.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square;
             this.LBLCountSelect.ForeColor = System.Drawing.Color.DarkRed;
-            this.LBLCountSelect.Location = new System.Drawing.Point(433, 1);
+            this.LBLCountSelect.Location = new System.Drawing.Point(453, 1);
             this.LBLCountSelect.Name = "LBLCountSelect";
-            this.LBLCountSelect.Size = new System.Drawing.Size(177, 23);
+            this.LBLCountSelect.Size = new System.Drawing.Size(157, 23);
             this.LBLCountSelect.TabIndex = 4;
             this.LBLCountSelect.Text = "__ __ __ ";
             // 
@@ -411,7 +411,7 @@ namespace CheckMain.UI
             this.labelX19.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square;
             this.labelX19.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
             this.labelX19.ForeColor = System.Drawing.SystemColors.ActiveCaptionText;
-            this.labelX19.Location = new System.Drawing.Point(240, 3);
+            this.labelX19.Location = new System.Drawing.Point(279, 3);
             this.labelX19.Name = "labelX19";
             this.labelX19.Size = new System.Drawing.Size(174, 23);
             this.labelX19.TabIndex = 3;
