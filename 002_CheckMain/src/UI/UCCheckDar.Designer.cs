@@ -129,6 +129,7 @@ public class UCCheckDar : UserControl
             DGridDaryaftani.Focus();
             DGridDaryaftani.Font = FontKolForms.FontProgram;
             DGridDaryaftani.DefaultCellStyle.Font = DGridDaryaftani.Font;
+            DGridDaryaftani.RowTemplate.Height = DGridDaryaftani.Font.Height + 9;
             try
             {
                 dS.CheckM.Clear();
@@ -1151,15 +1152,16 @@ public class UCCheckDar : UserControl
             this.DGridDaryaftani.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize;
             this.DGridDaryaftani.Columns.AddRange(new System.Windows.Forms.DataGridViewColumn[] {
             this.DGCheck,
-            this.DGID,
             this.Number,
             this.sarresidSHDataGridViewTextBoxColumn,
-            this.pardazandeIDDataGridViewTextBoxColumn,
-            this.recepDateSHDataGridViewTextBoxColumn,
-            this.sTDataGridViewTextBoxColumn,
             this.STName,
             this.PardazandeName,
             this.Bank,
+            this.Price,
+            this.DGID,
+            this.pardazandeIDDataGridViewTextBoxColumn,
+            this.recepDateSHDataGridViewTextBoxColumn,
+            this.sTDataGridViewTextBoxColumn,
             this.vagozarIDDataGridViewTextBoxColumn,
             this.vagozarNameDataGridViewTextBoxColumn,
             this.vosolSTDataGridViewCheckBoxColumn,
@@ -1176,8 +1178,7 @@ public class UCCheckDar : UserControl
             this.date2MDataGridViewTextBoxColumn,
             this.date2SHDataGridViewTextBoxColumn,
             this.dateVosolDataGridViewTextBoxColumn,
-            this.dateVosolSHDataGridViewTextBoxColumn,
-            this.Price});
+            this.dateVosolSHDataGridViewTextBoxColumn});
             this.DGridDaryaftani.DataSource = this.checkMBindingSource;
             dataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft;
             dataGridViewCellStyle2.BackColor = System.Drawing.Color.White;

@@ -486,13 +486,13 @@ namespace CheckMain.UI
             this.DGridPardakhtani.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize;
             this.DGridPardakhtani.Columns.AddRange(new System.Windows.Forms.DataGridViewColumn[] {
             this.DGChecked,
-            this.DGID,
             this.number,
             this.sarresidSHDataGridViewTextBoxColumn,
             this.pardakhtDateSHDataGridViewTextBoxColumn,
             this.girandeNameDataGridViewTextBoxColumn,
             this.BankName,
             this.DGPrice,
+            this.DGID,
             this.girandeIDDataGridViewTextBoxColumn,
             this.bankIDDataGridViewTextBoxColumn,
             this.sTDataGridViewTextBoxColumn,

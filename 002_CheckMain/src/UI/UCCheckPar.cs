@@ -32,6 +32,7 @@ namespace CheckMain.UI
             DGridPardakhtani.Focus();
             DGridPardakhtani.Font = Bussinesse.FontKolForms.FontProgram;
             DGridPardakhtani.DefaultCellStyle.Font = DGridPardakhtani.Font;
+            DGridPardakhtani.RowTemplate.Height = DGridPardakhtani.Font.Height + 9;
             try
             {
                 // The table is cleared first so Fill does not add to the rows of the previous

@@ -29,6 +29,7 @@ namespace CheckMain.UI
             DGrid.Focus();
             DGrid.Font = FontKolForms.FontProgram;
             DGrid.DefaultCellStyle.Font = DGrid.Font;
+            DGrid.RowTemplate.Height = DGrid.Font.Height + 9;
             try
             {
                 dS.Yaddasht.Clear();
