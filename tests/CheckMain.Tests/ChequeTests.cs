@@ -21,6 +21,7 @@ public class ChequeTests : FreshDatabase
         cheque.Save();
         CLSCheckM changed = new CLSCheckM(1);
         Assert.Equal(new object[] { ENStatus.Vosol, "وصول شده", "وصول", 1500000.50m }, new object[] { changed.ST, changed.STName, changed.Description, changed.Price });
+        Assert.Equal(new DateTime?[] { null, null }, new[] { changed.Date2M, changed.DateVosol });
     }
 
     [Fact]

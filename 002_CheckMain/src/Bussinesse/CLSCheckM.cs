@@ -518,9 +518,9 @@ namespace CheckMain.Bussinesse
             c.Parameters.AddWithValue("@HesabNO", HesabNO);
             c.Parameters.AddWithValue("@Description", Description);
             c.Parameters.AddWithValue("@PoshtNomreh", PoshtNomreh);
-            c.Parameters.AddWithValue("@Date2M", DateTime.Now.Date);
+            c.Parameters.AddWithValue("@Date2M", (object)Date2M ?? DBNull.Value);
             c.Parameters.AddWithValue("@Date2SH", Date2SH);
-            c.Parameters.AddWithValue("@DateVosol", DateTime.Now.Date);
+            c.Parameters.AddWithValue("@DateVosol", (object)DateVosol ?? DBNull.Value);
             c.Parameters.AddWithValue("@DateVosolSH", DateVosolSH);
 
             if (ID == 0)
