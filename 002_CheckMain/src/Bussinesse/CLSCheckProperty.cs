@@ -410,7 +410,7 @@ namespace CheckMain.Bussinesse
         {
             OleDbCommand cmd = new OleDbCommand("", Connection.OLEDBCN());
             cmd.CommandText = "select Max (IDProperty) from [Property]";
-            if (cmd.ExecuteScalar().ToString() == "0")
+            if (cmd.ExecuteScalar().ToString() == "0" || cmd.ExecuteScalar().ToString() == "")
             {
                 return 0;
             }
