@@ -49,7 +49,9 @@ namespace System.Data.OleDb
         internal SqliteCommand ToSqlite()
         {
             int position = 0;
-            string text = Regex.Replace(CommandText, @"'[^']*'|\[[^\]]*\]|@\w+|\?", mark =>
+            // Jet's @@IDENTITY, the last number it gave out on this connection, is SQLite's
+            // last_insert_rowid().
+            string text = Regex.Replace(CommandText.Replace("@@IDENTITY", "last_insert_rowid()"), @"'[^']*'|\[[^\]]*\]|@\w+|\?", mark =>
                 mark.Value[0] == '@' || mark.Value == "?" ? "@p" + position++ : mark.Value);
             SqliteCommand command = new SqliteCommand(text, Connection.Sqlite);
             for (int i = 0; i < position; i++)

@@ -29,7 +29,7 @@ namespace CheckMain.Bussinesse
         #region "Properties"
 
         /// <summary>
-        /// Only LoadData assigns this, since there is no setter. A caller cannot point an existing
+        /// Only LoadData and Save assign this, since there is no setter. A caller cannot point an existing
         /// object at another row.
         /// </summary>
         int _ID = 0;
@@ -479,6 +479,9 @@ namespace CheckMain.Bussinesse
                 cmd.CommandText = "Insert into Phonebook ([Name],[Family],[FullName],[Title],[TitleID],[GRPID],[GRPName],[Tel1],[Tel2],[Tel3],[Tel4],[Mob1],[Mob2],[ADD1],[ADD2],[Zip],[Meli],[ST],[Description],[DateM])";
                 cmd.CommandText += "values (@Name,@Family,@FullName,@Title,@TitleID,@GRPID,@GRPName,@Tel1,@Tel2,@Tel3,@Tel4,@Mob1,@Mob2,@ADD1,@ADD2,@Zip,@Meli,@ST,@Description,@DateM)";
                 cmd.ExecuteNonQuery();
+                cmd.Parameters.Clear();
+                cmd.CommandText = "Select @@IDENTITY";
+                _ID = Convert.ToInt32(cmd.ExecuteScalar());
             }
             else
             {
