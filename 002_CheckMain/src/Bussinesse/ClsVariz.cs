@@ -28,6 +28,7 @@ namespace CheckMain.Bussinesse
         private string _PathImage = "";
         private int _DateVarizID;
         private int _NumberHesabID;
+        private int _NameHesabID;
         private int _SumKolNumID;
         private int _SumKolTextID;
         private int _NameBankID;
@@ -135,11 +136,11 @@ namespace CheckMain.Bussinesse
         {
             get
             {
-                return _NumberHesabID;
+                return _NameHesabID;
             }
             set
             {
-                _NumberHesabID = value;
+                _NameHesabID = value;
             }
         }
         public int SumKolNumID
