@@ -1,3 +1,4 @@
+using System;
 using System.Windows.Forms;
 
 namespace CheckMain.Classes
@@ -5,15 +6,22 @@ namespace CheckMain.Classes
     public class Language
     {
         /// <summary>
-        /// Each pass overwrites the previous one. The last installed input language is left as the
-        /// current culture and input language.
+        /// The first installed input language whose culture name or English name starts with the
+        /// requested language is set as the current culture and input language.
         /// </summary>
         public static void Changelanguage(string Language)
         {
             foreach (InputLanguage lang in InputLanguage.InstalledInputLanguages)
             {
+                if (string.IsNullOrEmpty(Language)
+                    || !(lang.Culture.Name.StartsWith(Language, StringComparison.OrdinalIgnoreCase)
+                         || lang.Culture.EnglishName.StartsWith(Language, StringComparison.OrdinalIgnoreCase)))
+                {
+                    continue;
+                }
                 Application.CurrentCulture = lang.Culture;
                 Application.CurrentInputLanguage = lang;
+                break;
             }
         }
     }
