@@ -60,7 +60,7 @@ namespace CheckMain.FORMS.Checks
 
         private void GetData()
         {
-            _cls.TxtDarVajhe = CmbDarVajhe.DisplayMember;
+            _cls.TxtDarVajhe = CmbDarVajhe.Text;
             _cls.UserID = CheckMain.Bussinesse.ClsUser.SelectedUserID;
             // Throws when no address-book entry is selected, which the caller reports as a
             // message.
@@ -69,9 +69,10 @@ namespace CheckMain.FORMS.Checks
             // Converts the parsed Gregorian date back to Shamsi, so TxtDate holds the date in the
             // converter's own format rather than the raw typed text.
             _cls.TxtDate = new Calendar.CLSCalendar().Miladi2ShamsiFarsi(_cls.MiladiDate).ToString();
-            // Parsed even when ChbMablagh is unchecked. TXTMablagh allows empty text, so an empty
+            // Parsed only when ChbMablagh is checked. TXTMablagh allows empty text, so an empty
             // or non-numeric amount throws here and Save is skipped.
-            _cls.NumberPrice = decimal.Parse(TXTMablagh.Text);
+            if (ChbMablagh.Checked)
+                _cls.NumberPrice = decimal.Parse(TXTMablagh.Text);
             _cls.TxtPriceCompelete = _cls.TxtPriceRial+ _cls.TxtPriceToman;
             if (Chbdarvajhe.Checked)
                 _cls.TxtDarVajheVisible = true;
