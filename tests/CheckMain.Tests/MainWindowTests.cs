@@ -122,6 +122,9 @@ public class MainWindowTests : FreshDatabase
             Assert.Empty(Listed(grid, "number"));
             ShowTab(panel, "pardakht");
             Assert.Equal(new[] { "پرداخت شده" }, Listed(grid, "sTNameDataGridViewTextBoxColumn"));
+            ShowTab(panel, "pardakhtani");
+            Type(panel, "TxtSearch", "1001");
+            Assert.Empty(Listed(grid, "number"));
         }
     }
 

@@ -155,19 +155,21 @@ namespace CheckMain.UI
             {
                 string st = CurrencyTextBox.Text.FixString(TxtSearch.Text);
 
-                // An empty search removes the filter completely.
+                string status = StatusFilter();
+                // An empty search leaves only the status filter of the selected tab.
                 if (string.IsNullOrEmpty(st))
                 {
-                    checkSHBindingSource.Filter = "";
+                    checkSHBindingSource.Filter = status;
                 }
                 else
                 {
                     // The value must be escaped before it is joined into the filter, or a quote or
                     // wildcard typed by the user changes the expression.
                     st = EscapeFilterValue(st);
-                    checkSHBindingSource.Filter = "Number like '%" + st + "%'" +
+                    string search = "(Number like '%" + st + "%'" +
                         " or GirandeName like '%" + st + "%'" +
-                        " or BankName like '%" + st + "%'";
+                        " or BankName like '%" + st + "%')";
+                    checkSHBindingSource.Filter = string.IsNullOrEmpty(status) ? search : status + " and " + search;
                 }
             }
             catch (Exception ex)
@@ -190,6 +192,15 @@ namespace CheckMain.UI
                 else sb.Append(c);
             }
             return sb.ToString();
+        }
+        private string StatusFilter()
+        {
+            string text = TCCheckSH.SelectedTab == null ? "" : TCCheckSH.SelectedTab.Text;
+            if (text == pardakhtani.Text) return "ST=1";
+            if (text == pardakht.Text) return "ST=2";
+            if (text == batel.Text) return "ST=3";
+            if (text == bargashti.Text) return "ST=4";
+            return "";
         }
         void DGridPardakhtani_KeyDown(object sender, KeyEventArgs e)
         {
