@@ -102,7 +102,7 @@ namespace CheckRPT
         }
         /// <summary>
         /// The first read copies the built-in default file if none exists, then loads it. Any
-        /// failure is swallowed, leaving an empty data set.
+        /// failure clears the cache and is rethrown, so no empty data set is kept.
         /// </summary>
         public static DS DS
         {
@@ -121,7 +121,8 @@ namespace CheckRPT
                     }
                     catch (Exception)
                     {
-
+                        _ds = null;
+                        throw;
                     }
                 }
                 return _ds; 
@@ -199,9 +200,11 @@ namespace CheckRPT
             {
                 if (ds.CheckTemplate[i].ID == ID)
                 {
-                    // Delete marks the row as deleted, and the save that follows writes the data
-                    // set without it.
+                    // Delete marks a stored row as deleted (a row added in this session goes at
+                    // once), and AcceptChanges removes it from the table, so later loops over the
+                    // rows and the save that follows no longer meet it.
                     ds.CheckTemplate[i].Delete();
+                    ds.CheckTemplate.AcceptChanges();
                     DS = ds;
                     return true;
                 }
