@@ -1,3 +1,4 @@
+using System;
 using System.Data.OleDb;
 using CheckSettings;
 
@@ -139,6 +140,9 @@ namespace CheckMain.Bussinesse
                 _Command.CommandText = "Insert into Bank ([Name],[HesabNO],[Shobe],[FullName],[ADD],[Tel],[Tel2],[ST],[Description])";
                 _Command.CommandText += "values (@Name,@HesabNO,@Shobe,@FullName,@ADD,@Tel,@Tel2,@ST,@Description)";
                 _Command.ExecuteNonQuery();
+                _Command.Parameters.Clear();
+                _Command.CommandText = "Select @@IDENTITY";
+                _ID = Convert.ToInt32(_Command.ExecuteScalar());
             }
             else
             {

@@ -484,8 +484,8 @@ namespace CheckMain.Bussinesse
 
         /// <summary>
         /// Inserts when ID is 0, otherwise updates the row with that ID. Always returns true;
-        /// database errors reach the caller as exceptions from ExecuteNonQuery. ID is not refreshed
-        /// after an insert, so saving the same object again inserts another row.
+        /// database errors reach the caller as exceptions from ExecuteNonQuery. An insert takes the
+        /// new row's ID, so saving the same object again updates that row.
         /// </summary>
         public bool Save()
         {
@@ -528,6 +528,9 @@ namespace CheckMain.Bussinesse
                 c.CommandText = @"Insert into CheckM ([Number],[Price],[PardazandeID],[PardazandeName],[Bank],[ST],[STName],[VagozarID],[VagozarName],[VosolST],[GirandeID],[GirandeName],[SarresidM],[SarresidSH],[Bargasht],[PrintCount],[Amani],[Personal],[RecepDateM],[RecepDateSH],[HesabNO],[Description],[PoshtNomre],[Date2M],[Date2SH],[DateVosol],[DateVosolSH])";
                 c.CommandText += "values (@Number,@Price,@PardazandehID,@PardazandehName,@Bank,@ST,@STName,@VagozarID,@VagozarName,@VosolST,@GirandehID,@GirandehName,@SarresidM,@SarresidSH,@Bargasht,@PrintCount,@Amani,@Personal,@ReceptionDateM,@ReceptionDateSH,@HesabNO,@Description,@Poshtnomreh,@Date2M,@Date2SH,@DateVosol,@DateVosolSH)";
                 c.ExecuteNonQuery();
+                c.Parameters.Clear();
+                c.CommandText = "Select @@IDENTITY";
+                _ID = Convert.ToInt32(c.ExecuteScalar());
             }
             else
             {

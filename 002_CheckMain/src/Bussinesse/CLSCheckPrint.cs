@@ -255,11 +255,13 @@ namespace CheckMain.Bussinesse
             // added in the same order as the columns in both statements below.
             if (ID == 0)
             {
-                // ID is not read back after the insert. It stays 0, so calling Save again on this
-                // object inserts another row.
+                // The new row's ID is read back, so calling Save again on this object updates it.
                 Comm.CommandText = "Insert into CheckPrint ([Name],[H],[W],[IMG1],[IMG2],[DateNumberID],[DateTextID],[PriceNumberID],[PriceTextID],[PricePerferajID],[DarVajheID],[FaghedPoshtNevisiID],[PathImage])";
                 Comm.CommandText += "values (@Name,@H,@W,@IMG1,@IMG2,@DateNumberID,@DateTextID,@PriceNumberID,@PriceTextID,@PricePerferajID,@DarVajheID,@FaghedPoshtNevisiID,@PathImage)";
                 Comm.ExecuteNonQuery();
+                Comm.Parameters.Clear();
+                Comm.CommandText = "Select @@IDENTITY";
+                _ID = Convert.ToInt32(Comm.ExecuteScalar());
             }
             else
             {

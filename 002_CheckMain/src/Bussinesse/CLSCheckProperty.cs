@@ -1,3 +1,4 @@
+using System;
 using System.Linq;
 using CheckMain.Bussinesse;
 using System.Data.OleDb;
@@ -20,8 +21,8 @@ namespace CheckMain.Bussinesse
         }
 
         /// <summary>
-        /// Read-only. Only LoadData sets it, so an object built with the empty constructor always
-        /// inserts on Save.
+        /// Read-only. LoadData and the first Save set it, so an object built with the empty
+        /// constructor inserts on its first Save only.
         /// </summary>
         int _IDProperty = 0;
         public int IDProperty
@@ -391,6 +392,9 @@ namespace CheckMain.Bussinesse
                 cmd.CommandText = "Insert into Property ([Name],[Height],[Width],[X],[Y],[Visible],[FontType],[FontSize],[FontU],[FontB],[FontI],[FontS],[TextDirection],[ForeColor],[BackColor],[BorderColor],[TypeBorder],[Rotate])";
                 cmd.CommandText += "values (@Name,@Height,@Width,@X,@Y,@Visible,@FontType,@FontSize,@FontU,@FontB,@FontI,@FontS,@TextDirection,@ForeColor,@BackColor,@BorderColor,@TypeBorder,@Rotate)";
                 cmd.ExecuteNonQuery();
+                cmd.Parameters.Clear();
+                cmd.CommandText = "Select @@IDENTITY";
+                _IDProperty = Convert.ToInt32(cmd.ExecuteScalar());
                 return true;
             }
             else

@@ -1,3 +1,4 @@
+using System;
 using System.Linq;
 using System.Data.OleDb;
 using CheckMain.Forms;
@@ -73,6 +74,9 @@ namespace CheckMain.Bussinesse
                 cmd.CommandText = "Insert into PhoneBookGRP ([Name],[Parent],[ParentID],[ST],[Count],[Description])";
                 cmd.CommandText += "values (@Name,@Parent,@ParentID,@ST,@Count,@Description)";
                 cmd.ExecuteNonQuery();
+                cmd.Parameters.Clear();
+                cmd.CommandText = "Select @@IDENTITY";
+                _ID = Convert.ToInt32(cmd.ExecuteScalar());
             }
             else {
                 cmd.Parameters.AddWithValue("@ID", ID);

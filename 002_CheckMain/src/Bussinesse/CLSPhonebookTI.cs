@@ -1,3 +1,4 @@
+using System;
 using System.Data.OleDb;
 
 
@@ -72,6 +73,9 @@ namespace CheckMain.Bussinesse
                 cmd.CommandText = "Insert into PhoneBookTitle ([Name],[ST],[Description])";
                 cmd.CommandText += "values (@Name,@ST,@Description)";
                 cmd.ExecuteNonQuery();
+                cmd.Parameters.Clear();
+                cmd.CommandText = "Select @@IDENTITY";
+                _ID = Convert.ToInt32(cmd.ExecuteScalar());
             }
             else
             {

@@ -62,8 +62,10 @@ namespace CheckMain.Bussinesse
             if (ID == 0) {
                 cmd.CommandText = "Insert into Yaddasht([Title],[Text],[DateM],[DateSH],[YadavariDateM],[YadavariDateSH])";
                 cmd.CommandText += "values (@Title,@Text,@DateM,@DateSH,@YadavariDateM,@YadavariDateSH)";
-                // ID is not read back, so saving this object again inserts another row.
                 cmd.ExecuteNonQuery();
+                cmd.Parameters.Clear();
+                cmd.CommandText = "Select @@IDENTITY";
+                _ID = Convert.ToInt32(cmd.ExecuteScalar());
             }
             else {
                 // Added last because @ID is the final placeholder in the Update.

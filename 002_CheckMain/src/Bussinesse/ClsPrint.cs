@@ -7,8 +7,8 @@ using Calendar;
 namespace CheckMain.Bussinesse
 {
     /// <summary>
-    /// One printed cheque, kept as a row of the PrintCHeck table. ID stays 0 until a row is loaded,
-    /// and Save uses that to choose between insert and update.
+    /// One printed cheque, kept as a row of the PrintCHeck table. ID stays 0 until a row is loaded or
+    /// saved, and Save uses that to choose between insert and update.
     /// </summary>
     public class ClsPrint
     {
@@ -251,13 +251,16 @@ namespace CheckMain.Bussinesse
             myCmd.Parameters.AddWithValue("@TxtDarVajheVisibl", TxtDarVajheVisible);
             myCmd.Parameters.AddWithValue("@TxtPriceVisible", TxtPriceVisible);
             myCmd.Parameters.AddWithValue("@PerferajVisible", PerferajVisible);
-            // ID is set only by LoadData. An object made with the parameterless constructor always
-            // takes this branch, and each Save on it adds a new row.
+            // ID is set by LoadData and by the first Save of an object made with the parameterless
+            // constructor, so a second Save on it updates the row that the first one added.
             if (ID == 0)
             {
                 myCmd.CommandText = "Insert into PrintCHeck([UserID],[BankID],[CheckPrintID],[PhoneBookID],[WeekDay],[ShamsiDate],[MiladiDate],[TxtDate],[TxtPriceCompelete],[TxtPriceRial],[TxtPriceToman],[NumPricePerferaj],[NumberPrice],[TxtFaghedPosht],[TxtDarvajhe],[DateVisible],[WeekDayVisible],[TxtFaghedPoshtVisible],[TxtDarVajheVisible],[TxtPriceVisible],[PerferajVisible])";
                 myCmd.CommandText += "values (@UserID,@BankID,@CheckPrintID,@PhoneBookID,@WeekDay,@ShamsiDate,@MiladiDate,@TxtDate,@TxtPriceCompelete,@TxtPriceRial,@TxtPriceToman,@NumPricePerferaj,@NumberPrice,@TxtFaghedPosht,@TxtDarvajhe,@DateVisible,@WeekDayVisible,@TxtFaghedPoshtVisible,@TxtDarVajheVisible,@TxtPriceVisible,@PerferajVisible)";
                 myCmd.ExecuteNonQuery();
+                myCmd.Parameters.Clear();
+                myCmd.CommandText = "Select @@IDENTITY";
+                _ID = Convert.ToInt32(myCmd.ExecuteScalar());
             }
             else
             {
