@@ -85,6 +85,9 @@ public class MainWindowTests : FreshDatabase
             Click(panel, "BTNVosol");
             ShowTab(panel, "VosolShode");
             Assert.Equal(new[] { "778899" }, Listed(grid, "Number"));
+            ShowTab(panel, "Mojod");
+            Type(panel, "TxtSearch", "778");
+            Assert.Empty(Listed(grid, "Number"));
         }
     }
 

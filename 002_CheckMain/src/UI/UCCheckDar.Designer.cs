@@ -150,12 +150,28 @@ public class UCCheckDar : UserControl
             {
                 string str1 = CurrencyTextBox.Text.FixString(TxtSearch.Text);
                 if (str1 != null) str1 = str1.Replace("'", "''");
-                checkMBindingSource.Filter = "Number like '%" + str1 + "%' or STName like '%" + str1 + "%' or PardazandeName like '%" + str1 + "%' or Bank like '%" + str1 + "%'";
+                // The search narrows the status filter of the selected tab, never replaces it.
+                string search = "(Number like '%" + str1 + "%' or STName like '%" + str1 + "%' or PardazandeName like '%" + str1 + "%' or Bank like '%" + str1 + "%')";
+                string status = StatusFilter();
+                checkMBindingSource.Filter = string.IsNullOrEmpty(status) ? search : status + " and " + search;
             }
             catch (Exception er)
             {
                 MessageBox.Show(er.Message, "پیغام سیستم");
             }
+        }
+
+        private string StatusFilter()
+        {
+            string text = TCCheckM.SelectedTab == null ? "" : TCCheckM.SelectedTab.Text;
+            if (text == Mojod.Text) return "ST=1";
+            if (text == Bargashti.Text) return "ST=2";
+            if (text == kharj.Text) return "ST=3";
+            if (text == Vagozar.Text) return "ST=4";
+            if (text == NaghdShode.Text) return "ST=5";
+            if (text == BatelShode.Text) return "ST=6";
+            if (text == VosolShode.Text) return "ST=7";
+            return "";
         }
 
         private void TxtSearchDaryaft_Leave(object sender, EventArgs e)
