@@ -29,7 +29,8 @@ End Structure
 Public Class DAL
     Private Shared _ds As DSCheckPrint = Nothing
     ''' <summary>
-    ''' Loaded once on first use. A missing or unreadable data file leaves an empty dataset.
+    ''' Loaded once on first use. A missing data file leaves an empty dataset; an unreadable
+    ''' one is reported, so no save overwrites it.
     ''' Assigning writes the whole dataset to the file, so "DS = DS" saves after each change.
     ''' </summary>
     Public Shared Property DS() As DSCheckPrint
@@ -39,7 +40,10 @@ Public Class DAL
                 Try
                     _ds.ReadXml(Application.StartupPath & "\CheckPrint.Data")
                 Catch ex As Exception
-
+                    If IO.File.Exists(Application.StartupPath & "\CheckPrint.Data") Then
+                        _ds = Nothing
+                        Throw
+                    End If
                 End Try
 
             End If
@@ -104,8 +108,10 @@ Public Class DAL
         With DS
             For i As Integer = 0 To .CheckTemplate.Rows.Count - 1
                 If .CheckTemplate(i).ID = ID Then
-                    ' The row is marked deleted and the dataset is saved straight away.
+                    ' The row is marked deleted and taken out of the table, so later loops over
+                    ' the rows no longer meet it, and the dataset is saved straight away.
                     .CheckTemplate(i).Delete()
+                    .CheckTemplate.AcceptChanges()
                     DS = DS
                     Return True
                 End If
