@@ -1,4 +1,4 @@
-' Stand-in for the accounting program that hosts 001_Check (stubs/Accounting): vouchers, users,
+' Stand-in for the accounting program that hosts Check (stubs/Accounting): vouchers, users,
 ' accounts, receptions, payments, banks, customers, instalments, SMS and log, with only the types and
 ' members the module uses. Forms open empty; data calls answer from what they are handed.
 Namespace Sanad

@@ -1,4 +1,4 @@
-' Stand-in for the accounting program that hosts 001_Check (stubs/Accounting): its settings, with
+' Stand-in for the accounting program that hosts Check (stubs/Accounting): its settings, with
 ' only the members the module reads. The host is not rebuilt; these let the module's code run.
 Namespace Settings
     Public Class APPSettings
