@@ -68,7 +68,7 @@ Public Class FRMDasteCheck
     Private Sub NUDCount_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles NUDCount.LostFocus
         Me.NUDCount.BackColor = Settings.APPSettings.TXTColorLosetFocuse
     End Sub
-    Private Sub NumericUpDown2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NUDCount.ValueChanged
+    Private Sub NUDCount_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NUDCount.ValueChanged
         RefreshData()
     End Sub
     Private Sub NUDSerial1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles NUDSerial1.GotFocus
@@ -78,7 +78,7 @@ Public Class FRMDasteCheck
     Private Sub NUDSerial1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles NUDSerial1.LostFocus
         Me.NUDSerial1.BackColor = Settings.APPSettings.TXTColorLosetFocuse
     End Sub
-    Private Sub NumericUpDown1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NUDSerial1.ValueChanged
+    Private Sub NUDSerial1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NUDSerial1.ValueChanged
         RefreshData()
     End Sub
     Private Sub RefreshData()

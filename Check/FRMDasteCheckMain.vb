@@ -170,7 +170,7 @@ Public Class FRMDasteCheckMain
         Call LoadBankData()
         Call RefreshData()
     End Sub
-    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBSaderNashode.CheckedChanged
+    Private Sub CBSaderNashode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBSaderNashode.CheckedChanged
         DGrid.Focus()
         RefreshData()
     End Sub

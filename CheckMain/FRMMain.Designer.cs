@@ -228,7 +228,7 @@ namespace CheckMain
             this.BtnSetting.Name = "BtnSetting";
             this.BtnSetting.SubItemsExpandWidth = 14;
             this.BtnSetting.Text = "تنظیمات";
-            this.BtnSetting.Click += new System.EventHandler(this.buttonItem7_Click_1);
+            this.BtnSetting.Click += new System.EventHandler(this.BtnSetting_Click);
             // 
             // BtnaboutUs1
             // 
@@ -238,7 +238,7 @@ namespace CheckMain
             this.BtnaboutUs1.Name = "BtnaboutUs1";
             this.BtnaboutUs1.SubItemsExpandWidth = 14;
             this.BtnaboutUs1.Text = "درباره ما";
-            this.BtnaboutUs1.Click += new System.EventHandler(this.buttonItem8_Click);
+            this.BtnaboutUs1.Click += new System.EventHandler(this.BtnaboutUs1_Click);
             // 
             // ribbonBar6
             // 
@@ -273,7 +273,7 @@ namespace CheckMain
             this.BtnDesignCh1.SplitButton = true;
             this.BtnDesignCh1.SubItemsExpandWidth = 14;
             this.BtnDesignCh1.Text = "طراحی فــرم ها";
-            this.BtnDesignCh1.Click += new System.EventHandler(this.buttonItem4_Click_1);
+            this.BtnDesignCh1.Click += new System.EventHandler(this.BtnDesignCh1_Click);
             // 
             // ribbonBar2
             // 
@@ -308,7 +308,7 @@ namespace CheckMain
             this.BtnPrintCh1.SplitButton = true;
             this.BtnPrintCh1.SubItemsExpandWidth = 14;
             this.BtnPrintCh1.Text = "چاپ فــــرم ها";
-            this.BtnPrintCh1.Click += new System.EventHandler(this.buttonItem3_Click_1);
+            this.BtnPrintCh1.Click += new System.EventHandler(this.BtnPrintCh1_Click);
             // 
             // ribbonBar1
             // 
@@ -344,7 +344,7 @@ namespace CheckMain
             this.BtnPersons1.Name = "BtnPersons1";
             this.BtnPersons1.SubItemsExpandWidth = 14;
             this.BtnPersons1.Text = "اشخاص";
-            this.BtnPersons1.Click += new System.EventHandler(this.buttonItem1_Click_1);
+            this.BtnPersons1.Click += new System.EventHandler(this.BtnPersons1_Click);
             // 
             // BtnUsers
             // 
@@ -366,7 +366,7 @@ namespace CheckMain
             this.BtnBanks1.Name = "BtnBanks1";
             this.BtnBanks1.SubItemsExpandWidth = 14;
             this.BtnBanks1.Text = "بانک ها";
-            this.BtnBanks1.Click += new System.EventHandler(this.buttonItem2_Click_1);
+            this.BtnBanks1.Click += new System.EventHandler(this.BtnBanks1_Click);
             // 
             // ribbonBar4
             // 
@@ -465,7 +465,7 @@ namespace CheckMain
             this.BtnPersons.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top;
             this.BtnPersons.Name = "BtnPersons";
             this.BtnPersons.Text = "تعریف شخص";
-            this.BtnPersons.Click += new System.EventHandler(this.buttonItem1_Click);
+            this.BtnPersons.Click += new System.EventHandler(this.BtnPersons_Click);
             // 
             // btnlistperson
             // 
@@ -492,7 +492,7 @@ namespace CheckMain
             this.BtnBanks.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top;
             this.BtnBanks.Name = "BtnBanks";
             this.BtnBanks.Text = "تعریف بانک";
-            this.BtnBanks.Click += new System.EventHandler(this.buttonItem2_Click);
+            this.BtnBanks.Click += new System.EventHandler(this.BtnBanks_Click);
             // 
             // btnlistbank
             // 
@@ -523,7 +523,7 @@ namespace CheckMain
             this.BtnDaryaftani.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top;
             this.BtnDaryaftani.Name = "BtnDaryaftani";
             this.BtnDaryaftani.Text = "صدور چک دریافتنی";
-            this.BtnDaryaftani.Click += new System.EventHandler(this.buttonItem3_Click);
+            this.BtnDaryaftani.Click += new System.EventHandler(this.BtnDaryaftani_Click);
             // 
             // BtnPardakhtani
             // 
@@ -532,7 +532,7 @@ namespace CheckMain
             this.BtnPardakhtani.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top;
             this.BtnPardakhtani.Name = "BtnPardakhtani";
             this.BtnPardakhtani.Text = "صدور چک پرداختنی";
-            this.BtnPardakhtani.Click += new System.EventHandler(this.buttonItem4_Click);
+            this.BtnPardakhtani.Click += new System.EventHandler(this.BtnPardakhtani_Click);
             // 
             // BtnDCheck
             // 
@@ -541,7 +541,7 @@ namespace CheckMain
             this.BtnDCheck.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top;
             this.BtnDCheck.Name = "BtnDCheck";
             this.BtnDCheck.Text = "تعریف دسته چک";
-            this.BtnDCheck.Click += new System.EventHandler(this.buttonItem5_Click);
+            this.BtnDCheck.Click += new System.EventHandler(this.BtnDCheck_Click);
             // 
             // btnlistd
             // 
@@ -644,7 +644,7 @@ namespace CheckMain
             this.BtnDesignVagozari.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top;
             this.BtnDesignVagozari.Name = "BtnDesignVagozari";
             this.BtnDesignVagozari.Text = "طراحی فرم واگذاری چک";
-            this.BtnDesignVagozari.Click += new System.EventHandler(this.BtnFormVagozari_Click);
+            this.BtnDesignVagozari.Click += new System.EventHandler(this.BtnDesignVagozari_Click);
             // 
             // BtnDesignVariz
             // 
@@ -653,7 +653,7 @@ namespace CheckMain
             this.BtnDesignVariz.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top;
             this.BtnDesignVariz.Name = "BtnDesignVariz";
             this.BtnDesignVariz.Text = "طراحی فرم واریز نقدی";
-            this.BtnDesignVariz.Click += new System.EventHandler(this.BtnVaNaghdi_Click);
+            this.BtnDesignVariz.Click += new System.EventHandler(this.BtnDesignVariz_Click);
             // 
             // BtnDesignBardasht
             // 
@@ -662,7 +662,7 @@ namespace CheckMain
             this.BtnDesignBardasht.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top;
             this.BtnDesignBardasht.Name = "BtnDesignBardasht";
             this.BtnDesignBardasht.Text = "طراحی فرم برداشت نقدی";
-            this.BtnDesignBardasht.Click += new System.EventHandler(this.BtnBarNaghdi_Click);
+            this.BtnDesignBardasht.Click += new System.EventHandler(this.BtnDesignBardasht_Click);
             // 
             // sideBarPanelItem6
             // 

@@ -155,7 +155,7 @@ namespace CheckMain
             form.Dispose();
         }
 
-        private void buttonItem1_Click(object sender, EventArgs e)
+        private void BtnPersons_Click(object sender, EventArgs e)
         {
             FRMPerson form = new FRMPerson();
             form.ShowDialog();
@@ -163,7 +163,7 @@ namespace CheckMain
 
         }
 
-        private void buttonItem2_Click(object sender, EventArgs e)
+        private void BtnBanks_Click(object sender, EventArgs e)
         {
             FRMBank form = new FRMBank();
             form.ShowDialog();
@@ -184,7 +184,7 @@ namespace CheckMain
             form.Dispose();
         }
 
-        private void buttonItem3_Click(object sender, EventArgs e)
+        private void BtnDaryaftani_Click(object sender, EventArgs e)
         {
             FRMCheckDaryaftani form = new FRMCheckDaryaftani();
             form.ShowDialog();
@@ -206,36 +206,36 @@ namespace CheckMain
         }
 
 
-        private void buttonItem5_Click(object sender, EventArgs e)
+        private void BtnDCheck_Click(object sender, EventArgs e)
         {
             HideAll(ucDasteCheckMain1);
         }
 
-        private void buttonItem4_Click(object sender, EventArgs e)
+        private void BtnPardakhtani_Click(object sender, EventArgs e)
         {
             FRMCheckPardakhtani form = new FRMCheckPardakhtani();
             form.ShowDialog();
             form.Dispose();
         }
 
-        private void buttonItem1_Click_1(object sender, EventArgs e)
+        private void BtnPersons1_Click(object sender, EventArgs e)
         {
             HideAll(ucMokhatabMain1);
         }
 
-        private void buttonItem2_Click_1(object sender, EventArgs e)
+        private void BtnBanks1_Click(object sender, EventArgs e)
         {
             HideAll(ucBankMain1);
         }
 
-        private void buttonItem3_Click_1(object sender, EventArgs e)
+        private void BtnPrintCh1_Click(object sender, EventArgs e)
         {
             FRMSelect form = new FRMSelect(CheckPrinter.TypeForm.FormVagozari);
             form.ShowDialog();
             form.Dispose();
         }
 
-        private void buttonItem4_Click_1(object sender, EventArgs e)
+        private void BtnDesignCh1_Click(object sender, EventArgs e)
         {
             FRMDesignChMain form = new FRMDesignChMain();
             form.ShowDialog();
@@ -247,21 +247,21 @@ namespace CheckMain
             HideAll(ucNote1);
         }
 
-        private void buttonItem7_Click_1(object sender, EventArgs e)
+        private void BtnSetting_Click(object sender, EventArgs e)
         {
             FRMSetting form = new FRMSetting();
             form.ShowDialog();
             form.Dispose();
         }
 
-        private void buttonItem8_Click(object sender, EventArgs e)
+        private void BtnaboutUs1_Click(object sender, EventArgs e)
         {
             FRMAboutUs form = new FRMAboutUs();
             form.ShowDialog();
             form.Dispose();
         }
 
-        private void BtnFormVagozari_Click(object sender, EventArgs e)
+        private void BtnDesignVagozari_Click(object sender, EventArgs e)
         {
             FRMDesignChMain fm = new FRMDesignChMain();
             fm.ShowDialog();
@@ -269,14 +269,14 @@ namespace CheckMain
 
         }
 
-        private void BtnBarNaghdi_Click(object sender, EventArgs e)
+        private void BtnDesignBardasht_Click(object sender, EventArgs e)
         {
             FRMDesignChMain fm = new FRMDesignChMain();
             fm.ShowDialog();
             fm.Dispose();
         }
 
-        private void BtnVaNaghdi_Click(object sender, EventArgs e)
+        private void BtnDesignVariz_Click(object sender, EventArgs e)
         {
             FRMDesignChMain fm = new FRMDesignChMain();
             fm.ShowDialog();
@@ -448,7 +448,7 @@ namespace CheckMain
                 // F1 opens the same About dialog as the ribbon button.
                 case Keys.F1:
                     {
-                        buttonItem8_Click(sender,e);
+                        BtnaboutUs1_Click(sender,e);
                         break;
                     }
             }

@@ -144,7 +144,7 @@ public class UCCheckDar : UserControl
             }
         }
 
-        private void TxtSearchDaryaft_TextChanged(object sender, EventArgs e)
+        private void TxtSearch_TextChanged(object sender, EventArgs e)
         {
             try
             {
@@ -174,7 +174,7 @@ public class UCCheckDar : UserControl
             return "";
         }
 
-        private void TxtSearchDaryaft_Leave(object sender, EventArgs e)
+        private void TxtSearch_Leave(object sender, EventArgs e)
         {
             TxtSearch.BackColor = Color.White;
         }
@@ -288,7 +288,7 @@ public class UCCheckDar : UserControl
             RefreshLabel();
         }
 
-        private void tabControl2_Click(object sender, EventArgs e)
+        private void TCCheckM_Click(object sender, EventArgs e)
         {
             RefreshLabel();
         }
@@ -305,7 +305,7 @@ public class UCCheckDar : UserControl
             DGridDaryaftani.DataSource = checkMBindingSource.DataSource;
         }
 
-        private void tabControl2_SelectedIndexChanged(object sender, EventArgs e)
+        private void TCCheckM_SelectedIndexChanged(object sender, EventArgs e)
         {
             if (TCCheckM.TabPages[TCCheckM.SelectedIndex].Text == Mojod.Text)
             {
@@ -1497,8 +1497,8 @@ public class UCCheckDar : UserControl
             this.TCCheckM.SelectedIndex = 0;
             this.TCCheckM.Size = new System.Drawing.Size(507, 21);
             this.TCCheckM.TabIndex = 4;
-            this.TCCheckM.Click += new System.EventHandler(this.tabControl2_Click);
-            this.TCCheckM.SelectedIndexChanged += new System.EventHandler(this.tabControl2_SelectedIndexChanged);
+            this.TCCheckM.Click += new System.EventHandler(this.TCCheckM_Click);
+            this.TCCheckM.SelectedIndexChanged += new System.EventHandler(this.TCCheckM_SelectedIndexChanged);
             // 
             // Kol
             // 
@@ -1660,9 +1660,9 @@ public class UCCheckDar : UserControl
             this.TxtSearch.Size = new System.Drawing.Size(867, 22);
             this.TxtSearch.TabIndex = 4;
             this.TxtSearch.KeyDown += new System.Windows.Forms.KeyEventHandler(this.TxtSearch_KeyDown);
-            this.TxtSearch.TextChanged += new System.EventHandler(this.TxtSearchDaryaft_TextChanged);
+            this.TxtSearch.TextChanged += new System.EventHandler(this.TxtSearch_TextChanged);
             this.TxtSearch.Enter += new System.EventHandler(this.TxtSearch_Enter);
-            this.TxtSearch.Leave += new System.EventHandler(this.TxtSearchDaryaft_Leave);
+            this.TxtSearch.Leave += new System.EventHandler(this.TxtSearch_Leave);
             // 
             // BTNVagozar2Mojod
             // 

@@ -838,7 +838,7 @@ namespace CheckMain.UI
             this.TxtSearch.Size = new System.Drawing.Size(873, 22);
             this.TxtSearch.TabIndex = 0;
             this.TxtSearch.KeyDown += new System.Windows.Forms.KeyEventHandler(this.TxtSearch_KeyDown);
-            this.TxtSearch.Leave += new System.EventHandler(this.TxtSearchPardakht_Leave);
+            this.TxtSearch.Leave += new System.EventHandler(this.TxtSearch_Leave);
             this.TxtSearch.Enter += new System.EventHandler(this.TxtSearch_Enter);
             this.TxtSearch.TextChanged += new System.EventHandler(this.TxtSearch_TextChanged);
             // 

@@ -100,7 +100,7 @@ namespace CheckMain.UI
             }
         }
 
-        void TxtSearchPardakht_Leave(object sender, EventArgs e)
+        void TxtSearch_Leave(object sender, EventArgs e)
         {
             TxtSearch.BackColor = Color.White;
         }
