@@ -67,7 +67,7 @@ Partial Public Class FRMCheck
         ChbFromdate.Checked = False
         CHBToDate.Checked = False
         UpdateDataCheckM()
-        UpdateDataChecSH()
+        UpdateDataCheckSH()
     End Sub
 
     ''' <summary>
@@ -96,7 +96,7 @@ Partial Public Class FRMCheck
         TCCheckM.SelectedIndex = 1
 
         UpdateDataCheckM()
-        UpdateDataChecSH()
+        UpdateDataCheckSH()
     End Sub
     ''' <summary>
     ''' This field is untyped. The property converts it to Integer, so an unset value reads as 0.
@@ -150,7 +150,7 @@ Partial Public Class FRMCheck
         Else
             CheckSHStatuse.Visible = True
         End If
-        UpdateDataChecSH()
+        UpdateDataCheckSH()
 
         Me.Enabled = True
         CheckSDID.Visible = False
@@ -190,7 +190,7 @@ Partial Public Class FRMCheck
             TXTCheckMSearch.Focus()
         End If
     End Sub
-    Private Sub UpdateDataChecSH()
+    Private Sub UpdateDataCheckSH()
         Dim WHERE As String = ""
         ' The tab index maps to a status filter. Tabs 3 and 4 map to 104 and 103, which is not
         ' numeric order. Tab 0 and any other index leave WHERE empty, so every row is shown.
@@ -293,17 +293,17 @@ Partial Public Class FRMCheck
     End Sub
 
     Private Sub EditCheckSH()
-        Dim IDChechSH As Integer = 0
+        Dim IDCheckSH As Integer = 0
         If DGCheckSH.RowCount = 0 Then Exit Sub
         Dim x As New CLSCheckSH
-        IDChechSH = DGCheckSH(CheckSDID.Index, DGCheckSH.CurrentRow.Index).Value
+        IDCheckSH = DGCheckSH(CheckSDID.Index, DGCheckSH.CurrentRow.Index).Value
         ' From here the variable holds the document ID. 0 means the cheque has no document, so the
         ' cheque's own form opens with the cheque ID.
-        IDChechSH = x.GetInfo(IDChechSH).IDSanad
+        IDCheckSH = x.GetInfo(IDCheckSH).IDSanad
 
-        If IDChechSH = 0 Then
-            IDChechSH = DGCheckSH(CheckSDID.Index, DGCheckSH.CurrentRow.Index).Value
-            Dim Frm As New FRMChechSHA2re(IDChechSH)
+        If IDCheckSH = 0 Then
+            IDCheckSH = DGCheckSH(CheckSDID.Index, DGCheckSH.CurrentRow.Index).Value
+            Dim Frm As New FRMCheckSHA2re(IDCheckSH)
             If Frm.ShowDialog = Windows.Forms.DialogResult.OK Then
                 FetchCheckSHData()
             End If
@@ -311,7 +311,7 @@ Partial Public Class FRMCheck
         Else
             ' Cheques with a document open in the payment form for that document. Both branches
             ' reload data only when the dialog returns OK.
-            Dim FRM As New Pardakht.FRMPardakht(IDChechSH)
+            Dim FRM As New Pardakht.FRMPardakht(IDCheckSH)
             If FRM.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 FetchCheckSHData()
             End If

@@ -33,7 +33,7 @@ Public Class FRMCheckAval2re
         If TCCheckKoli.SelectedTab Is TPCheckA Then
             F = New FRMCheckA2reDetail
         Else
-            F = New FRMChechSHA2re
+            F = New FRMCheckSHA2re
         End If
         If F.ShowDialog() = Windows.Forms.DialogResult.OK Then LoadData()
         F.Dispose()
@@ -46,7 +46,7 @@ Public Class FRMCheckAval2re
             F = New FRMCheckA2reDetail(DGCheckM(DGID.Index, DGCheckM.CurrentRow.Index).Value)
         Else
             If IsNothing(DGCheckSH.CurrentRow) Then Exit Sub
-            F = New FRMChechSHA2re(DGCheckSH(DGRID.Index, DGCheckSH.CurrentRow.Index).Value)
+            F = New FRMCheckSHA2re(DGCheckSH(DGRID.Index, DGCheckSH.CurrentRow.Index).Value)
         End If
         If F.ShowDialog() = Windows.Forms.DialogResult.OK Then LoadData()
         F.Dispose()

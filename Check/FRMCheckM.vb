@@ -224,10 +224,10 @@ Partial Public Class FRMCheck
     ''' The status is changed first, then the data is fetched again, then the list is redrawn.
     ''' Redrawing before the fetch would show the old statuses.
     ''' </summary>
-    Private Sub RBSHElamePardakht_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNSHPardakht.Click, CMPardakhtCheckSH.Click
+    Private Sub BTNSHPardakht_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNSHPardakht.Click, CMPardakhtCheckSH.Click
         CLSCheckChangeSHST.Pardakht(CheckSHGetSelectedList)
         FetchCheckSHData()
-        UpdateDataChecSH()
+        UpdateDataCheckSH()
     End Sub
 
     ''' <summary>
@@ -241,31 +241,31 @@ Partial Public Class FRMCheck
     Private Sub BTNSHEbtal_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTNSHEbtal.Click, CMEbtalCheckSH.Click
         CLSCheckChangeSHST.Ebtal(CheckSHGetSelectedList)
         FetchCheckSHData()
-        UpdateDataChecSH()
+        UpdateDataCheckSH()
     End Sub
 
     Private Sub BTNSHBargasht_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTNSHBargasht.Click, CMBargashtCheckSH.Click
         CLSCheckChangeSHST.Bargasht(CheckSHGetSelectedList)
         FetchCheckSHData()
-        UpdateDataChecSH()
+        UpdateDataCheckSH()
     End Sub
 
     Private Sub BTNSHPardakhtShode2Pardakhtani_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTNSHPardakhtShode2Pardakhtani.Click, CMPardakhtShode2PardakhtaniCheckSH.Click
         CLSCheckChangeSHST.PardakhtShode2Pardakhtani(CheckSHGetSelectedList)
         FetchCheckSHData()
-        UpdateDataChecSH()
+        UpdateDataCheckSH()
     End Sub
 
     Private Sub BTNSHBatel2Pardakhtani_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTNSHBatel2Pardakhtani.Click, CMBatelToPardakhtaniCheckSH.Click
         CLSCheckChangeSHST.Ebtal2Pardakhtani(CheckSHGetSelectedList)
         FetchCheckSHData()
-        UpdateDataChecSH()
+        UpdateDataCheckSH()
     End Sub
 
     Private Sub BTNSHBargashty2Pardakhtani_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTNSHBargashty2Pardakhtani.Click, CMBargashtyTpPardakhtaniCheckSH.Click
         CLSCheckChangeSHST.Bargashty2Pardakhtani(CheckSHGetSelectedList)
         FetchCheckSHData()
-        UpdateDataChecSH()
+        UpdateDataCheckSH()
     End Sub
 
     Private Sub CMCheckSHViewSanad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMCheckSHViewSanad.Click
@@ -273,7 +273,7 @@ Partial Public Class FRMCheck
     End Sub
 
     Private Sub CMAddCheckSHA2re_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMAddCheckSHA2re.Click
-        Dim f As New FRMChechSHA2re
+        Dim f As New FRMCheckSHA2re
         ' The dialog result is tested as a number. Any result other than None reloads the data,
         ' and that includes Cancel.
         If f.ShowDialog Then
@@ -295,7 +295,7 @@ Partial Public Class FRMCheck
         Dim F As New Pardakht.FRMPardakht
         If F.ShowDialog() = DialogResult.OK Then
             FetchCheckSHData()
-            UpdateDataChecSH()
+            UpdateDataCheckSH()
         End If
         F.Dispose()
     End Sub
@@ -303,7 +303,7 @@ Partial Public Class FRMCheck
 
 #End Region
 
-    Private Sub Label16_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LBLRas.LinkClicked
+    Private Sub LBLRas_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LBLRas.LinkClicked
         DGCheckM.Focus()
         ' This check only catches an empty grid. The list is built again for the form on the next
         ' line.
@@ -395,7 +395,7 @@ Partial Public Class FRMCheck
         CheckSDID.Visible = False
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNPrintCheckM.Click
+    Private Sub BTNPrintCheckM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNPrintCheckM.Click
         DGCheckM.Focus()
         ' The view copies the screen's sort and filter, so the printout lists the same rows in the
         ' same order as the grid.
@@ -421,7 +421,7 @@ Partial Public Class FRMCheck
     End Sub
 
     Private Sub TXTCheckSHSearch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXTCheckSHSearch.TextChanged
-        UpdateDataChecSH()
+        UpdateDataCheckSH()
     End Sub
 
     Public Function CheckSHGetSelectedList() As List(Of STRPardakhtCheckSH)
@@ -628,7 +628,7 @@ Partial Public Class FRMCheck
 
     Private Sub View_SanadNO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles View_SanadNO.Click
         Dim x As Integer = 0
-        Dim ERTTER As Integer = 0
+        Dim SanadNO As Integer = 0
 
         ' An empty voucher id clears the label and stops here. This needs a current row, so the
         ' grid must not be empty.
@@ -645,12 +645,12 @@ Partial Public Class FRMCheck
         CN.Open()
         ' ExecuteScalar reads only the first column of the first row. If nothing matches it
         ' returns Nothing, which becomes 0 here and leaves the label as it was.
-        ERTTER = CMD.ExecuteScalar
+        SanadNO = CMD.ExecuteScalar
         CN.Close()
         ' A zero result leaves the previous text in the label. Only a found voucher number
         ' replaces it.
-        If ERTTER <> 0 Then
-            LBLSanadNO.Text = "شماره سند اعلام پرداخت چک : " & ERTTER.ToString
+        If SanadNO <> 0 Then
+            LBLSanadNO.Text = "شماره سند اعلام پرداخت چک : " & SanadNO.ToString
         End If
     End Sub
 

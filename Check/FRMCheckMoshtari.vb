@@ -412,7 +412,7 @@ Partial Public Class FRMCheck
         SqlDA.Fill(DS.VCheckSH)
         SqlCN.Close()
 
-        UpdateDataChecSH()
+        UpdateDataCheckSH()
 
     End Sub
 

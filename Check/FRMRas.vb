@@ -9,7 +9,7 @@ Public Class FRMRas
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
 
-        ' On a null or empty list Calcute is skipped and the labels keep their designer text.
+        ' On a null or empty list Calculate is skipped and the labels keep their designer text.
         If IsNothing(list) OrElse list.Count = 0 Then
             DialogResult = Windows.Forms.DialogResult.Cancel
             Exit Sub
@@ -18,10 +18,10 @@ Public Class FRMRas
             _List = list
         End If
         _DateM = DateM
-        ' Setting the text raises TextChanged, which already runs Calcute, so _List and _DateM
+        ' Setting the text raises TextChanged, which already runs Calculate, so _List and _DateM
         ' must be set before this line.
         TXTBahreZarib.Text = CLSBahre.Bahre
-        Calcute()
+        Calculate()
     End Sub
     Public Sub New(ByVal list As List(Of STRCheck), ByVal DateM As Date)
 
@@ -39,7 +39,7 @@ Public Class FRMRas
         End If
         _DateM = DateM
         TXTBahreZarib.Text = CLSBahre.Bahre
-        Calcute()
+        Calculate()
     End Sub
 #End Region
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -50,7 +50,7 @@ Public Class FRMRas
         DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
-    Private Sub TextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TXTBahreZarib.KeyDown
+    Private Sub TXTBahreZarib_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TXTBahreZarib.KeyDown
         ' A second decimal point is dropped so the rate stays parseable.
         If (e.KeyCode = Keys.Decimal Or e.KeyCode = Keys.OemPeriod) And (TXTBahreZarib.Text.Contains(".")) Then
             e.SuppressKeyPress = True
@@ -61,7 +61,7 @@ Public Class FRMRas
 
     End Sub
 
-    Private Sub Calcute()
+    Private Sub Calculate()
         Dim BCLSRas As New CLSRasGiri
         BCLSRas.StartDate = _DateM
         BCLSRas.CalCulateRas(_List)
@@ -79,7 +79,7 @@ Public Class FRMRas
     End Sub
 
     Private Sub TXTBahreZarib_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXTBahreZarib.TextChanged
-        Calcute()
+        Calculate()
     End Sub
     Public Property BahreZarib() As Double
         Get

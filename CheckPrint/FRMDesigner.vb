@@ -25,7 +25,7 @@ Public Class FRMDesigner
         ' The designer opens before this form is shown. The layout text is captured straight
         ' after, so a new record already has a layout even if the design button is never pressed.
         Dim R As New Stimulsoft.Report.StiReport
-        _clsPrint = New CLSPrit(R)
+        _clsPrint = New CLSPrint(R)
         _clsPrint.Design()
         _str.RPT = _clsPrint.RPT.SaveToString
     End Sub
@@ -42,7 +42,7 @@ Public Class FRMDesigner
         ' getInfo has told the user that the ID is unknown; Load then closes the dialog.
         If _str.ID = 0 Then Exit Sub
         R.LoadFromString(_str.RPT)
-        _clsPrint = New CLSPrit(R)
+        _clsPrint = New CLSPrint(R)
         Me.TXTName.Text = _str.Name
         ' Any error from the stored picture is ignored, and the picture box keeps its default
         ' cheque image.
@@ -54,7 +54,7 @@ Public Class FRMDesigner
     End Sub
 #End Region
 
-    Private _clsPrint As CLSPrit
+    Private _clsPrint As CLSPrint
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()

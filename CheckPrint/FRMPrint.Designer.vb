@@ -62,7 +62,7 @@ Partial Class FRMPrint
         Me.TXTDate.TabIndex = 1
         Me.TXTDate.Text = "1388/12/26"
         Me.TXTDate.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.TXTDate.TootTipDelay = 500
+        Me.TXTDate.ToolTipDelay = 500
         Me.TXTDate.year = CType(1388, Short)
         '
         'TXTDarVajhe
@@ -111,7 +111,7 @@ Partial Class FRMPrint
         Me.TXTPrice.ShowToolTipText = True
         Me.TXTPrice.Size = New System.Drawing.Size(100, 23)
         Me.TXTPrice.TabIndex = 5
-        Me.TXTPrice.TootTipDelay = 1000
+        Me.TXTPrice.ToolTipDelay = 1000
         Me.TXTPrice.Value = ""
         '
         'BTNPrint

@@ -2,7 +2,7 @@ Imports Stimulsoft.Report
 Public Class FRMPrint
     Private _Preview As Boolean = False
     Private _rpt As StiReport
-    Private _cls As CLSPrit
+    Private _cls As CLSPrint
     Private _darVajhe As String
 
     Sub New(ByVal rpt As StiReport)
@@ -27,7 +27,7 @@ Public Class FRMPrint
         Me.Close()
     End Sub
     Private Sub BTNOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim r As New CLSPrit(TXTDate.MiladiDate, Decimal.Parse(TXTPrice.Value), TXTDarVajhe.Text, _rpt)
+        Dim r As New CLSPrint(TXTDate.MiladiDate, Decimal.Parse(TXTPrice.Value), TXTDarVajhe.Text, _rpt)
         r.Print2Printer()
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
@@ -75,7 +75,7 @@ Public Class FRMPrint
             MessageBox.Show("لطفا مبلغ صحیح وارد کنید . ", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
             Return False
         End If
-        _cls = New CLSPrit(TXTDate.MiladiDate, Decimal.Parse(TXTPrice.Value), TXTDarVajhe.Text, _rpt)
+        _cls = New CLSPrint(TXTDate.MiladiDate, Decimal.Parse(TXTPrice.Value), TXTDarVajhe.Text, _rpt)
         Return True
     End Function
 
@@ -122,7 +122,7 @@ Public Class FRMPrint
         TXTDarVajhe.BackColor = Color.White
     End Sub
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DropDownIMG.Click
+    Private Sub DropDownIMG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DropDownIMG.Click
         CMPrint.Show(DropDownIMG.Left + Me.Left + Me.BTNPrint.Left, DropDownIMG.Bottom + Me.BTNPrint.Bottom + Me.Top - 10)
     End Sub
 

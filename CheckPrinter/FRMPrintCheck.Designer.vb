@@ -202,7 +202,7 @@ Partial Class FRMPrintCheck
         Me.TXTPrice.ShowToolTipText = True
         Me.TXTPrice.Size = New System.Drawing.Size(142, 22)
         Me.TXTPrice.TabIndex = 1
-        Me.TXTPrice.TootTipDelay = 1000
+        Me.TXTPrice.ToolTipDelay = 1000
         Me.TXTPrice.Value = ""
         '
         'TXTDate
@@ -221,7 +221,7 @@ Partial Class FRMPrintCheck
         Me.TXTDate.TabIndex = 3
         Me.TXTDate.Text = "1391/05/14"
         Me.TXTDate.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.TXTDate.TootTipDelay = 500
+        Me.TXTDate.ToolTipDelay = 500
         Me.TXTDate.year = CType(1391, Short)
         '
         'CmbDarVajhe

@@ -46,7 +46,7 @@ Public Class FRMPrintCheck
         End Get
     End Property
     Dim _ds As DataSet
-    Private Sub SerReportData()
+    Private Sub SetReportData()
         ' Rebuilt on every call, so the template always gets one row holding the current values.
         _ds = New DataSet()
         _ds.Tables.Add("داده های چک")
@@ -62,16 +62,16 @@ Public Class FRMPrintCheck
         RPT.RegData("منبع داده ها", _ds)
     End Sub
     Public Sub Print2Printer()
-        SerReportData()
+        SetReportData()
         ' Prints one copy without showing a print dialog.
         _rpt.Print(False, CShort(1))
     End Sub
     Public Sub PrintPreview()
-        SerReportData()
+        SetReportData()
         _rpt.Show(True)
     End Sub
     Public Sub Design()
-        SerReportData()
+        SetReportData()
         _rpt.Save(Temp)
         _rpt.Design()
     End Sub

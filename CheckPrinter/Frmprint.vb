@@ -59,9 +59,9 @@ Public Class FRMPrint
 
             Select Case _PrintType
                 Case FRMCheck
-                    Dim cppppp As ClsCheck
-                    cppppp = New ClsCheck(_Paper, _DS)
-                    cppppp.Design()
+                    Dim cp As ClsCheck
+                    cp = New ClsCheck(_Paper, _DS)
+                    cp.Design()
 
                 Case FRMCheckM
                     Dim cpCheckM As ClsCheckM

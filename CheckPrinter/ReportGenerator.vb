@@ -1,20 +1,20 @@
 Imports Stimulsoft.Report
 
 ''' <summary>
-''' The lists a ReportGenerator prints; each has its own layouts in Reparh.vb.
+''' The lists a ReportGenerator prints; each has its own layouts in ReportLayouts.vb.
 ''' </summary>
 Public Enum STIType
     Check
     CheckM
     CheckSH
-    ' 001's received- and issued-cheque lists (Print.STIType there), on the CheckM and CheckSH layouts.
+    ' Check's received- and issued-cheque lists (Print.STIType there), on the CheckM and CheckSH layouts.
     CheckList
     CheckSHList
 End Enum
 
 ''' <summary>
 ''' Loads the layout of one list for one paper, registers the data handed in and prints, previews
-''' or designs it, as CLSPrit does for a given report.
+''' or designs it, as CLSPrint does for a given report.
 ''' </summary>
 Public Class ReportGenerator
     Private _rpt As StiReport = New StiReport()
@@ -29,7 +29,7 @@ Public Class ReportGenerator
                 CheckSH.GetSTI(_rpt, Paper)
         End Select
     End Sub
-    ''' <summary>001's lists, on A4 paper.</summary>
+    ''' <summary>Check's lists, on A4 paper.</summary>
     Public Sub New(ByVal Type As STIType)
         Me.New(Type, ENPrinterType.AllA4Printers)
     End Sub

@@ -35,20 +35,20 @@ namespace CheckRPT
         /// </summary>
         public bool Design()
         {
-            var p = new CLSPrit(_rpt, _ds);
+            var p = new CLSPrint(_rpt, _ds);
             p.Design();
             return true;
         }
 
         public bool PrintPreview()
         {
-            var p = new CLSPrit(_rpt, _ds);
+            var p = new CLSPrint(_rpt, _ds);
             p.PrintPreview();
             return true;
         }
         public bool Printn()
         {
-            var p = new CLSPrit(_rpt, _ds);
+            var p = new CLSPrint(_rpt, _ds);
             p.Print2Printer();
             return true;
         }

@@ -16,10 +16,10 @@ Public Class CurrencyTextBox
 
 #Region " Declaraction"
     ''' <summary>
-    ''' Set only between MouseEnter and MouseLeave. ShowTolltip reads it to decide whether the
+    ''' Set only between MouseEnter and MouseLeave. ShowToolTip reads it to decide whether the
     ''' tooltip appears.
     ''' </summary>
-    Dim _MouiseIn As Boolean = False
+    Dim _MouseIn As Boolean = False
     Dim _BigFont As Font = New Font(New FontFamily("b traffic"), 16, FontStyle.Bold)
     Private _AllowEnpty As Boolean = True
     Public Event CurrencyKeyDown(ByVal Sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
@@ -30,7 +30,7 @@ Public Class CurrencyTextBox
     Private _SendShiftTabAfterDown As Boolean = True
     Private _SendShiftTabAfterEnter As Boolean = True
     Private _ShowHorofi As ENShowHorofi = ENShowHorofi.HorofiBaRial
-    Private _TootTipDelay As Integer = 1000
+    Private _ToolTipDelay As Integer = 1000
     Private _BackcolorTooltip As Color = Color.Red
     Private _ForeColorTooltip As Color = Color.Black
     Private _BackColorTextBoxWhenFocus As Color = Color.Yellow
@@ -74,7 +74,7 @@ Public Class CurrencyTextBox
     ''' </summary>
     Public Overrides Property Text() As String
         Get
-            Return MyBase.Text.Replace(NumberFormat.NumberGroupingFormat, "")
+            Return MyBase.Text.Replace(NumberFormat.NumberGroupSeparator, "")
         End Get
         Set(ByVal value As String)
             If Val(value) < 1000000000000000 Then
@@ -170,12 +170,12 @@ Public Class CurrencyTextBox
         End Set
     End Property
 
-    Property TootTipDelay() As Integer
+    Property ToolTipDelay() As Integer
         Get
-            Return _TootTipDelay
+            Return _ToolTipDelay
         End Get
         Set(ByVal value As Integer)
-            _TootTipDelay = value
+            _ToolTipDelay = value
         End Set
     End Property
 
@@ -226,11 +226,11 @@ Public Class CurrencyTextBox
 
     ''' <summary>
     ''' The setter writes MyBase.Text directly, so it skips the Text override. Grouping is applied
-    ''' afterwards by ShowTolltip, from TextChanged.
+    ''' afterwards by ShowToolTip, from TextChanged.
     ''' </summary>
     Property Value() As String
         Get
-            Dim Str As String = Me.Text.Replace(NumberFormat.NumberGroupingFormat, "")
+            Dim Str As String = Me.Text.Replace(NumberFormat.NumberGroupSeparator, "")
             If Str <> MyBase.Text Then
                 Return Str
             End If
@@ -266,9 +266,9 @@ Public Class CurrencyTextBox
 
 #Region "  EVENTS "
 
-    Private Sub TextBox1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
+    Private Sub CurrencyTextBox_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
 
-        ShowTolltip()
+        ShowToolTip()
         If _GetColoresFromSettingDLL Then
             Me.BackColor = Color.Yellow
         Else
@@ -279,7 +279,7 @@ Public Class CurrencyTextBox
 
     End Sub
 
-    Private Sub TextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub CurrencyTextBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
 
             ' Only the keys listed in this chain get through. Every other key, letters included,
@@ -354,7 +354,7 @@ Public Class CurrencyTextBox
     ''' <summary>
     ''' Clears the tooltip and the enlarged label, so neither stays on screen after focus leaves.
     ''' </summary>
-    Private Sub TextBox1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LostFocus
+    Private Sub CurrencyTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LostFocus
 
         TT.Hide(Me)
         HideBig()
@@ -367,23 +367,23 @@ Public Class CurrencyTextBox
 
     End Sub
 
-    Private Sub TextBox1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseEnter
-        _MouiseIn = True
+    Private Sub CurrencyTextBox_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseEnter
+        _MouseIn = True
         DisplayBig()
     End Sub
 
-    Private Sub TextBox1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseLeave
-        _MouiseIn = False
+    Private Sub CurrencyTextBox_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseLeave
+        _MouseIn = False
         TT.Hide(Me)
         HideBig()
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.TextChanged
+    Private Sub CurrencyTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.TextChanged
         ' TextChange is raised before the text is regrouped. Handlers therefore see the text as
         ' typed.
         RaiseEvent TextChange(sender, e)
         If _ShowToolTipText Then
-            ShowTolltip()
+            ShowToolTip()
         End If
         ' The enlarged label replaces the tooltip only while the box has focus.
         If Not _ShowToolTipText And MyBase.Focused Then
@@ -399,7 +399,7 @@ Public Class CurrencyTextBox
     ''' Shows the tooltip and rewrites the text in grouped form. Writing a different string back
     ''' raises TextChanged again.
     ''' </summary>
-    Private Sub ShowTolltip()
+    Private Sub ShowToolTip()
         ' A value of zero, or an empty one, clears the text, so a typed leading 0 does not stay.
         If Val(Value) = 0 Then TT.RemoveAll() : MyBase.Text = String.Empty
         ' Assigning the text moves the caret, so its position is saved here and restored after
@@ -431,9 +431,9 @@ Public Class CurrencyTextBox
 
         TT.RemoveAll()
         ' Comparison binds tighter than And, and And binds tighter than Or. So while the mouse is
-        ' inside, the tooltip is always shown below the box for TootTipDelay milliseconds.
-        If _TootTipDelay And _ShowToolTipText > 1000 Or _MouiseIn Then
-            TT.Show(ToolTipText, Me, 0, Me.Height, _TootTipDelay)
+        ' inside, the tooltip is always shown below the box for ToolTipDelay milliseconds.
+        If _ToolTipDelay And _ShowToolTipText > 1000 Or _MouseIn Then
+            TT.Show(ToolTipText, Me, 0, Me.Height, _ToolTipDelay)
         End If
         Dim txt As String = Value
 

@@ -115,7 +115,7 @@ Public Class FarsiDate
         End Set
     End Property
 
-    Public Property TootTipDelay() As Integer
+    Public Property ToolTipDelay() As Integer
         Get
             Return _TootTipDelay
         End Get
@@ -148,7 +148,7 @@ Public Class FarsiDate
         Me.Select(FD.GetSelStart(Me.SelectionStart), FD.GetSelLen(Me.SelectionStart))
     End Sub
 
-    Private Sub ShowTolltip()
+    Private Sub ShowToolTip()
         ' Any failure, such as empty or unparsable text, is swallowed and no tooltip appears.
         Try
 
@@ -165,8 +165,8 @@ Public Class FarsiDate
                     Return
             End Select
             TT.RemoveAll()
-            ' The tooltip shows just below the control for TootTipDelay milliseconds.
-            TT.Show(mesg, Me, 0, Me.Height, TootTipDelay)
+            ' The tooltip shows just below the control for ToolTipDelay milliseconds.
+            TT.Show(mesg, Me, 0, Me.Height, ToolTipDelay)
         Catch ex As Exception
 
         End Try
@@ -213,7 +213,7 @@ Public Class FarsiDate
         Me.Day = cls.D
         Me.year = CShort(cls.Y)
         Me.Month = cls.M
-        ShowTolltip()
+        ShowToolTip()
     End Sub
 
     Public Sub GotoStartOfMonthInThisYear(ByVal ShamsiMonth As enMonth)

@@ -152,7 +152,7 @@ namespace CheckMain.Bussinesse
         /// Returns the file's bytes, or null when the file does not exist. Unlike the Load methods,
         /// read errors are thrown to the caller.
         /// </summary>
-        public static byte[] ImagToBinary(string FileName)
+        public static byte[] ImageToBinary(string FileName)
         {
             if (System.IO.File.Exists(FileName) == false)
             {

@@ -158,7 +158,7 @@ namespace CheckMain.Bussinesse
             }
         }
         
-        public static bool RepeatCode(int Code)
+        public static bool IsCodeFree(int Code)
         {
             try
             {

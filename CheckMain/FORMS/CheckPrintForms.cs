@@ -1,7 +1,7 @@
 namespace CheckMain.FORMS
 {
     /// <summary>
-    /// The calculator window that Classes.Calc opens: 007's CheckPrint.FRMCalc under the name this
+    /// The calculator window that Classes.Calc opens: CheckPrint's FRMCalc under the name this
     /// program uses.
     /// </summary>
     public class FRMCalc : CheckPrint.FRMCalc
@@ -9,16 +9,16 @@ namespace CheckMain.FORMS
     }
 
     /// <summary>
-    /// "طراحی چک": 007's cheque template designer, CheckPrint.FRMDesignerMain.
+    /// "طراحی چک": CheckPrint's cheque template designer, CheckPrint.FRMDesignerMain.
     /// </summary>
     public class FRMDesignCheck : CheckPrint.FRMDesignerMain
     {
     }
 
     /// <summary>
-    /// "چاپ چک": 007's choice of template and print, CheckPrint.FrmCheckStykeSelector.
+    /// "چاپ چک": CheckPrint's choice of template and print, CheckPrint.FrmCheckStyleSelector.
     /// </summary>
-    public class FRMSelectCheck : CheckPrint.FrmCheckStykeSelector
+    public class FRMSelectCheck : CheckPrint.FrmCheckStyleSelector
     {
     }
 }

@@ -41,8 +41,8 @@ namespace CheckMain.FORMS
                 MessageBox.Show("نام کاربر وارد نشده است", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign);
                 return;
             }
-            // RepeatCode is true while the code is free. A user being edited keeps its own code.
-            if ((_User.ID == 0 || code != _User.Code) && ClsUser.RepeatCode(code) == false)
+            // A user being edited keeps its own code.
+            if ((_User.ID == 0 || code != _User.Code) && ClsUser.IsCodeFree(code) == false)
             {
                 TxtCode.Focus();
                 MessageBox.Show("کد کاربر تکراری است", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign);

@@ -18,7 +18,7 @@ namespace CheckRPT.Forms
         /// </summary>
         ClsRPTForms _str = new ClsRPTForms();
         TypeForm[] _types = (TypeForm[])Enum.GetValues(typeof(TypeForm));
-        CLSPrit _clsPrint;
+        CLSPrint _clsPrint;
 
         public FRMDesignCh(TypeForm Type)
         {
@@ -26,7 +26,7 @@ namespace CheckRPT.Forms
             FillTypes(Type);
             // The designer opens before this form is shown, so a new record already has a layout
             // even if the design button is never pressed.
-            _clsPrint = new CLSPrit(new Stimulsoft.Report.StiReport(), new DS());
+            _clsPrint = new CLSPrint(new Stimulsoft.Report.StiReport(), new DS());
             _clsPrint.Design();
             _str.RPT = _clsPrint.RPT.SaveToString();
         }
@@ -39,7 +39,7 @@ namespace CheckRPT.Forms
             // opens on the saved layout.
             Stimulsoft.Report.StiReport R = new Stimulsoft.Report.StiReport();
             R.LoadFromString(_str.RPT);
-            _clsPrint = new CLSPrit(R, new DS());
+            _clsPrint = new CLSPrint(R, new DS());
             this.TXTName.Text = _str.Name;
             // Any error from the stored picture is ignored, and the picture box stays empty.
             try

@@ -8,7 +8,7 @@ Public Class NumberFormat
     ''' <summary>
     ''' The setter discards its value. The getter always reads the current culture.
     ''' </summary>
-    Public Shared Property NumberGroupingFormat() As String
+    Public Shared Property NumberGroupSeparator() As String
         Get
             Return NumberFormatInfo.CurrentInfo.NumberGroupSeparator
 
@@ -20,7 +20,7 @@ Public Class NumberFormat
     ''' <summary>
     ''' This returns the currency decimal separator, not the number one.
     ''' </summary>
-    Public Shared Property DecimalSeprator() As String
+    Public Shared Property DecimalSeparator() As String
 
         Get
             Return NumberFormatInfo.CurrentInfo.CurrencyDecimalSeparator.ToString

@@ -48,7 +48,7 @@ Namespace Settings
         Public Shared Bahre As Double
     End Class
 
-    ''' <summary>The host's calculator is CheckPrint's (007): Calc.show opens it.</summary>
+    ''' <summary>The host's calculator is CheckPrint's: Calc.show opens it.</summary>
     Public Class Calc
         Inherits CheckPrint.Calc
     End Class

@@ -193,7 +193,7 @@ public class MainWindowTests : FreshDatabase
             Assert.DoesNotContain(panels, p => p.Visible);
             Assert.True(Find<UCMain>(main, "ucMain1").Visible);
 
-            // The side bar's form buttons: print opens 003's FRMSelect of the button's type, design its FRMDesignChMain.
+            // The side bar's form buttons: print opens CheckRPT's FRMSelect of the button's type, design its FRMDesignChMain.
             Control sideBar = Find<DevComponents.DotNetBar.SideBar>(main, "sideBar1");
             string[][] forms = { new[] { "چــــــاپ", "چاپ فرم واگذاری چک", "FRMSelect FormVagozari" }, new[] { "چــــــاپ", "چاپ فرم برداشت نقدی", "FRMSelect FormBardasht" },
                 new[] { "چــــــاپ", "چاپ فرم واریز نقدی", "FRMSelect FormVariz" }, new[] { "طراحی", "طراحی فرم واگذاری چک", "FRMDesignChMain" },

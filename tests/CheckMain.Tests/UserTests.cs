@@ -11,14 +11,14 @@ public class UserTests : FreshDatabase
         Assert.True(user.CheckInfo(1, "123"));
         Assert.False(user.CheckInfo(1, "124"));
         Assert.Equal(2, user.CodeNext());
-        Assert.False(ClsUser.RepeatCode(1));
-        Assert.True(ClsUser.RepeatCode(2));
+        Assert.False(ClsUser.IsCodeFree(1));
+        Assert.True(ClsUser.IsCodeFree(2));
 
         new ClsUser { NameUser = "حسابدار", PassUser = "رمز", Code = user.CodeNext(), Statuse = true }.Save();
         ClsUser saved = new ClsUser(2);
         Assert.Equal(new object[] { "حسابدار", 2 }, new object[] { saved.NameUser, saved.Code });
         Assert.True(user.CheckInfo(2, "رمز"));
-        Assert.False(ClsUser.RepeatCode(2));
+        Assert.False(ClsUser.IsCodeFree(2));
         saved.Delete(2);
         Assert.Equal(0, new ClsUser(2).ID);
     }

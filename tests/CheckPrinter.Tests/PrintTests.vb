@@ -99,7 +99,7 @@ Public Class PrintTests
 
     <Fact>
     Public Sub EachListAndPaperGetsItsOwnLayout()
-        ' CheckList and CheckSHList (001's lists) print on the CheckM and CheckSH layouts.
+        ' CheckList and CheckSHList (Check's lists) print on the CheckM and CheckSH layouts.
         For Each Type As STIType In {STIType.Check, STIType.CheckM, STIType.CheckSH}
             For Each Paper As Printcls.ENPrinterType In [Enum].GetValues(GetType(Printcls.ENPrinterType))
                 Dim Gen As New ReportGenerator(Type, Paper, ReceivedCheques())

@@ -159,7 +159,7 @@ namespace CheckMain.FORMS.Checks
                 MessageBox.Show(ee.Message, "پیغام سیستم");
             }
         }
-        private void checkBoxX1_CheckedChanged(object sender, EventArgs e)
+        private void ChbSarresid_CheckedChanged(object sender, EventArgs e)
         {
             StateRBTN();
         }
@@ -450,7 +450,7 @@ namespace CheckMain.FORMS.Checks
             this.TXTMablagh.ShowToolTipText = true;
             this.TXTMablagh.Size = new System.Drawing.Size(230, 21);
             this.TXTMablagh.TabIndex = 3;
-            this.TXTMablagh.TootTipDelay = 1000;
+            this.TXTMablagh.ToolTipDelay = 1000;
             this.TXTMablagh.Value = "";
             this.TXTMablagh.Enter += new System.EventHandler(this.farsiDate1_Enter_1);
             this.TXTMablagh.Leave += new System.EventHandler(this.farsiDate1_Leave_1);
@@ -493,7 +493,7 @@ namespace CheckMain.FORMS.Checks
             this.ChbSarresid.Style = DevComponents.DotNetBar.eDotNetBarStyle.Windows7;
             this.ChbSarresid.TabIndex = 0;
             this.ChbSarresid.Text = "سررسید";
-            this.ChbSarresid.CheckedChanged += new System.EventHandler(this.checkBoxX1_CheckedChanged);
+            this.ChbSarresid.CheckedChanged += new System.EventHandler(this.ChbSarresid_CheckedChanged);
             // farsiDate1
             this.farsiDate1.AllowNull = false;
             this.farsiDate1.Anchor = ((System.Windows.Forms.AnchorStyles)((System.Windows.Forms.AnchorStyles.Top | System.Windows.Forms.AnchorStyles.Right)));
@@ -509,7 +509,7 @@ namespace CheckMain.FORMS.Checks
             this.farsiDate1.TabIndex = 3;
             this.farsiDate1.Text = "1391/05/14";
             this.farsiDate1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center;
-            this.farsiDate1.TootTipDelay = 500;
+            this.farsiDate1.ToolTipDelay = 500;
             this.farsiDate1.year = ((short)(1391));
             this.farsiDate1.Leave += new System.EventHandler(this.farsiDate1_Leave_1);
             this.farsiDate1.Enter += new System.EventHandler(this.farsiDate1_Enter_1);

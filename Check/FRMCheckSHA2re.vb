@@ -2,7 +2,7 @@
 ''' An issued cheque of the opening balance: New() adds one, New(ID) edits it. OK saves through
 ''' CLSCheckSHA2re and closes with OK.
 ''' </summary>
-Public Class FRMChechSHA2re
+Public Class FRMCheckSHA2re
     Private _ID As Integer = 0
     Private _Status As ENCheckSH = ENCheckSH.Pardakhtani
 
@@ -19,7 +19,7 @@ Public Class FRMChechSHA2re
         _ID = ID
     End Sub
 
-    Private Sub FRMChechSHA2re_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FRMCheckSHA2re_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Dim CN As New SqlClient.SqlConnection(Settings.APPSettings.DefaultCN)
             Dim DA As New SqlClient.SqlDataAdapter("[sp_Bank_hesab_SelectAll]", CN)

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class FrmCheckStykeSelector
+Partial Class FrmCheckStyleSelector
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -157,7 +157,7 @@ Partial Class FrmCheckStykeSelector
         Me.GroupBox1.TabIndex = 5
         Me.GroupBox1.TabStop = False
         '
-        'FrmCheckStykeSelector
+        'FrmCheckStyleSelector
         '
         Me.AcceptButton = Me.BTNPrint
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
@@ -173,7 +173,7 @@ Partial Class FrmCheckStykeSelector
         Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.Name = "FrmCheckStykeSelector"
+        Me.Name = "FrmCheckStyleSelector"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

@@ -1,4 +1,4 @@
-Public Class FrmCheckStykeSelectorTests
+Public Class FrmCheckStyleSelectorTests
     Inherits FirstRun
 
     ''' <summary>
@@ -13,7 +13,7 @@ Public Class FrmCheckStykeSelectorTests
         Saved.CheckTemplate(0).RPT = "layout"
         Saved.WriteXml(Path.Combine(Application.StartupPath, "CheckPrint.Data"))
 
-        Using Frm As New FrmCheckStykeSelector()
+        Using Frm As New FrmCheckStyleSelector()
             Frm.Show()
             Dim Grid As DataGridView = CType(Frm.Controls.Find("DGrid", True)(0), DataGridView)
             Assert.Equal(1, Grid.RowCount)

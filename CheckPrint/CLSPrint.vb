@@ -1,5 +1,5 @@
 Imports System.IO
-Public Class CLSPrit
+Public Class CLSPrint
     Public Sub New(ByVal DateM As Date, ByVal Price As Decimal, ByVal DarVajh As String, ByVal rpt As Stimulsoft.Report.StiReport)
         _DateM = DateM
         _Price = Price
@@ -49,7 +49,7 @@ Public Class CLSPrit
     ''' Builds a single-row table. The table, column and data source names are what templates bind
     ''' to, so renaming them breaks existing templates.
     ''' </summary>
-    Private Sub SerReportData()
+    Private Sub SetReportData()
         _ds = New DataSet
 
         _ds.Tables.Add("داده های چک")
@@ -68,13 +68,13 @@ Public Class CLSPrit
         _rpt.RegData("منبع داده ها", _ds)
     End Sub
     Public Sub Print2Printer()
-        SerReportData()
+        SetReportData()
         _rpt.Print(False, 1)
         ' The payee is stored only after printing returns without an exception.
         DAL.AddDarVajhe(_DarVajh)
     End Sub
     Public Sub PrintPreview()
-        SerReportData()
+        SetReportData()
         _rpt.Show(True)
         DAL.AddDarVajhe(_DarVajh)
     End Sub
@@ -83,7 +83,7 @@ Public Class CLSPrit
     ''' records the payee.
     ''' </summary>
     Public Sub Design()
-        SerReportData()
+        SetReportData()
         _rpt.Save(Temp)
         _rpt.Design()
     End Sub

@@ -6,7 +6,7 @@ Imports Stimulsoft.Report
 ''' Binds a loaded report to a dataset; every action registers the data first, so the report always
 ''' sees the current _ds.
 ''' </summary>
-Public Class CLSPrit
+Public Class CLSPrint
 #Region "Constructor"
     Public Sub New(ByVal RPT As StiReport, ByVal DS As DS)
         _rpt = RPT

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class FRMChechSHA2re
+Partial Class FRMCheckSHA2re
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -184,7 +184,7 @@ Partial Class FRMChechSHA2re
         Me.BTNCancel.UseVisualStyleBackColor = True
         Me.BTNCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         '
-        'FRMChechSHA2re
+        'FRMCheckSHA2re
         '
         Me.AcceptButton = Me.BTNOK
         Me.CancelButton = Me.BTNCancel
@@ -210,7 +210,7 @@ Partial Class FRMChechSHA2re
         Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.Name = "FRMChechSHA2re"
+        Me.Name = "FRMCheckSHA2re"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent

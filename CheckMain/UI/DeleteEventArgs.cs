@@ -5,10 +5,10 @@ namespace CheckMain.UI
     /// <summary>
     /// Event data for a delete notification, carrying the record's read-only ID.
     /// </summary>
-    internal class DeleteEventarg : EventArgs
+    internal class DeleteEventArgs : EventArgs
     {
         int _ID;
-        public DeleteEventarg(int ID)
+        public DeleteEventArgs(int ID)
         {
                 _ID = ID;
         }

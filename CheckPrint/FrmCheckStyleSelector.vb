@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 
-Public Class FrmCheckStykeSelector
+Public Class FrmCheckStyleSelector
 
 #Region "Default Constructor"
     Public Sub New()
@@ -44,7 +44,7 @@ Public Class FrmCheckStykeSelector
 #End Region
 
 #Region "Events"
-    Private Sub FrmCheckStykeSelector_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub FrmCheckStyleSelector_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
 
             Case Keys.Escape
@@ -70,7 +70,7 @@ Public Class FrmCheckStykeSelector
        
     End Sub
 
-    Private Sub FrmCheckStykeSelector_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmCheckStyleSelector_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         With New DAL
             .Reset()
         End With

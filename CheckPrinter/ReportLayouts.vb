@@ -153,14 +153,14 @@ Public Class CheckSH
             Case ENPrinterType.RecieptPrinter8cm
                 Return CheckSH_8cm(sti)
             Case Else
-                Return CheckُSH_A4(sti)
+                Return CheckSH_A4(sti)
         End Select
 
     End Function
 
 #End Region
 
-    Public Shared Function CheckُSH_A4(ByVal sti As Stimulsoft.Report.StiReport) As Stimulsoft.Report.StiReport
+    Public Shared Function CheckSH_A4(ByVal sti As Stimulsoft.Report.StiReport) As Stimulsoft.Report.StiReport
         Dim filePath1 As String = ReportPath.ReportPathName + "\" + FolderName + "\CheckSH_A4.mrt"
         If Not File.Exists(filePath1) Then
             File.WriteAllBytes(filePath1, My.Resources.CheckSH_A4)
