@@ -169,13 +169,12 @@ Partial Public Class FRMCheck
             Case Keys.F12
                 Settings.Calc.show()
         End Select
-        ' Key codes 65-90 are the letters A-Z, 48-57 the top-row digits and 96-105 the numpad
-        ' digits. Typing these anywhere except DGCheckM or the date fields sends focus to the
-        ' TXTCheckMSearch box.
-        If ((e.KeyCode >= 65) And (e.KeyCode <= 90)) _
+        ' Letters, top-row digits and numpad digits typed anywhere except DGCheckM or the date
+        ' fields send focus to the TXTCheckMSearch box.
+        If ((e.KeyCode >= Keys.A) And (e.KeyCode <= Keys.Z)) _
     Or (e.KeyCode = Keys.OemSemicolon) _
-    Or ((e.KeyCode >= 48) And (e.KeyCode <= 57)) _
-    Or ((e.KeyCode >= 96) And (e.KeyCode <= 105)) _
+    Or ((e.KeyCode >= Keys.D0) And (e.KeyCode <= Keys.D9)) _
+    Or ((e.KeyCode >= Keys.NumPad0) And (e.KeyCode <= Keys.NumPad9)) _
     Or (e.KeyCode = Keys.OemCloseBrackets) _
     Or (e.KeyCode = Keys.Oemcomma) _
     Or (e.KeyCode = Keys.OemOpenBrackets) _

@@ -102,8 +102,8 @@ Public Class CLSCalendar
                 dateS = dateS & "0" & mCalendar.GetDayOfMonth(miladi).ToString
             End If
             Y = mCalendar.GetYear(miladi)
-            M = CInt(mCalendar.GetMonth(miladi))
-            D = CInt(mCalendar.GetDayOfMonth(miladi))
+            M = mCalendar.GetMonth(miladi)
+            D = mCalendar.GetDayOfMonth(miladi)
 
             Return dateS
         Catch ex As Exception
@@ -138,29 +138,29 @@ Public Class CLSCalendar
 
             dateS = dateS + " " + New CLSAdad().Adad(mCalendar.GetDayOfMonth(DatePar)) + " "
             Select Case mCalendar.GetMonth(DatePar)
-                Case 1
+                Case enMonth.Farvardin
                     dateS = dateS + "فروردين"
-                Case 2
+                Case enMonth.Ordibehesht
                     dateS = dateS + "ارديبهشت"
-                Case 3
+                Case enMonth.Khordad
                     dateS = dateS + "خرداد"
-                Case 4
+                Case enMonth.Tir
                     dateS = dateS + "تير"
-                Case 5
+                Case enMonth.Mordad
                     dateS = dateS + "مرداد"
-                Case 6
+                Case enMonth.Shahrivar
                     dateS = dateS + "شهريور"
-                Case 7
+                Case enMonth.Mehr
                     dateS = dateS + "مهر"
-                Case 8
+                Case enMonth.Aban
                     dateS = dateS + "آبان"
-                Case 9
+                Case enMonth.Azar
                     dateS = dateS + "آذر"
-                Case 10
+                Case enMonth.Dey
                     dateS = dateS + "دي"
-                Case 11
+                Case enMonth.Bahman
                     dateS = dateS + "بهمن"
-                Case 12
+                Case enMonth.Esfand
                     dateS = dateS + "اسفند"
             End Select
             dateS = dateS & " " & mCalendar.GetYear(DatePar)
