@@ -31,7 +31,7 @@ Partial Public Class FRMCheck
         Dim f As New Bank.FRMBankHesabInherited
         If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim Result = CLSCheckM.VagozarKardan(CheckMGetSelectedList, f.ID)
-            If Result.ToString Then
+            If Result Then
                 ' Printing runs before UpdateCheckM, and the selection is read from the grid again
                 ' at this point. The rows the user ticked must therefore still be in place when
                 ' this line runs.
@@ -413,7 +413,6 @@ Partial Public Class FRMCheck
         Dim View As New DataView(DS.VCheckSH)
         View.Sort = VCheckSHBindingSource.Sort
         View.RowFilter = VCheckSHBindingSource.Filter
-        View.Sort = VCheckSHBindingSource.Sort
 
         Dim rpt As New Print.ReportGenerator(Print.STIType.CheckSHList)
         rpt.AddView(View)

@@ -98,7 +98,6 @@ Public Class FRMDasteCheckMain
             Filtr = "BankID=" + CMBBank.SelectedValue.ToString
 
             If CBSaderNashode.Checked = True And CBSaderShode.Checked = True Then
-                Filtr = Filtr
             Else
                 If CBSaderNashode.Checked = True Then
                     Filtr += " and SaderShode='False'"

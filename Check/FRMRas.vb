@@ -71,10 +71,10 @@ Public Class FRMRas
         LBLRasDay.Text = BCLSRas.Days.ToString & " روز"
         LBLRasMonth.Text = BCLSRas.Month.ToString & " ماه "
         ' Monthly interest is the rate percent of the total, e.g. 2% of 1,000,000 is 20,000.
-        LBLBahreMonth.Text = Format(Math.Round(CDec(BahreZarib * CDec(BCLSRas.TotalSum) / 100), 0), "N0") & " ریال "
+        LBLBahreMonth.Text = Format(Math.Round(CDec(BahreZarib * BCLSRas.TotalSum / 100), 0), "N0") & " ریال "
         ' Total interest scales the monthly rate by Days/30, e.g. 2% for 45 days on 1,000,000
         ' gives 2*45/30 = 3%, so 30,000.
-        LBLBahreTotal.Text = Format(Math.Round(CDec(((BahreZarib * BCLSRas.Days) / 30) * CDec(BCLSRas.TotalSum) / 100), 0), "N0") & " ریال "
+        LBLBahreTotal.Text = Format(Math.Round(CDec(((BahreZarib * BCLSRas.Days) / 30) * BCLSRas.TotalSum / 100), 0), "N0") & " ریال "
 
     End Sub
 

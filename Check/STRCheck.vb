@@ -225,7 +225,7 @@ Public Structure STRCheck
         Get
             ' For example, Number "1234", due date "1402/05/10" and BankName "ملی" give "چک
             ' دریافتی شماره 1234- مورخه 1402/05/10- بانک ملی".
-            Return "چک دریافتی شماره " & Number.ToString & "- مورخه " & DateSarresidSH & "- بانک " & BankName
+            Return "چک دریافتی شماره " & Number & "- مورخه " & DateSarresidSH & "- بانک " & BankName
         End Get
     End Property
 End Structure

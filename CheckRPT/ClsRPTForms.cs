@@ -64,7 +64,7 @@ namespace CheckRPT
         }
         public byte[] Pic
         {
-            set { _pic = (byte[])value; }
+            set { _pic = value; }
             get { return _pic; }
         }
         /// <summary>
@@ -75,11 +75,7 @@ namespace CheckRPT
         {
             get
             {
-                MemoryStream ms = null;
-                Image img = null;
-                ms = new MemoryStream(this.Pic);
-                img = Image.FromStream(ms);
-                return img;
+                return Image.FromStream(new MemoryStream(this.Pic));
             }
         }
         public TypeForm Type
@@ -265,7 +261,6 @@ namespace CheckRPT
         }
         public static DataView GetTypeN(string Name, int Type)
         {
-            DS ds = new DS();
             DataView res = new DataView(DS.CheckTemplate);
             // Single quotes in Name are doubled so the name stays one string literal in the filter
             // expression; a null Name matches only an empty name.
@@ -274,7 +269,6 @@ namespace CheckRPT
         }
         public static DataView GetType(int Type)
         {
-            DS ds = new DS();
             DataView res = new DataView(DS.CheckTemplate);
             res.RowFilter = "Type=" + Type;
             return res;

@@ -284,9 +284,7 @@ namespace CheckMain.Bussinesse
                 return 1;
             else
             {
-                // Runs the query a second time instead of parsing Max.
-                int ID = int.Parse(Comm.ExecuteScalar().ToString());
-                return ID;
+                return int.Parse(Max);
             }
         }
         /// <summary>

@@ -420,8 +420,7 @@ namespace CheckMain.Bussinesse
             }
             else
             {
-                int maxid = int.Parse(cmd.ExecuteScalar().ToString());
-                return maxid;
+                return int.Parse(cmd.ExecuteScalar().ToString());
             }
         }
 

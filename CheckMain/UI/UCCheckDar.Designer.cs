@@ -233,9 +233,9 @@ public class UCCheckDar : UserControl
                     SumCheckAmount += (decimal)DGridDaryaftani[Price.Index, i].Value;
                 }
             }
-            LBLCountALL.Text = Calendar.CLSAdad.Adad(Convert.ToDouble(DGridDaryaftani.RowCount)) + " فقره ";
+            LBLCountALL.Text = Calendar.CLSAdad.Adad(DGridDaryaftani.RowCount) + " فقره ";
             LBLPriceAll.Text = SumAmount.ToString("N0") + " ریال";
-            LBLCountSelect.Text = Calendar.CLSAdad.Adad(Convert.ToDouble(checkCount)) + " فقره ";
+            LBLCountSelect.Text = Calendar.CLSAdad.Adad(checkCount) + " فقره ";
             LBLPriceSelect.Text = SumCheckAmount.ToString("N0") + " ریال";
         }
 

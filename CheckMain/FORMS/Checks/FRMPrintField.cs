@@ -68,7 +68,7 @@ namespace CheckMain.FORMS.Checks
             _cls.MiladiDate = CurrencyTextBox.CLSCalendar.ShamsiToMiladi(farsiDate1.Text);
             // Converts the parsed Gregorian date back to Shamsi, so TxtDate holds the date in the
             // converter's own format rather than the raw typed text.
-            _cls.TxtDate = new Calendar.CLSCalendar().Miladi2ShamsiFarsi(_cls.MiladiDate).ToString();
+            _cls.TxtDate = new Calendar.CLSCalendar().Miladi2ShamsiFarsi(_cls.MiladiDate);
             // Parsed only when ChbMablagh is checked. TXTMablagh allows empty text, so an empty
             // or non-numeric amount throws here and Save is skipped.
             if (ChbMablagh.Checked)
