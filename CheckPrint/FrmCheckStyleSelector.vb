@@ -99,7 +99,6 @@ Public Class FrmCheckStyleSelector
         ' The ID comes from the hidden column because sorting by name and filtering make the grid
         ' row index differ from the table's row order.
         Dim TempID As Integer = CInt(DGrid(Me.DGID.Index, Me.DGrid.CurrentRow.Index).Value)
-        v = New CheckPrint.STRCheckPrint
         v = CheckPrint.DAL.getInfo(TempID)
         Dim R As New Stimulsoft.Report.StiReport
 

@@ -23,10 +23,9 @@ namespace CheckRPT
                 _ds.CheckInfo.AddCheckInfoRow(item.CheckNO, item.DateSaresidSH, item.HesabNO, item.NameBank, item.CodeBank,item.ShobeBank,item.Price);
             }
             _ds.BankInfo.AddBankInfoRow(Header.HesabNO, Header.TypeHesab, Header.NameDarande, Header.NameShobe, Header.CodeShobe, Header.DateVagozar, Header.NameVagozar, Header.Mob, Header.CodeMeli, Header.ZIP);
-            ClsRPTForms clsform = new ClsRPTForms();
             // An unknown FormID shows a message and returns an empty template, so LoadFromString
             // receives an empty string.
-            clsform = ClsRPTForms.getInfo(FormID);
+            ClsRPTForms clsform = ClsRPTForms.getInfo(FormID);
             _rpt.LoadFromString(clsform.RPT);
         }
         /// <summary>
@@ -46,7 +45,7 @@ namespace CheckRPT
             p.PrintPreview();
             return true;
         }
-        public bool Printn()
+        public bool Print()
         {
             var p = new CLSPrint(_rpt, _ds);
             p.Print2Printer();

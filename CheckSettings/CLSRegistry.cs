@@ -26,9 +26,7 @@ namespace CheckSettings
         {
             try
             {
-                string VAR = "";
-
-                VAR  = (string)Registry.GetValue(@"HKEY_CURRENT_USER\" + @"Software\" + @"Daldaro\" + @"CheckPrint"+DLL.ToUpperInvariant(), Key, "");
+                string VAR = (string)Registry.GetValue(@"HKEY_CURRENT_USER\" + @"Software\" + @"Daldaro\" + @"CheckPrint"+DLL.ToUpperInvariant(), Key, "");
 
                 // GetValue returns null when the key itself does not exist.
                 if(VAR == null)

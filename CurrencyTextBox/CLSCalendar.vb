@@ -136,7 +136,7 @@ Public Class CLSCalendar
             End Select
             Dim mCalendar As PersianCalendar = New PersianCalendar
 
-            dateS = dateS + " " + New CLSAdad().Adad(mCalendar.GetDayOfMonth(DatePar)) + " "
+            dateS = dateS + " " + CLSAdad.Adad(mCalendar.GetDayOfMonth(DatePar)) + " "
             Select Case mCalendar.GetMonth(DatePar)
                 Case enMonth.Farvardin
                     dateS = dateS + "فروردين"

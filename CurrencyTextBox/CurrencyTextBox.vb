@@ -420,11 +420,9 @@ Public Class CurrencyTextBox
             Case ENShowHorofi.Adadi
                 ToolTipText = Val(Value)
             Case ENShowHorofi.Horofi
-                Dim T As New CLSAdad
-                ToolTipText = T.Adad(Val(Value))
+                ToolTipText = CLSAdad.Adad(Val(Value))
             Case ENShowHorofi.HorofiBaRial
-                Dim T As New CLSAdad
-                ToolTipText = T.Adad(Val(Value)) & " ريال"
+                ToolTipText = CLSAdad.Adad(Val(Value)) & " ريال"
             Case Else
                 ToolTipText = ""
         End Select

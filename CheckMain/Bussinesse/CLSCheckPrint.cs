@@ -192,42 +192,42 @@ namespace CheckMain.Bussinesse
             OleDbCommand Comm = new OleDbCommand("Select * from CheckPrint where ID=@ID", CheckSettings.Connection.OLEDBCN());
             Comm.Parameters.AddWithValue("@ID", ID);
             OleDbDataAdapter DA = new OleDbDataAdapter(Comm);
-            DS K = new DS();
-            DA.Fill(K.CheckPrint );
-            if (K.CheckPrint.Count > 0)
+            DS ds = new DS();
+            DA.Fill(ds.CheckPrint );
+            if (ds.CheckPrint.Count > 0)
             {
-                _ID = K.CheckPrint[0].ID;
+                _ID = ds.CheckPrint[0].ID;
                 // A NULL column is skipped, so the field keeps its initial value: "" for the
                 // strings and images, 0 for the numbers.
-                if (!K.CheckPrint[0].IsNameNull())
-                    Name = K.CheckPrint[0].Name;
-                if (!K.CheckPrint[0].IsHNull())
-                    H = K.CheckPrint[0].H;
-                if (!K.CheckPrint[0].IsWNull())
-                    W = K.CheckPrint[0].W;
-                if (!K.CheckPrint[0].IsIMG1Null())
-                    Image1 = K.CheckPrint[0].IMG1;
-                if (!K.CheckPrint[0].IsIMG2Null())
-                    Image2 = K.CheckPrint[0].IMG2;
-                if (!K.CheckPrint[0].IsDateNumberIDNull())
-                    DateNumberID = K.CheckPrint[0].DateNumberID;
-                if (!K.CheckPrint[0].IsDateTextIDNull())
-                    DateTextID = K.CheckPrint[0].DateTextID;
-                if (!K.CheckPrint[0].IsPriceNumberIDNull())
-                    PriceNumberID = K.CheckPrint[0].PriceNumberID;
+                if (!ds.CheckPrint[0].IsNameNull())
+                    Name = ds.CheckPrint[0].Name;
+                if (!ds.CheckPrint[0].IsHNull())
+                    H = ds.CheckPrint[0].H;
+                if (!ds.CheckPrint[0].IsWNull())
+                    W = ds.CheckPrint[0].W;
+                if (!ds.CheckPrint[0].IsIMG1Null())
+                    Image1 = ds.CheckPrint[0].IMG1;
+                if (!ds.CheckPrint[0].IsIMG2Null())
+                    Image2 = ds.CheckPrint[0].IMG2;
+                if (!ds.CheckPrint[0].IsDateNumberIDNull())
+                    DateNumberID = ds.CheckPrint[0].DateNumberID;
+                if (!ds.CheckPrint[0].IsDateTextIDNull())
+                    DateTextID = ds.CheckPrint[0].DateTextID;
+                if (!ds.CheckPrint[0].IsPriceNumberIDNull())
+                    PriceNumberID = ds.CheckPrint[0].PriceNumberID;
                 // The property names differ from the column names: PriceHorofID maps to
                 // PriceTextID, MokhatabID to DarVajheID and FaghedePNID to FaghedPoshtNevisiID.
                 // Save uses the same mapping.
-                if (!K.CheckPrint[0].IsPriceTextIDNull())
-                    PriceHorofID = K.CheckPrint[0].PriceTextID;
-                if (!K.CheckPrint[0].IsPricePerferajIDNull())
-                    PricePerferajID = K.CheckPrint[0].PricePerferajID;
-                if (!K.CheckPrint[0].IsDarVajheIDNull())
-                    MokhatabID = K.CheckPrint[0].DarVajheID;
-                if (!K.CheckPrint[0].IsFaghedPoshtNevisiIDNull())
-                    FaghedePNID = K.CheckPrint[0].FaghedPoshtNevisiID;
-                if (!K.CheckPrint[0].IsPathImageNull())
-                    PathImage = K.CheckPrint[0].PathImage;
+                if (!ds.CheckPrint[0].IsPriceTextIDNull())
+                    PriceHorofID = ds.CheckPrint[0].PriceTextID;
+                if (!ds.CheckPrint[0].IsPricePerferajIDNull())
+                    PricePerferajID = ds.CheckPrint[0].PricePerferajID;
+                if (!ds.CheckPrint[0].IsDarVajheIDNull())
+                    MokhatabID = ds.CheckPrint[0].DarVajheID;
+                if (!ds.CheckPrint[0].IsFaghedPoshtNevisiIDNull())
+                    FaghedePNID = ds.CheckPrint[0].FaghedPoshtNevisiID;
+                if (!ds.CheckPrint[0].IsPathImageNull())
+                    PathImage = ds.CheckPrint[0].PathImage;
               }
             return true;
         }

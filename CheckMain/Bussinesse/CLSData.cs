@@ -22,8 +22,8 @@ namespace CheckMain.Bussinesse
                 CLSData.GlobalDS.PhoneBookGRP.Clear();
                 // Only rows whose ST flag is true are loaded. Fill opens the connection if it is
                 // closed and closes it again afterwards.
-                System.Data.OleDb.OleDbDataAdapter command = new System.Data.OleDb.OleDbDataAdapter("select * from PhonebookGRP where ["+"ST"+"]=true", CheckSettings.Connection.OLEDBCN());
-                command.Fill(CLSData.GlobalDS.PhoneBookGRP);
+                System.Data.OleDb.OleDbDataAdapter adapter = new System.Data.OleDb.OleDbDataAdapter("select * from PhonebookGRP where ["+"ST"+"]=true", CheckSettings.Connection.OLEDBCN());
+                adapter.Fill(CLSData.GlobalDS.PhoneBookGRP);
                 return;
             }
             catch (Exception exception)
@@ -39,8 +39,8 @@ namespace CheckMain.Bussinesse
             try
             {
                 CLSData.GlobalDS.PhoneBook.Clear();
-                System.Data.OleDb.OleDbDataAdapter command = new System.Data.OleDb.OleDbDataAdapter("select * from PhoneBook where ["+"ST"+"]=true", CheckSettings.Connection.OLEDBCN());
-                command.Fill(CLSData.GlobalDS.PhoneBook);
+                System.Data.OleDb.OleDbDataAdapter adapter = new System.Data.OleDb.OleDbDataAdapter("select * from PhoneBook where ["+"ST"+"]=true", CheckSettings.Connection.OLEDBCN());
+                adapter.Fill(CLSData.GlobalDS.PhoneBook);
                 return;
             }
             catch (Exception exception)
@@ -55,8 +55,8 @@ namespace CheckMain.Bussinesse
             try
             {
                 CLSData.GlobalDS.PhoneBookTitle.Clear();
-                System.Data.OleDb.OleDbDataAdapter command = new System.Data.OleDb.OleDbDataAdapter("select * from PhoneBookTitle where ["+"ST"+"]=true", CheckSettings.Connection.OLEDBCN());
-                command.Fill(CLSData.GlobalDS.PhoneBookTitle);
+                System.Data.OleDb.OleDbDataAdapter adapter = new System.Data.OleDb.OleDbDataAdapter("select * from PhoneBookTitle where ["+"ST"+"]=true", CheckSettings.Connection.OLEDBCN());
+                adapter.Fill(CLSData.GlobalDS.PhoneBookTitle);
                 return;
             }
             catch (Exception exception)
@@ -70,8 +70,8 @@ namespace CheckMain.Bussinesse
             try
             {
                 CLSData.GlobalDS.Bank.Clear();
-                System.Data.OleDb.OleDbDataAdapter command = new System.Data.OleDb.OleDbDataAdapter("select * from Bank where ["+"ST"+"]=true", CheckSettings.Connection.OLEDBCN());
-                command.Fill(CLSData.GlobalDS.Bank);
+                System.Data.OleDb.OleDbDataAdapter adapter = new System.Data.OleDb.OleDbDataAdapter("select * from Bank where ["+"ST"+"]=true", CheckSettings.Connection.OLEDBCN());
+                adapter.Fill(CLSData.GlobalDS.Bank);
                 return;
             }
             catch (Exception exception)
@@ -86,8 +86,8 @@ namespace CheckMain.Bussinesse
             {
                 CLSData.GlobalDS.BankSuggest.Clear();
                 // There is no ST filter here, so every row is loaded.
-                System.Data.OleDb.OleDbDataAdapter command = new System.Data.OleDb.OleDbDataAdapter("select * from BankSuggest", CheckSettings.Connection.OLEDBCN());
-                command.Fill(CLSData.GlobalDS.BankSuggest);
+                System.Data.OleDb.OleDbDataAdapter adapter = new System.Data.OleDb.OleDbDataAdapter("select * from BankSuggest", CheckSettings.Connection.OLEDBCN());
+                adapter.Fill(CLSData.GlobalDS.BankSuggest);
                 return;
             }
             catch (Exception exception)
@@ -101,8 +101,8 @@ namespace CheckMain.Bussinesse
             try
             {
                 CLSData.GlobalDS.CheckPrint.Clear();
-                System.Data.OleDb.OleDbDataAdapter command = new System.Data.OleDb.OleDbDataAdapter("select * from CheckPrint", CheckSettings.Connection.OLEDBCN());
-                command.Fill(CLSData.GlobalDS.CheckPrint);
+                System.Data.OleDb.OleDbDataAdapter adapter = new System.Data.OleDb.OleDbDataAdapter("select * from CheckPrint", CheckSettings.Connection.OLEDBCN());
+                adapter.Fill(CLSData.GlobalDS.CheckPrint);
                 return;
             }
             catch (Exception exception)
@@ -120,11 +120,11 @@ namespace CheckMain.Bussinesse
         	try
             {
                 CLSData.GlobalDS.CheckPrint.Clear();
-                System.Data.OleDb.OleDbDataAdapter command = new System.Data.OleDb.OleDbDataAdapter("select * from CheckPrint where id=?", CheckSettings.Connection.OLEDBCN());
+                System.Data.OleDb.OleDbDataAdapter adapter = new System.Data.OleDb.OleDbDataAdapter("select * from CheckPrint where id=?", CheckSettings.Connection.OLEDBCN());
                 // OleDb binds parameters by position, so the placeholder name is ignored and the
                 // order of the Add calls must match the ? marks.
-                command.SelectCommand.Parameters.AddWithValue("?", ID);
-                command.Fill(CLSData.GlobalDS.CheckPrint);
+                adapter.SelectCommand.Parameters.AddWithValue("?", ID);
+                adapter.Fill(CLSData.GlobalDS.CheckPrint);
                 return;
             }
             catch (Exception exception)
@@ -138,8 +138,8 @@ namespace CheckMain.Bussinesse
             try
             {
                 CLSData.GlobalDS.Property.Clear();
-                System.Data.OleDb.OleDbDataAdapter command = new System.Data.OleDb.OleDbDataAdapter("select * from Property", CheckSettings.Connection.OLEDBCN());
-                command.Fill(CLSData.GlobalDS.Property);
+                System.Data.OleDb.OleDbDataAdapter adapter = new System.Data.OleDb.OleDbDataAdapter("select * from Property", CheckSettings.Connection.OLEDBCN());
+                adapter.Fill(CLSData.GlobalDS.Property);
                 return;
             }
             catch (Exception exception)

@@ -110,7 +110,7 @@ namespace CheckRPT.Forms
             if (Preview)
                 ch.PrintPreview();
             else
-                ch.Printn();
+                ch.Print();
         }
 
         private void BTNPrint_Click(object sender, EventArgs e)

@@ -117,7 +117,7 @@ namespace CheckRPT.Tests
             Console.SetOut(output);
             try
             {
-                new ChVagozar(TwoCheques(), Header(), IdOf("فرم", TypeForm.FormVagozari)).Printn();
+                new ChVagozar(TwoCheques(), Header(), IdOf("فرم", TypeForm.FormVagozari)).Print();
             }
             finally
             {
