@@ -42,6 +42,13 @@ namespace CheckSettings
         {
             return new OleDbCommand(text, OLEDBCN());
         }
+        /// <summary>
+        /// The ID that the last insert on the shared connection gave its new row.
+        /// </summary>
+        public static int LastID()
+        {
+            return Convert.ToInt32(Cmd("Select @@IDENTITY").ExecuteScalar());
+        }
         public static string ConnectionString
         {
             get

@@ -1,4 +1,3 @@
-using System;
 using System.Data.OleDb;
 using CheckSettings;
 
@@ -140,9 +139,7 @@ namespace CheckMain.Bussinesse
                 _Command.CommandText = "Insert into Bank ([Name],[HesabNO],[Shobe],[FullName],[ADD],[Tel],[Tel2],[ST],[Description])";
                 _Command.CommandText += "values (@Name,@HesabNO,@Shobe,@FullName,@ADD,@Tel,@Tel2,@ST,@Description)";
                 _Command.ExecuteNonQuery();
-                _Command.Parameters.Clear();
-                _Command.CommandText = "Select @@IDENTITY";
-                _ID = Convert.ToInt32(_Command.ExecuteScalar());
+                _ID = CheckSettings.Connection.LastID();
             }
             else
             {

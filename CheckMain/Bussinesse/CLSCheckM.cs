@@ -528,9 +528,7 @@ namespace CheckMain.Bussinesse
                 c.CommandText = @"Insert into CheckM ([Number],[Price],[PardazandeID],[PardazandeName],[Bank],[ST],[STName],[VagozarID],[VagozarName],[VosolST],[GirandeID],[GirandeName],[SarresidM],[SarresidSH],[Bargasht],[PrintCount],[Amani],[Personal],[RecepDateM],[RecepDateSH],[HesabNO],[Description],[PoshtNomre],[Date2M],[Date2SH],[DateVosol],[DateVosolSH])";
                 c.CommandText += "values (@Number,@Price,@PardazandehID,@PardazandehName,@Bank,@ST,@STName,@VagozarID,@VagozarName,@VosolST,@GirandehID,@GirandehName,@SarresidM,@SarresidSH,@Bargasht,@PrintCount,@Amani,@Personal,@ReceptionDateM,@ReceptionDateSH,@HesabNO,@Description,@Poshtnomreh,@Date2M,@Date2SH,@DateVosol,@DateVosolSH)";
                 c.ExecuteNonQuery();
-                c.Parameters.Clear();
-                c.CommandText = "Select @@IDENTITY";
-                _ID = Convert.ToInt32(c.ExecuteScalar());
+                _ID = CheckSettings.Connection.LastID();
             }
             else
             {

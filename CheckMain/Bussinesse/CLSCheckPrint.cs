@@ -259,9 +259,7 @@ namespace CheckMain.Bussinesse
                 Comm.CommandText = "Insert into CheckPrint ([Name],[H],[W],[IMG1],[IMG2],[DateNumberID],[DateTextID],[PriceNumberID],[PriceTextID],[PricePerferajID],[DarVajheID],[FaghedPoshtNevisiID],[PathImage])";
                 Comm.CommandText += "values (@Name,@H,@W,@IMG1,@IMG2,@DateNumberID,@DateTextID,@PriceNumberID,@PriceTextID,@PricePerferajID,@DarVajheID,@FaghedPoshtNevisiID,@PathImage)";
                 Comm.ExecuteNonQuery();
-                Comm.Parameters.Clear();
-                Comm.CommandText = "Select @@IDENTITY";
-                _ID = Convert.ToInt32(Comm.ExecuteScalar());
+                _ID = CheckSettings.Connection.LastID();
             }
             else
             {

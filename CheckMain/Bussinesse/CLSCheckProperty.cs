@@ -1,4 +1,3 @@
-using System;
 using System.Linq;
 using CheckMain.Bussinesse;
 using System.Data.OleDb;
@@ -392,9 +391,7 @@ namespace CheckMain.Bussinesse
                 cmd.CommandText = "Insert into Property ([Name],[Height],[Width],[X],[Y],[Visible],[FontType],[FontSize],[FontU],[FontB],[FontI],[FontS],[TextDirection],[ForeColor],[BackColor],[BorderColor],[TypeBorder],[Rotate])";
                 cmd.CommandText += "values (@Name,@Height,@Width,@X,@Y,@Visible,@FontType,@FontSize,@FontU,@FontB,@FontI,@FontS,@TextDirection,@ForeColor,@BackColor,@BorderColor,@TypeBorder,@Rotate)";
                 cmd.ExecuteNonQuery();
-                cmd.Parameters.Clear();
-                cmd.CommandText = "Select @@IDENTITY";
-                _IDProperty = Convert.ToInt32(cmd.ExecuteScalar());
+                _IDProperty = CheckSettings.Connection.LastID();
                 return true;
             }
             else

@@ -330,9 +330,7 @@ namespace CheckMain.Bussinesse
                 cmd.CommandText = "Insert into CheckSH ([Number],[Price],[GirandeID],[GirandeName],[BankID],[BankName],[ST],[STName],[PardakhtDateM],[PardakhtDateSH],[Date2M],[Date2SH],[SarresidM],[SarresidSH],[PrintCount],[Description])";
                 cmd.CommandText += "values (@Number,@Price,@GirandeID,@GirandeName,@BankID,@BankName,@ST,@STName,@PardakhtDateM,@PardakhtDateSH,@Date2M,@Date2SH,@SarresidM,@SarresidSH,@PrintCount,@Description)";
                 cmd.ExecuteNonQuery();
-                cmd.Parameters.Clear();
-                cmd.CommandText = "Select @@IDENTITY";
-                _ID = Convert.ToInt32(cmd.ExecuteScalar());
+                _ID = CheckSettings.Connection.LastID();
             }
             else
             {

@@ -479,9 +479,7 @@ namespace CheckMain.Bussinesse
                 cmd.CommandText = "Insert into Phonebook ([Name],[Family],[FullName],[Title],[TitleID],[GRPID],[GRPName],[Tel1],[Tel2],[Tel3],[Tel4],[Mob1],[Mob2],[ADD1],[ADD2],[Zip],[Meli],[ST],[Description],[DateM])";
                 cmd.CommandText += "values (@Name,@Family,@FullName,@Title,@TitleID,@GRPID,@GRPName,@Tel1,@Tel2,@Tel3,@Tel4,@Mob1,@Mob2,@ADD1,@ADD2,@Zip,@Meli,@ST,@Description,@DateM)";
                 cmd.ExecuteNonQuery();
-                cmd.Parameters.Clear();
-                cmd.CommandText = "Select @@IDENTITY";
-                _ID = Convert.ToInt32(cmd.ExecuteScalar());
+                _ID = CheckSettings.Connection.LastID();
             }
             else
             {

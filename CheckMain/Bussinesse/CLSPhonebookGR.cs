@@ -1,4 +1,3 @@
-using System;
 using System.Linq;
 using System.Data.OleDb;
 using CheckMain.Forms;
@@ -74,9 +73,7 @@ namespace CheckMain.Bussinesse
                 cmd.CommandText = "Insert into PhoneBookGRP ([Name],[Parent],[ParentID],[ST],[Count],[Description])";
                 cmd.CommandText += "values (@Name,@Parent,@ParentID,@ST,@Count,@Description)";
                 cmd.ExecuteNonQuery();
-                cmd.Parameters.Clear();
-                cmd.CommandText = "Select @@IDENTITY";
-                _ID = Convert.ToInt32(cmd.ExecuteScalar());
+                _ID = CheckSettings.Connection.LastID();
             }
             else {
                 cmd.Parameters.AddWithValue("@ID", ID);

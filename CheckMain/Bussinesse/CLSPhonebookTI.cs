@@ -1,4 +1,3 @@
-using System;
 using System.Data.OleDb;
 
 
@@ -73,9 +72,7 @@ namespace CheckMain.Bussinesse
                 cmd.CommandText = "Insert into PhoneBookTitle ([Name],[ST],[Description])";
                 cmd.CommandText += "values (@Name,@ST,@Description)";
                 cmd.ExecuteNonQuery();
-                cmd.Parameters.Clear();
-                cmd.CommandText = "Select @@IDENTITY";
-                _ID = Convert.ToInt32(cmd.ExecuteScalar());
+                _ID = CheckSettings.Connection.LastID();
             }
             else
             {

@@ -63,9 +63,7 @@ namespace CheckMain.Bussinesse
                 cmd.CommandText = "Insert into Yaddasht([Title],[Text],[DateM],[DateSH],[YadavariDateM],[YadavariDateSH])";
                 cmd.CommandText += "values (@Title,@Text,@DateM,@DateSH,@YadavariDateM,@YadavariDateSH)";
                 cmd.ExecuteNonQuery();
-                cmd.Parameters.Clear();
-                cmd.CommandText = "Select @@IDENTITY";
-                _ID = Convert.ToInt32(cmd.ExecuteScalar());
+                _ID = CheckSettings.Connection.LastID();
             }
             else {
                 // Added last because @ID is the final placeholder in the Update.

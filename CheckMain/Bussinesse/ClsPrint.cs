@@ -258,9 +258,7 @@ namespace CheckMain.Bussinesse
                 myCmd.CommandText = "Insert into PrintCHeck([UserID],[BankID],[CheckPrintID],[PhoneBookID],[WeekDay],[ShamsiDate],[MiladiDate],[TxtDate],[TxtPriceCompelete],[TxtPriceRial],[TxtPriceToman],[NumPricePerferaj],[NumberPrice],[TxtFaghedPosht],[TxtDarvajhe],[DateVisible],[WeekDayVisible],[TxtFaghedPoshtVisible],[TxtDarVajheVisible],[TxtPriceVisible],[PerferajVisible])";
                 myCmd.CommandText += "values (@UserID,@BankID,@CheckPrintID,@PhoneBookID,@WeekDay,@ShamsiDate,@MiladiDate,@TxtDate,@TxtPriceCompelete,@TxtPriceRial,@TxtPriceToman,@NumPricePerferaj,@NumberPrice,@TxtFaghedPosht,@TxtDarvajhe,@DateVisible,@WeekDayVisible,@TxtFaghedPoshtVisible,@TxtDarVajheVisible,@TxtPriceVisible,@PerferajVisible)";
                 myCmd.ExecuteNonQuery();
-                myCmd.Parameters.Clear();
-                myCmd.CommandText = "Select @@IDENTITY";
-                _ID = Convert.ToInt32(myCmd.ExecuteScalar());
+                _ID = CheckSettings.Connection.LastID();
             }
             else
             {

@@ -101,9 +101,7 @@ namespace CheckMain.Bussinesse
                 cmd.CommandText = "Insert into UserCheck([NameUser],[PassUser],[Code],[ST],[Description])";
                 cmd.CommandText += "values (@NameUser,@PassUser,@Code,@ST,@Description)";
                 cmd.ExecuteNonQuery();
-                cmd.Parameters.Clear();
-                cmd.CommandText = "Select @@IDENTITY";
-                _ID = Convert.ToInt32(cmd.ExecuteScalar());
+                _ID = CheckSettings.Connection.LastID();
             }
             else
             {
