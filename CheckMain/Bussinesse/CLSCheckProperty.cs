@@ -411,13 +411,15 @@ namespace CheckMain.Bussinesse
         {
             OleDbCommand cmd = new OleDbCommand("", Connection.OLEDBCN());
             cmd.CommandText = "select Max (IDProperty) from [Property]";
-            if (cmd.ExecuteScalar().ToString() == "0" || cmd.ExecuteScalar().ToString() == "")
+            // On an empty table MAX returns DBNull, which ToString turns into "".
+            string max = cmd.ExecuteScalar().ToString();
+            if (max == "0" || max == "")
             {
                 return 0;
             }
             else
             {
-                return int.Parse(cmd.ExecuteScalar().ToString());
+                return int.Parse(max);
             }
         }
 
