@@ -52,6 +52,7 @@ Public Class CLSCheckChangeSHST
                 End If
             Next
             tr.Commit()
+            Cn.Close()
             Return True
 
         Catch Ex As Exception
@@ -98,6 +99,7 @@ Public Class CLSCheckChangeSHST
                 End If
             Next
             tr.Commit()
+            Cn.Close()
             Return True
 
         Catch Ex As Exception
@@ -150,6 +152,7 @@ Public Class CLSCheckChangeSHST
                 End If
             Next
             tr.Commit()
+            Cn.Close()
             Return True
 
         Catch Ex As Exception
@@ -194,6 +197,7 @@ Public Class CLSCheckChangeSHST
                 End If
             Next
             tr.Commit()
+            Cn.Close()
             Return True
 
         Catch Ex As Exception
@@ -231,6 +235,7 @@ Public Class CLSCheckChangeSHST
                 End If
             Next
             tr.Commit()
+            Cn.Close()
             Return True
 
         Catch Ex As Exception
@@ -267,6 +272,7 @@ Public Class CLSCheckChangeSHST
                 End If
             Next
             tr.Commit()
+            Cn.Close()
             Return True
 
         Catch Ex As Exception
