@@ -82,14 +82,17 @@ Public Class CLSDasteCheckOne
 
         cn.Open()
         Dim tr As SqlTransaction
-        tr = cn.BeginTransaction
-        result = Save(tr)
-        If result = True Then
-            tr.Commit()
-        Else
-            tr.Rollback()
-        End If
-        cn.Close()
+        Try
+            tr = cn.BeginTransaction
+            result = Save(tr)
+            If result = True Then
+                tr.Commit()
+            Else
+                tr.Rollback()
+            End If
+        Finally
+            cn.Close()
+        End Try
         Return result
     End Function
 
@@ -142,8 +145,11 @@ Public Class CLSDasteCheckOne
         cmd.Parameters.Add("@Number", SqlDbType.NVarChar).Value = CheckNumber.ToString
 
         cn.Open()
-        da.Fill(ds.DasteCheck) 'V2marja
-        cn.Close()
+        Try
+            da.Fill(ds.DasteCheck) 'V2marja
+        Finally
+            cn.Close()
+        End Try
 
         ' Only an exact single match fills the fields; zero or duplicate rows leave the current
         ' values untouched.
@@ -155,9 +161,9 @@ Public Class CLSDasteCheckOne
     End Sub
 
     Public Function Delete() As Boolean
+        Dim _CN As New SqlConnection(APPSettings.DefaultCN)
         Try
 
-            Dim _CN As New SqlConnection(APPSettings.DefaultCN)
             Dim _CMD As New SqlCommand("[sp_DasteCheck_DeleteRow]", _CN)
             _CMD.CommandType = CommandType.StoredProcedure
             _CMD.Parameters.Add("@Number", SqlDbType.NVarChar).Value = Me.Number.ToString
@@ -165,6 +171,7 @@ Public Class CLSDasteCheckOne
             _CMD.ExecuteNonQuery()
             _CN.Close()
         Catch ex As Exception
+            _CN.Close()
             MessageBox.Show("چک با سریال " & Me.Number.ToString & " حذف نشد .", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
             Return False
         End Try
