@@ -142,8 +142,8 @@ Partial Public Class FRMCheck
 
     Private Sub TCCheckSH_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TCCheckSH.SelectedIndexChanged
         ' The form is disabled while the filter and totals are rebuilt, then enabled again.
-        Me.Enabled = False
         DGCheckSH.Focus()
+        Me.Enabled = False
         ' On a status tab every row has the same status, so the status column is hidden.
         If TCCheckSH.SelectedIndex <> 0 Then
             CheckSHStatuse.Visible = False
@@ -249,7 +249,7 @@ Partial Public Class FRMCheck
     End Sub
 
     Private Sub DGCheckSH_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGCheckSH.CellClick
-        If e.ColumnIndex = DGCheckSH_Check.Index Then
+        If e.ColumnIndex = DGCheckSH_Check.Index AndAlso e.RowIndex >= 0 Then
             If DGCheckSH.RowCount <= 0 Then Exit Sub
             Dim i As Integer = 0
             ' The data row is found by ID because the grid is sorted and filtered, so grid row
