@@ -22,10 +22,11 @@ Partial Public Class FRMCheck
         ' With no account known, the user picks one; cancelling leaves bankID at zero or below and
         ' skips printing.
         If bankID <= 0 Then
-            Dim HesabFRM As New Bank.FRMBankHesabInherited
-            If HesabFRM.ShowDialog = Windows.Forms.DialogResult.OK Then
-                bankID = HesabFRM.ID
-            End If
+            Using HesabFRM As New Bank.FRMBankHesabInherited
+                If HesabFRM.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    bankID = HesabFRM.ID
+                End If
+            End Using
         End If
 
         If bankID > 0 Then
