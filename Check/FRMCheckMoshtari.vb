@@ -198,8 +198,8 @@ Partial Public Class FRMCheck
         End If
 
         If Not VCheckMBindingSource.Filter.Trim = "" Then
-            ' If the combined expression is rejected when assigned, the search text is cleared.
-            ' The filter is then left as the binding source holds it.
+            ' If the combined expression is rejected when assigned, the search text is cleared and
+            ' the filter is rebuilt without it. If that is rejected too, the error is shown.
             Try
                 If DateFilter = "" Then
                     VCheckMBindingSource.Filter = VCheckMBindingSource.Filter
@@ -209,7 +209,12 @@ Partial Public Class FRMCheck
                 End If
 
             Catch ex As Exception
-                TXTCheckMSearch.Text = ""
+                If TXTCheckMSearch.Text <> "" Then
+                    TXTCheckMSearch.Text = ""
+                    UpdateDataCheckM()
+                    Exit Sub
+                End If
+                MsgBox(ex.Message)
             End Try
         Else
             ' No status tab matched, so only the date and search parts filter the rows.
@@ -388,12 +393,13 @@ Partial Public Class FRMCheck
     Private Sub UpdateCheckM()
 
         DS.VCheckM.Clear()
-        Dim SqlCN As New SqlConnection(Settings.APPSettings.DefaultCN)
-        Dim SqlCmd As New SqlCommand("Select * from VCheckM", SqlCN)
-        Dim SqlDA As New SqlDataAdapter(SqlCmd)
-        SqlCN.Open()
-        SqlDA.Fill(DS.VCheckM)
-        SqlCN.Close()
+        Using SqlCN As New SqlConnection(Settings.APPSettings.DefaultCN)
+            Dim SqlCmd As New SqlCommand("Select * from VCheckM", SqlCN)
+            Dim SqlDA As New SqlDataAdapter(SqlCmd)
+            SqlCN.Open()
+            SqlDA.Fill(DS.VCheckM)
+            SqlCN.Close()
+        End Using
 
     End Sub
 
@@ -402,15 +408,16 @@ Partial Public Class FRMCheck
     ''' </summary>
     Private Sub FetchCheckSHData()
 
-        Dim SqlCN As New SqlConnection(Settings.APPSettings.DefaultCN)
-        Dim SqlCmd As New SqlCommand("sp_PardakhtCheckSH_VSelectAll", SqlCN)
-        Dim SqlDA As New SqlDataAdapter(SqlCmd)
+        Using SqlCN As New SqlConnection(Settings.APPSettings.DefaultCN)
+            Dim SqlCmd As New SqlCommand("sp_PardakhtCheckSH_VSelectAll", SqlCN)
+            Dim SqlDA As New SqlDataAdapter(SqlCmd)
 
-        DS.VCheckSH.Clear()
-        SqlCN.Open()
+            DS.VCheckSH.Clear()
+            SqlCN.Open()
 
-        SqlDA.Fill(DS.VCheckSH)
-        SqlCN.Close()
+            SqlDA.Fill(DS.VCheckSH)
+            SqlCN.Close()
+        End Using
 
         UpdateDataCheckSH()
 
@@ -475,28 +482,33 @@ Partial Public Class FRMCheck
         Dim f As New Pardakht.FRMPardakht
 
         f.STR = Str
-        If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        Dim Paid As Boolean = (f.ShowDialog() = Windows.Forms.DialogResult.OK)
+        f.Dispose()
+        If Paid Then
             UpdateCheckM()
         End If
 
-        If LogStatus.Enanble Then
+        If LogStatus.Enanble AndAlso Paid Then
             Dim LogEntry As Log.Class.Log
             Dim S As STRCheck
             Dim LogAction As Log.Class.ENAction
             Dim LogTime As Date
 
-            ' The log uses IDCheckM, which holds the last check examined (the last ticked row, or
-            ' the current row). It is written whether or not the payment dialog returned OK.
-            S = CheckM.GetInfo(IDCheckM)
-
             LogAction = Log.Class.ENAction.ADD
             ' The log time is cut to whole seconds.
             LogTime = New Date(Now.Year, Now.Month, Now.Day, Now.Hour, Now.Minute, Now.Second)
 
-            ' The text names the payer and the receiver with the payment date, read back after the
-            ' payment dialog closed.
-            LogEntry = New Log.Class.Log(IDCheckM, Log.Class.ENSanadType.CheckM, "خرج چک شماره ی:  " & S.Number & " پردازنده : " & S.CustomerName & " | گیرنده : " & S.Pardakht.CustomerFactorName & " | تاریخ پرداخت : " & S.Pardakht.DateSH, "خرج چک شماره ی:  " & S.Number, LogTime, User.CLSUser.UserID, "", Nothing, LogAction, Log.Class.ENSanadType.Pardakht)
-            LogEntry.Save()
+            ' One entry is written for each check handed to the payment dialog, only when the
+            ' payment dialog returned OK.
+            For k As Integer = 0 To CountArray - 1
+                IDCheckM = Str.Arr(k).IDCheck
+                S = CheckM.GetInfo(IDCheckM)
+
+                ' The text names the payer and the receiver with the payment date, read back after the
+                ' payment dialog closed.
+                LogEntry = New Log.Class.Log(IDCheckM, Log.Class.ENSanadType.CheckM, "خرج چک شماره ی:  " & S.Number & " پردازنده : " & S.CustomerName & " | گیرنده : " & S.Pardakht.CustomerFactorName & " | تاریخ پرداخت : " & S.Pardakht.DateSH, "خرج چک شماره ی:  " & S.Number, LogTime, User.CLSUser.UserID, "", Nothing, LogAction, Log.Class.ENSanadType.Pardakht)
+                LogEntry.Save()
+            Next
         End If
 
     End Sub
