@@ -112,29 +112,32 @@ Public Class FRMDasteCheck
         ' runs when certain controls have focus.
         RefreshData()
         Dim CN As New SqlClient.SqlConnection(Settings.APPSettings.DefaultCN)
-        CN.Open()
-        Dim Tran As SqlClient.SqlTransaction = CN.BeginTransaction
-        Dim Ck As CLSDasteCheckOne
-        ' Saves one record per serial from Serial1 to Serial2, both ends included, in one
-        ' transaction. If any Save fails, every earlier row is rolled back, so a checkbook is
-        ' never half stored. For example, serial 1000 with 25 leaves writes numbers 1000 through
-        ' 1024.
-        For i As Int64 = Serial1 To Serial2
-            Ck = New CLSDasteCheckOne(i)
-            Ck.AutoAdd = True
-            Ck.SaderShode = False
-            Ck.BankID = Me.CMBBank.SelectedValue
-            Ck.Number = i
-            ' On failure the dialog stays open with no message, so the user can change the input
-            ' and press OK again.
-            If Ck.Save(Tran) = False Then
-                Tran.Rollback()
-                CN.Close()
-                Exit Sub
-            End If
-        Next
-        Tran.Commit()
-        CN.Close()
+        Try
+            CN.Open()
+            Dim Tran As SqlClient.SqlTransaction = CN.BeginTransaction
+            Dim Ck As CLSDasteCheckOne
+            ' Saves one record per serial from Serial1 to Serial2, both ends included, in one
+            ' transaction. If any Save fails, every earlier row is rolled back, so a checkbook is
+            ' never half stored. For example, serial 1000 with 25 leaves writes numbers 1000 through
+            ' 1024.
+            For i As Int64 = Serial1 To Serial2
+                Ck = New CLSDasteCheckOne(i)
+                Ck.AutoAdd = True
+                Ck.SaderShode = False
+                Ck.BankID = Me.CMBBank.SelectedValue
+                Ck.Number = i
+                ' On failure the dialog stays open with no message, so the user can change the input
+                ' and press OK again.
+                If Ck.Save(Tran) = False Then
+                    Tran.Rollback()
+                    CN.Close()
+                    Exit Sub
+                End If
+            Next
+            Tran.Commit()
+        Finally
+            CN.Close()
+        End Try
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
@@ -146,6 +149,6 @@ Public Class FRMDasteCheck
         Me.DS.Bank_hesab.Clear()
         CNBank.Close()
         DADBank.Fill(Me.DS.Bank_hesab)
-        CNBank.Open()
+        CNBank.Close()
     End Sub
 End Class
