@@ -37,8 +37,11 @@ Public Class FRMDasteCheckMain
             ' Cleared first so a reload replaces the rows instead of adding to them.
             DS.DasteCheck.Clear()
             cn.Open()
-            da.Fill(DS.DasteCheck)
-            cn.Close()
+            Try
+                da.Fill(DS.DasteCheck)
+            Finally
+                cn.Close()
+            End Try
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -127,8 +130,11 @@ Public Class FRMDasteCheckMain
             cmd.CommandType = CommandType.StoredProcedure
             DS.Bank_hesab.Clear()
             cn.Open()
-            da.Fill(DS.Bank_hesab)
-            cn.Close()
+            Try
+                da.Fill(DS.Bank_hesab)
+            Finally
+                cn.Close()
+            End Try
             ' A nonzero _BankID limits the combo to that single account. Zero lists every account.
             If _BankID <> 0 Then
                 BankhesabBindingSource.Filter = "ID=" + _BankID.ToString
