@@ -122,10 +122,10 @@ Public Class SMS
                 DateAutoStart = DateAutoStart.AddHours(9)
                 Dim C As New Customers.Customer(STCShC.HID)
                 If Fori = True Then
-                    Dim item2 As New Payamak_Hesabdari.GhestMItem(CLSPayamak.UserName, CLSPayamak.Pass, CLSPayamak.Number, CLSPayamak.Domain, STCShC.ID2, DateAutoStart, STCShC.Price, C.FullName, C.Mobiles)
+                    Dim item2 As New Payamak_Hesabdari.GhestMItem(CLSPayamak.UserName, CLSPayamak.Pass, CLSPayamak.Number, CLSPayamak.Domain, STCShC.ID2, STCShC.DateSarresid, STCShC.Price, C.FullName, C.Mobiles)
                     ListMessage.Add(item2)
                 Else
-                    Dim item2 As New Payamak_Hesabdari.GhestMItem(CLSPayamak.UserName, CLSPayamak.Pass, CLSPayamak.Number, CLSPayamak.Domain, STCShC.ID2, DateAutoSend, DateAutoStart, STCShC.Price, C.FullName, C.Mobiles)
+                    Dim item2 As New Payamak_Hesabdari.GhestMItem(CLSPayamak.UserName, CLSPayamak.Pass, CLSPayamak.Number, CLSPayamak.Domain, STCShC.ID2, STCShC.DateSarresid, DateAutoStart, STCShC.Price, C.FullName, C.Mobiles)
                     ListMessage.Add(item2)
                 End If
             ElseIf TypeOf item Is Aghsat.AghsateSH Then

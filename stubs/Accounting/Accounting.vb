@@ -228,7 +228,7 @@ Namespace Payamak_Hesabdari
         End Sub
     End Class
     Public Class GhestMItem
-        Public Sub New(ByVal UserName As String, ByVal Pass As String, ByVal Number As String, ByVal Domain As String, ByVal ID2 As Integer, ByVal DateSend As Date, ByVal Price As Decimal, ByVal FullName As String, ByVal Mobiles As String)
+        Public Sub New(ByVal UserName As String, ByVal Pass As String, ByVal Number As String, ByVal Domain As String, ByVal ID2 As Integer, ByVal DateSarresid As Date, ByVal Price As Decimal, ByVal FullName As String, ByVal Mobiles As String)
         End Sub
         Public Sub New(ByVal UserName As String, ByVal Pass As String, ByVal Number As String, ByVal Domain As String, ByVal ID2 As Integer, ByVal DateStart As Date, ByVal DateSend As Date, ByVal Price As Decimal, ByVal FullName As String, ByVal Mobiles As String)
         End Sub
