@@ -172,17 +172,12 @@ Public Structure STRCheck
     End Function
 
     Public Function PlaceTR(ByVal tr As SqlTransaction) As String
-        Dim cn As New SqlConnection(DefaultCN)
-
-        cn.Open()
-        tr = cn.BeginTransaction
         Dim cm As New SqlCommand("[sp_CheckM_GetPlaceName]", tr.Connection, tr)
 
         cm.Parameters.Add("@ID", SqlDbType.Int).Value = Me.ID
         cm.CommandType = CommandType.StoredProcedure
 
         Dim P As String = CStr(cm.ExecuteScalar)
-        cn.Close()
         Return P
     End Function
 
