@@ -132,15 +132,16 @@ Public Class FRMDesigner
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim DLG As New OpenFileDialog
-        DLG.Multiselect = False
-        DLG.Filter = "JPG|*.Jpg"
-        If DLG.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Me.PictureBox1.Load(DLG.FileName)
-            Dim Path As String = DLG.FileName
-            ' The same file feeds both the preview and the stored bytes.
-            _str.Pic = DAL.IMGToBinary(Path)
-        End If
+        Using DLG As New OpenFileDialog
+            DLG.Multiselect = False
+            DLG.Filter = "JPG|*.Jpg"
+            If DLG.ShowDialog = Windows.Forms.DialogResult.OK Then
+                Me.PictureBox1.Load(DLG.FileName)
+                Dim Path As String = DLG.FileName
+                ' The same file feeds both the preview and the stored bytes.
+                _str.Pic = DAL.IMGToBinary(Path)
+            End If
+        End Using
     End Sub
 
     Private Sub FRMDesigner_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
