@@ -90,7 +90,21 @@ Public Class FrmCheckStyleSelector
         If Me.DGrid.CurrentRow Is Nothing Then Exit Sub
         ' Saved before the checks below, so the row is remembered even when printing is then
         ' skipped.
-        CLSSettings.LastRowIndex = Me.DGrid.CurrentRow.Index
+        ' The position is taken in the unfiltered, name-sorted view that the form opens with.
+        ' Under Mono a row that a search left stays current with no data behind it; its grid
+        ' index is kept then.
+        Dim curView As DataRowView = TryCast(Me.DGrid.CurrentRow.DataBoundItem, DataRowView)
+        If curView Is Nothing Then
+            CLSSettings.LastRowIndex = Me.DGrid.CurrentRow.Index
+        Else
+            Dim allRows As New DataView(curView.DataView.Table, "", "name", DataViewRowState.CurrentRows)
+            For i As Integer = 0 To allRows.Count - 1
+                If allRows(i).Row Is curView.Row Then
+                    CLSSettings.LastRowIndex = i
+                    Exit For
+                End If
+            Next
+        End If
         ' Double-click and Enter on the grid also arrive here through PerformClick.
         If Not (BTNPrint.Visible And BTNPrint.Enabled) Then Exit Sub
         If DGrid.RowCount = 0 Then Exit Sub

@@ -23,4 +23,38 @@ Public Class FrmCheckStyleSelectorTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A template printed from a search is preselected by its place in the whole list.
+    ''' </summary>
+    <Fact>
+    Public Sub RemembersATemplatePrintedFromASearchByItsPlaceInTheWholeList()
+        Dim Saved As New DSCheckPrint
+        For Each Name As String In {"ملت", "ملی"}
+            Dim Row As DSCheckPrint.CheckTemplateRow = CType(Saved.CheckTemplate.Rows.Add(), DSCheckPrint.CheckTemplateRow)
+            Row.Name = Name
+            Row.RPT = "layout"
+        Next
+        Saved.WriteXml(Path.Combine(Application.StartupPath, "CheckPrint.Data"))
+        Dim LastRow As Integer = CheckSettings.CLSSettings.LastRowIndex
+        CheckSettings.CLSSettings.LastRowIndex = 0
+        Dim T As New Timer With {.Interval = 200}
+        AddHandler T.Tick, Sub()
+                               For Each F As Form In New ArrayList(Application.OpenForms)
+                                   If TypeOf F Is FRMPrint Then F.Close()
+                               Next
+                           End Sub
+        Try
+            Using Frm As New FrmCheckStyleSelector(1000D, Now, "")
+                Frm.Show()
+                Frm.SearchString = "ملی"
+                T.Start()
+                CType(Frm.Controls.Find("BTNPrint", True)(0), Button).PerformClick()
+            End Using
+            Assert.Equal(1, CheckSettings.CLSSettings.LastRowIndex)
+        Finally
+            T.Dispose()
+            CheckSettings.CLSSettings.LastRowIndex = LastRow
+        End Try
+    End Sub
+
 End Class
