@@ -101,8 +101,19 @@ namespace CheckRPT.Forms
         private void Print(bool Preview)
         {
             if (this.DGrid.CurrentRow == null) return;
-            // Saved first, so the row is remembered even when printing then fails.
-            CLSSettings.LastRowIndex = this.DGrid.CurrentRow.Index;
+            // Saved first, so the row is remembered even when printing then fails. The position is
+            // taken in the view of the type alone, sorted by name, that the form opens with.
+            // Under Mono a row that a search left stays current with no data behind it; its grid
+            // index is kept then.
+            DataRowView curView = this.DGrid.CurrentRow.DataBoundItem as DataRowView;
+            if (curView == null)
+                CLSSettings.LastRowIndex = this.DGrid.CurrentRow.Index;
+            else
+            {
+                DataView allRows = new DataView(curView.Row.Table, _filter, "Name", DataViewRowState.CurrentRows);
+                for (int i = 0; i < allRows.Count; i++)
+                    if (allRows[i].Row == curView.Row) CLSSettings.LastRowIndex = i;
+            }
             // The ID comes from the hidden column because sorting by name and filtering make the
             // grid row index differ from the table's row order.
             int TempID = Convert.ToInt32(DGrid[this.DGID.Index, this.DGrid.CurrentRow.Index].Value);

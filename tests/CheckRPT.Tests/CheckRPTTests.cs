@@ -164,6 +164,7 @@ namespace CheckRPT.Tests
             ClsRPTForms.Add("VAGOZARI-MELLI", "فرم ملی", null, TypeForm.FormVagozari);
             ClsRPTForms.Add("VARIZ-MELLI", "فرم ملی", null, TypeForm.FormVariz);
             int saved = CheckSettings.CLSSettings.LastRowIndex;
+            CheckSettings.CLSSettings.LastRowIndex = 0;
             try
             {
                 using (Form form = new CheckRPT.Forms.FRMSelect(TypeForm.FormVagozari))
@@ -175,6 +176,8 @@ namespace CheckRPT.Tests
                     Assert.Equal(1, grid.RowCount);
                     string shown = PreviewOf(() => ((Button)form.Controls.Find("BTNPreview", true)[0]).PerformClick());
                     Assert.Contains("VAGOZARI-MELLI", shown);
+                    // The choice is remembered by its place in the unsearched list.
+                    Assert.Equal(1, CheckSettings.CLSSettings.LastRowIndex);
                 }
             }
             finally
