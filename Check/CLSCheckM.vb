@@ -20,8 +20,11 @@ Public Class CLSCheckM
 
         DA.SelectCommand.Parameters.Add("@ID", SqlDbType.Int).Value = ID
         CN.Open()
-        DA.Fill(DS.VCheckM)
-        CN.Close()
+        Try
+            DA.Fill(DS.VCheckM)
+        Finally
+            CN.Close()
+        End Try
 
         If DS.VCheckM.Count = 1 Then
             With DS.VCheckM(0)
@@ -49,8 +52,11 @@ Public Class CLSCheckM
         Dim CMD As New SqlCommand("SELECT Status FROM ReceptionCheck WHERE ID=@ID", CN)
         CMD.Parameters.Add("@ID", SqlDbType.Int).Value = ID
         CN.Open()
-        GetCheckST = CMD.ExecuteScalar
-        CN.Close()
+        Try
+            GetCheckST = CMD.ExecuteScalar
+        Finally
+            CN.Close()
+        End Try
     End Function
 
     Public Shared Function VagozarKardan(ByVal List As List(Of STRCheck), ByVal BankID As Integer) As Boolean

@@ -20,8 +20,11 @@ Public Structure STRPardakhtCheckSH
         CN.Open()
         ' ExecuteScalar returns Object, converted implicitly. No row gives Nothing, which becomes
         ' Date.MinValue. A database NULL arrives as DBNull and throws InvalidCastException.
-        Result = CMD.ExecuteScalar
-        CN.Close()
+        Try
+            Result = CMD.ExecuteScalar
+        Finally
+            CN.Close()
+        End Try
         Return Result
 
     End Function
@@ -33,8 +36,11 @@ Public Structure STRPardakhtCheckSH
         CMD.Parameters.Add("@ID", SqlDbType.Int).Value = Me.ID
         CN.Open()
         ' As in PardakhtDate, no row yields 0 and DBNull throws.
-        Result = CMD.ExecuteScalar
-        CN.Close()
+        Try
+            Result = CMD.ExecuteScalar
+        Finally
+            CN.Close()
+        End Try
         Return Result
     End Function
     Public Function GirandeType() As Short
@@ -45,8 +51,11 @@ Public Structure STRPardakhtCheckSH
         CMD.Parameters.Add("@ID", SqlDbType.Int).Value = Me.ID
         CN.Open()
         ' As in PardakhtDate, no row yields 0 and DBNull throws.
-        Result = CMD.ExecuteScalar
-        CN.Close()
+        Try
+            Result = CMD.ExecuteScalar
+        Finally
+            CN.Close()
+        End Try
         Return Result
     End Function
     Public ReadOnly Property FullDescription() As String
@@ -75,8 +84,11 @@ Public Class CLSCheckSH
         CN.Open()
         ' The function name is the return value. A DBNull sum cannot convert to Decimal and
         ' throws.
-        TotalBedehi = CMD.ExecuteScalar
-        CN.Close()
+        Try
+            TotalBedehi = CMD.ExecuteScalar
+        Finally
+            CN.Close()
+        End Try
     End Function
 
     Function GetCheckST(ID As Integer) As Short
@@ -85,8 +97,11 @@ Public Class CLSCheckSH
         CMD.CommandType = CommandType.StoredProcedure
         CMD.Parameters.Add("@ID", SqlDbType.Int).Value = ID
         CN.Open()
-        GetCheckST = CMD.ExecuteScalar
-        CN.Close()
+        Try
+            GetCheckST = CMD.ExecuteScalar
+        Finally
+            CN.Close()
+        End Try
     End Function
 
     Public Function GetInfo(ByVal ID As Integer) As STRPardakhtCheckSH
@@ -103,8 +118,11 @@ Public Class CLSCheckSH
         DA.SelectCommand.CommandType = CommandType.StoredProcedure
         CN.Open()
 
-        DA.Fill(DS.PardakhtCheckSH)
-        CN.Close()
+        Try
+            DA.Fill(DS.PardakhtCheckSH)
+        Finally
+            CN.Close()
+        End Try
 
         ' Only an exactly-one-row result is copied, so a missing ID returns an all-default
         ' structure (ID 0, Number Nothing, dates Date.MinValue) instead of failing. DatePardakht

@@ -10,36 +10,39 @@ Public Class CLSCheckSHA2re
         If str.STRA2re.HID = 0 Or str.Aval2re = False Then INsert = False : Exit Function
         Cmd.CommandType = CommandType.StoredProcedure
         Cn.Open()
-        myTransaction = Cn.BeginTransaction
+        Try
+            myTransaction = Cn.BeginTransaction
 
-        ' Both procedures run under this transaction, so neither row is committed unless both
-        ' succeed.
-        Cmd.Transaction = myTransaction
-        Cmd.CommandText = "[sp_PardakhtCheckSH_Insert]"
+            ' Both procedures run under this transaction, so neither row is committed unless both
+            ' succeed.
+            Cmd.Transaction = myTransaction
+            Cmd.CommandText = "[sp_PardakhtCheckSH_Insert]"
 
-        Cmd.Parameters.Add("@IDSanad", SqlDbType.Int).Value = DBNull.Value
-        Cmd.Parameters.Add("@Number", SqlDbType.NVarChar).Value = str.Number
-        Cmd.Parameters.Add("@IDBank", SqlDbType.Int).Value = str.IDBank
-        Cmd.Parameters.Add("@Price", SqlDbType.Decimal).Value = str.Price
-        Cmd.Parameters.Add("@Datesarresid", SqlDbType.SmallDateTime).Value = str.DateSarresid
-        Cmd.Parameters.Add("@statuse", SqlDbType.SmallInt).Value = str.Status
-        Cmd.Parameters.Add("@Aval2re", SqlDbType.Bit).Value = str.Aval2re
+            Cmd.Parameters.Add("@IDSanad", SqlDbType.Int).Value = DBNull.Value
+            Cmd.Parameters.Add("@Number", SqlDbType.NVarChar).Value = str.Number
+            Cmd.Parameters.Add("@IDBank", SqlDbType.Int).Value = str.IDBank
+            Cmd.Parameters.Add("@Price", SqlDbType.Decimal).Value = str.Price
+            Cmd.Parameters.Add("@Datesarresid", SqlDbType.SmallDateTime).Value = str.DateSarresid
+            Cmd.Parameters.Add("@statuse", SqlDbType.SmallInt).Value = str.Status
+            Cmd.Parameters.Add("@Aval2re", SqlDbType.Bit).Value = str.Aval2re
 
-        ' The returned ID is the key the detail row is stored under.
-        str.ID = CInt(Cmd.ExecuteScalar())
-        ' The command is cleared so only the detail procedure's four parameters are sent.
-        Cmd.Parameters.Clear()
-        Cmd.CommandText = "[sp_PardakhtCheckSHA2re_Insert]"
+            ' The returned ID is the key the detail row is stored under.
+            str.ID = CInt(Cmd.ExecuteScalar())
+            ' The command is cleared so only the detail procedure's four parameters are sent.
+            Cmd.Parameters.Clear()
+            Cmd.CommandText = "[sp_PardakhtCheckSHA2re_Insert]"
 
-        Cmd.Parameters.Add("@IDCheck", SqlDbType.Int).Value = str.ID
-        Cmd.Parameters.Add("@PardakhtDate", SqlDbType.DateTime).Value = str.STRA2re.PardakhtDate
-        Cmd.Parameters.Add("@HesabID", SqlDbType.Int).Value = str.STRA2re.HID
-        Cmd.Parameters.Add("@HesabType", SqlDbType.SmallInt).Value = str.STRA2re.HType
+            Cmd.Parameters.Add("@IDCheck", SqlDbType.Int).Value = str.ID
+            Cmd.Parameters.Add("@PardakhtDate", SqlDbType.DateTime).Value = str.STRA2re.PardakhtDate
+            Cmd.Parameters.Add("@HesabID", SqlDbType.Int).Value = str.STRA2re.HID
+            Cmd.Parameters.Add("@HesabType", SqlDbType.SmallInt).Value = str.STRA2re.HType
 
-        Cmd.ExecuteNonQuery()
+            Cmd.ExecuteNonQuery()
 
-        myTransaction.Commit()
-        Cn.Close()
+            myTransaction.Commit()
+        Finally
+            Cn.Close()
+        End Try
         Return True
     End Function
     ''' <summary>
@@ -51,33 +54,36 @@ Public Class CLSCheckSHA2re
         Dim Cmd As New SqlClient.SqlCommand("", Cn)
         Cmd.CommandType = CommandType.StoredProcedure
         Cn.Open()
-        myTransaction = Cn.BeginTransaction
+        Try
+            myTransaction = Cn.BeginTransaction
 
-        Cmd.Transaction = myTransaction
-        Cmd.CommandText = "[sp_PardakhtCheckSH_Update]"
+            Cmd.Transaction = myTransaction
+            Cmd.CommandText = "[sp_PardakhtCheckSH_Update]"
 
-        Cmd.Parameters.Add("@ID", SqlDbType.Int).Value = str.ID
-        Cmd.Parameters.Add("@IDSanad", SqlDbType.Int).Value = DBNull.Value
-        Cmd.Parameters.Add("@Number", SqlDbType.NVarChar).Value = str.Number
-        Cmd.Parameters.Add("@IDBank", SqlDbType.NVarChar).Value = str.IDBank
-        Cmd.Parameters.Add("@Price", SqlDbType.Decimal).Value = str.Price
-        Cmd.Parameters.Add("@DateSarresid", SqlDbType.SmallDateTime).Value = str.DateSarresid
+            Cmd.Parameters.Add("@ID", SqlDbType.Int).Value = str.ID
+            Cmd.Parameters.Add("@IDSanad", SqlDbType.Int).Value = DBNull.Value
+            Cmd.Parameters.Add("@Number", SqlDbType.NVarChar).Value = str.Number
+            Cmd.Parameters.Add("@IDBank", SqlDbType.NVarChar).Value = str.IDBank
+            Cmd.Parameters.Add("@Price", SqlDbType.Decimal).Value = str.Price
+            Cmd.Parameters.Add("@DateSarresid", SqlDbType.SmallDateTime).Value = str.DateSarresid
 
-        Cmd.ExecuteNonQuery()
+            Cmd.ExecuteNonQuery()
 
-        Cmd.Parameters.Clear()
-        Cmd.CommandText = "[sp_PardakhtCheckSHA2re_Update]"
+            Cmd.Parameters.Clear()
+            Cmd.CommandText = "[sp_PardakhtCheckSHA2re_Update]"
 
-        Cmd.Parameters.Add("@IDCheck", SqlDbType.Int).Value = str.ID
-        Cmd.Parameters.Add("@PardakhtDate", SqlDbType.DateTime).Value = str.STRA2re.PardakhtDate
-        Cmd.Parameters.Add("@HesabID", SqlDbType.Int).Value = str.STRA2re.HID
-        Cmd.Parameters.Add("@HesabType", SqlDbType.SmallInt).Value = str.STRA2re.HType
+            Cmd.Parameters.Add("@IDCheck", SqlDbType.Int).Value = str.ID
+            Cmd.Parameters.Add("@PardakhtDate", SqlDbType.DateTime).Value = str.STRA2re.PardakhtDate
+            Cmd.Parameters.Add("@HesabID", SqlDbType.Int).Value = str.STRA2re.HID
+            Cmd.Parameters.Add("@HesabType", SqlDbType.SmallInt).Value = str.STRA2re.HType
 
 
-        Cmd.ExecuteNonQuery()
+            Cmd.ExecuteNonQuery()
 
-        myTransaction.Commit()
-        Cn.Close()
+            myTransaction.Commit()
+        Finally
+            Cn.Close()
+        End Try
         Return True
     End Function
 End Class

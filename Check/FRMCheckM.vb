@@ -644,8 +644,11 @@ Partial Public Class FRMCheck
         CN.Open()
         ' ExecuteScalar reads only the first column of the first row. If nothing matches it
         ' returns Nothing, which becomes 0 here and leaves the label as it was.
-        SanadNO = CMD.ExecuteScalar
-        CN.Close()
+        Try
+            SanadNO = CMD.ExecuteScalar
+        Finally
+            CN.Close()
+        End Try
         ' A zero result leaves the previous text in the label. Only a found voucher number
         ' replaces it.
         If SanadNO <> 0 Then
@@ -661,6 +664,7 @@ Partial Public Class FRMCheck
         ' text. The date range is wide enough to cover every entry.
         Dim F As New Log.FRMLogMain(0, "%" & ID & "%", 1, "1900/01/01", "3000/12/20", 20)
         F.ShowDialog()
+        F.Dispose()
     End Sub
 
     Private Sub BTNPint_FormCheck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNPint_FormCheck.Click

@@ -38,8 +38,11 @@ Public Structure STRCheck
         Cm.CommandType = CommandType.Text
         Cm.Parameters.Add("@ID", SqlDbType.Int).Value() = Me.ID
         Cn.Open()
-        ID_ = Cm.ExecuteScalar().ToString
-        Cn.Close()
+        Try
+            ID_ = Cm.ExecuteScalar().ToString
+        Finally
+            Cn.Close()
+        End Try
 
         Return ID_
     End Function
@@ -53,8 +56,11 @@ Public Structure STRCheck
         cn.Open()
         ' ExecuteScalar returns Nothing when no row comes back, and ToString then throws, so the
         ' procedure must return a row.
-        Nam = cm.ExecuteScalar().ToString
-        cn.Close()
+        Try
+            Nam = cm.ExecuteScalar().ToString
+        Finally
+            cn.Close()
+        End Try
         Return Nam
     End Function
 
@@ -67,8 +73,11 @@ Public Structure STRCheck
         cn.Open()
         ' A NULL or missing date can't convert to Date and throws, so the cheque must have a
         ' reception date.
-        D = cm.ExecuteScalar
-        cn.Close()
+        Try
+            D = cm.ExecuteScalar
+        Finally
+            cn.Close()
+        End Try
         Return D
     End Function
 
@@ -81,8 +90,11 @@ Public Structure STRCheck
         cn.Open()
         ' This reads ReceptionCheck directly rather than through a procedure. The same applies to
         ' PriceFromDB.
-        D = cm.ExecuteScalar
-        cn.Close()
+        Try
+            D = cm.ExecuteScalar
+        Finally
+            cn.Close()
+        End Try
         Return D
     End Function
     Public ReadOnly Property DateSarresidSH() As String
@@ -99,8 +111,11 @@ Public Structure STRCheck
         cm.CommandType = CommandType.Text
         cm.Parameters.Add("@ID", SqlDbType.Int).Value = Me.ID
         cn.Open()
-        D = cm.ExecuteScalar
-        cn.Close()
+        Try
+            D = cm.ExecuteScalar
+        Finally
+            cn.Close()
+        End Try
         Return D
     End Function
 
@@ -111,8 +126,11 @@ Public Structure STRCheck
         cm.CommandType = CommandType.StoredProcedure
         cm.Parameters.Add("@ID", SqlDbType.Int).Value = Me.ID
         cn.Open()
-        I = cm.ExecuteScalar
-        cn.Close()
+        Try
+            I = cm.ExecuteScalar
+        Finally
+            cn.Close()
+        End Try
         Return I
     End Function
     Public Function PardazandeType() As Short
@@ -122,8 +140,11 @@ Public Structure STRCheck
         cm.CommandType = CommandType.StoredProcedure
         cm.Parameters.Add("@ID", SqlDbType.Int).Value = Me.ID
         cn.Open()
-        Sh = cm.ExecuteScalar
-        cn.Close()
+        Try
+            Sh = cm.ExecuteScalar
+        Finally
+            cn.Close()
+        End Try
         Return Sh
     End Function
     Public Function DateSanad() As String
@@ -165,9 +186,13 @@ Public Structure STRCheck
         Dim cm As New SqlCommand("[sp_CheckM_GetPlaceName]", cn)
         cm.Parameters.Add("@ID", SqlDbType.Int).Value = Me.ID
         cm.CommandType = CommandType.StoredProcedure
+        Dim P As String
         cn.Open()
-        Dim P As String = CStr(cm.ExecuteScalar)
-        cn.Close()
+        Try
+            P = CStr(cm.ExecuteScalar)
+        Finally
+            cn.Close()
+        End Try
         Return P
     End Function
 
@@ -191,8 +216,11 @@ Public Structure STRCheck
                 cm.CommandType = CommandType.StoredProcedure
                 cm.Parameters.Add("@IDCheck", SqlDbType.Int).Value = Me.ID
                 cn.Open()
-                _PardakhtID = cm.ExecuteScalar
-                cn.Close()
+                Try
+                    _PardakhtID = cm.ExecuteScalar
+                Finally
+                    cn.Close()
+                End Try
                 Return _PardakhtID
             Else
                 Return _PardakhtID
