@@ -524,6 +524,7 @@ Partial Public Class FRMCheck
             If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 UpdateCheckM()
             End If
+            f.Dispose()
 
         End If
 
@@ -540,6 +541,7 @@ Partial Public Class FRMCheck
             If f.ShowDialog = Windows.Forms.DialogResult.OK Then
                 UpdateCheckM()
             End If
+            f.Dispose()
 
 
         Else
@@ -549,6 +551,7 @@ Partial Public Class FRMCheck
             If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 UpdateCheckM()
             End If
+            f.Dispose()
 
         End If
 
@@ -563,6 +566,7 @@ Partial Public Class FRMCheck
             If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 UpdateCheckM()
             End If
+            f.Dispose()
 
         Else
 
@@ -607,6 +611,7 @@ Partial Public Class FRMCheck
             If f.ShowDialog = Windows.Forms.DialogResult.OK Then
                 UpdateCheckM()
             End If
+            f.Dispose()
         End If
 
     End Sub
@@ -617,6 +622,7 @@ Partial Public Class FRMCheck
         If f.ShowDialog = Windows.Forms.DialogResult.OK Then
             UpdateCheckM()
         End If
+        f.Dispose()
 
     End Sub
 

@@ -139,14 +139,16 @@ namespace CheckRPT.Forms
 
         private void Button1_Click(object sender, EventArgs e)
         {
-            OpenFileDialog DLG = new OpenFileDialog();
-            DLG.Multiselect = false;
-            DLG.Filter = "JPG|*.Jpg";
-            if (DLG.ShowDialog() == DialogResult.OK)
+            using (OpenFileDialog DLG = new OpenFileDialog())
             {
-                this.PictureBox1.Load(DLG.FileName);
-                // The same file feeds both the preview and the stored bytes.
-                _str.Pic = ClsRPTForms.IMGToBinary(DLG.FileName);
+                DLG.Multiselect = false;
+                DLG.Filter = "JPG|*.Jpg";
+                if (DLG.ShowDialog() == DialogResult.OK)
+                {
+                    this.PictureBox1.Load(DLG.FileName);
+                    // The same file feeds both the preview and the stored bytes.
+                    _str.Pic = ClsRPTForms.IMGToBinary(DLG.FileName);
+                }
             }
         }
     }
