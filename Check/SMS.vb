@@ -71,17 +71,15 @@ Public Class SMS
         For Each item As Object In _List
             If TypeOf item Is STRCheck Then
                 Dim CheckM As STRCheck = item
-                Dim STRCM As STRCheck = CheckM
-                Dim DateAutoSend As New DateTime
-                Dim DateAutoStart As New DateTime
-                DateAutoStart = Date.Parse(STRCM.DateCheck)
+                Dim DateAutoSend As DateTime
+                Dim DateAutoStart As DateTime = Date.Parse(CheckM.DateCheck)
                 ' Scheduled messages are set Check_Aghsat_DaysAutoCount days before the cheque
                 ' date, then 9 hours are added. For example, 10th at 00:00 with a count of 3 gives
                 ' the 7th at 09:00. Date.Parse uses the current culture and throws on unparseable
                 ' text.
                 DateAutoSend = DateAutoStart.AddDays(0 - CLSPayamak.Check_Aghsat_DaysAutoCount)
                 DateAutoSend = DateAutoSend.AddHours(9)
-                Dim C As New Customers.Customer(STRCM.reception.CustomerID)
+                Dim C As New Customers.Customer(CheckM.reception.CustomerID)
                 If Fori = True Then
                     Dim item2 As New Payamak_Hesabdari.CheckItem(CLSPayamak.UserName, CLSPayamak.Pass, CLSPayamak.Number, CLSPayamak.Domain, CheckM.Number, CheckM.DateSarresid, CheckM.Price, C.FullName, C.Mobiles)
                     ListMessage.Add(item2)
@@ -90,17 +88,14 @@ Public Class SMS
                     ListMessage.Add(item2)
                 End If
             ElseIf TypeOf item Is STRPardakhtCheckSH Then
-                Dim Pardakht As STRPardakhtCheckSH = item
-                Dim STCShC As STRPardakhtCheckSH = Pardakht
-                Dim clsH As New Hesab.Bussiness.CLSHesabTree
-                Dim DateAutoSend As New DateTime
-                Dim DateAutoStart As New DateTime
+                Dim STCShC As STRPardakhtCheckSH = item
+                Dim DateAutoStart As DateTime
                 ' The same rule is applied to the due date, but here the result is kept in
                 ' DateAutoStart. A due date with a time of day shifts the 09:00 result by that
                 ' time.
                 DateAutoStart = STCShC.DateSarresid.AddDays(0 - CLSPayamak.Check_Aghsat_DaysAutoCount)
                 DateAutoStart = DateAutoStart.AddHours(9)
-                clsH = New Hesab.Bussiness.CLSHesabTree(STCShC.GirandeID, Hesab.HesabType.HesabSH)
+                Dim clsH As New Hesab.Bussiness.CLSHesabTree(STCShC.GirandeID, Hesab.HesabType.HesabSH)
                 Dim clsbank As New Bank.CLSBank
                 ' The bank is looked up twice per cheque, and Name and Shobe are joined by one
                 ' space.
@@ -114,10 +109,8 @@ Public Class SMS
                     ListMessage.Add(item2)
                 End If
             ElseIf TypeOf item Is Aghsat.AghsateM Then
-                Dim GhestM As Aghsat.AghsateM = item
-                Dim STCShC As Aghsat.AghsateM = GhestM
-                Dim DateAutoSend As New DateTime
-                Dim DateAutoStart As New DateTime
+                Dim STCShC As Aghsat.AghsateM = item
+                Dim DateAutoStart As DateTime
                 DateAutoStart = STCShC.DateSarresid.AddDays(0 - CLSPayamak.Check_Aghsat_DaysAutoCount)
                 DateAutoStart = DateAutoStart.AddHours(9)
                 Dim C As New Customers.Customer(STCShC.HID)
