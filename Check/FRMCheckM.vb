@@ -101,13 +101,14 @@ Partial Public Class FRMCheck
     End Sub
 
     ''' <summary>
-    ''' Returns Nothing when the grid has no rows, but an empty list never comes back from a
-    ''' populated grid. If no box is ticked, the current row is used instead, so every action always
-    ''' has at least one cheque to work on.
+    ''' Returns Nothing when the grid has no rows or a ticked cheque cannot be looked up. If no box
+    ''' is ticked, the current row is used instead, so every action always has at least one cheque
+    ''' to work on.
     ''' </summary>
     Public Function CheckMGetSelectedList() As List(Of STRCheck)
         ' Errors do not stop the method. If the grid has no current row, the fallback lookup fails
-        ' and is skipped, so the method returns an empty list rather than raising.
+        ' and is skipped, so the method returns an empty list rather than raising. A ticked cheque
+        ' that cannot be looked up is shown and Nothing is returned, so no action runs on the rest.
         On Error Resume Next
         Dim List As New List(Of STRCheck)
         Dim CLS As New CLSCheckM
@@ -115,6 +116,10 @@ Partial Public Class FRMCheck
         For i = 0 To DGCheckM.RowCount - 1
             If DGCheckM(CheckMSelected.Index, i).Value = True Then
                 Dim Info As STRCheck = CLS.GetInfo(DGCheckM(IDCheckM.Index, i).Value)
+                If Err.Number <> 0 Then
+                    MessageBox.Show(Err.Description, "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
+                    Return Nothing
+                End If
                 List.Add(Info)
             End If
         Next
@@ -428,12 +433,16 @@ Partial Public Class FRMCheck
         Dim List As New List(Of STRPardakhtCheckSH)
         Dim CLS As New CLSCheckSH
 
-        ' Like the received-cheque list, this returns Nothing for an empty grid and falls back to
-        ' the current row when nothing is ticked.
+        ' Like the received-cheque list, this returns Nothing for an empty grid or a ticked cheque
+        ' that cannot be looked up, and falls back to the current row when nothing is ticked.
         If DGCheckSH.RowCount = 0 Then Return Nothing
         For i = 0 To DGCheckSH.RowCount - 1
             If DGCheckSH(DGCheckSH_Check.Index, i).Value = True Then
                 List.Add(CLS.GetInfo(DGCheckSH(CheckSDID.Index, i).Value))
+                If Err.Number <> 0 Then
+                    MessageBox.Show(Err.Description, "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
+                    Return Nothing
+                End If
             End If
         Next
         If List.Count = 0 AndAlso DGCheckSH.RowCount > 0 Then
