@@ -45,8 +45,7 @@ Public Class CLSCheckChangeSHST
                     ' A voucher number is requested once per cheque on the open transaction, so
                     ' each cheque is sent with its own number.
                     Cm.Parameters("@SanadNO").Value = Sanad.CLSSanad.NextID(tr)
-                    ' This is the same voucher type that Pardakht sends.
-                    Cm.Parameters("@SanadST").Value = Sanad.SanadST.PardakhtCheckSH
+                    Cm.Parameters("@SanadST").Value = Sanad.SanadST.BargashtCheckSH
                     Cm.Parameters("@ID").Value = item.ID
                     Cm.ExecuteNonQuery()
                 End If

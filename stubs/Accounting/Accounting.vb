@@ -9,6 +9,7 @@ Namespace Sanad
         NaghdCheckM = 4
         VosolCheckM = 5
         OdatCheckM = 6
+        BargashtCheckSH = 7
     End Enum
     Public Class CLSSanad
         ''' <summary>The next voucher number, read inside the caller's transaction.</summary>
