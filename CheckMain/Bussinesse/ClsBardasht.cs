@@ -38,10 +38,10 @@ namespace CheckMain.Bussinesse
         private int _SeriID;
         private int _BardashtKonnandeID;
         private int _TypeHesab;
-        private int _KodMeli;
+        private string _KodMeli = "";
         private string _Address = "";
-        private int _Zip;
-        private int _Tel;
+        private string _Zip = "";
+        private string _Tel = "";
 		#endregion
         #endregion
 		#region Construct Class
@@ -221,11 +221,7 @@ namespace CheckMain.Bussinesse
                 _BardashtKonnandeID = value;
             }
         }
-        /// <summary>
-        /// Stored as int, so leading zeros are lost (0012 reads back as 12) and values above
-        /// 2,147,483,647 cannot be stored.
-        /// </summary>
-        public int KodMeli
+        public string KodMeli
         {
             get
             {
@@ -236,10 +232,7 @@ namespace CheckMain.Bussinesse
                 _KodMeli = value;
             }
         }
-        /// <summary>
-        /// KodMeli's int limits apply here too: 01234 is kept and returned as 1234.
-        /// </summary>
-        public int Zip
+        public string Zip
         {
             get
             {
@@ -261,11 +254,7 @@ namespace CheckMain.Bussinesse
                 return _Address;
             }
         }
-        /// <summary>
-        /// Leading zeros are dropped here as well, and values above 2,147,483,647 do not fit in an
-        /// int.
-        /// </summary>
-        public int Tel
+        public string Tel
         {
             get
             {

@@ -37,10 +37,10 @@ namespace CheckMain.Bussinesse
         private int _SeriID;
         private int _VagozarandeID;
         private int _TypeHesab;
-        private int _KodMeli;
+        private string _KodMeli = "";
         private string _Address = "";
-        private int _Zip;
-        private int _Tel;
+        private string _Zip = "";
+        private string _Tel = "";
 		#endregion
         #endregion
 		#region Construct Class
@@ -220,11 +220,7 @@ namespace CheckMain.Bussinesse
                 _VagozarandeID = value;
             }
         }
-        /// <summary>
-        /// Kept as int, so leading zeros vanish (0012 reads back as 12) and anything above
-        /// 2,147,483,647 cannot be held.
-        /// </summary>
-        public int KodMeli
+        public string KodMeli
         {
             get
             {
@@ -235,10 +231,7 @@ namespace CheckMain.Bussinesse
                 _KodMeli = value;
             }
         }
-        /// <summary>
-        /// The same int limits as KodMeli apply: 01234 is stored and returned as 1234.
-        /// </summary>
-        public int Zip
+        public string Zip
         {
             get
             {
@@ -260,11 +253,7 @@ namespace CheckMain.Bussinesse
                 return _Address;
             }
         }
-        /// <summary>
-        /// Leading zeros are dropped here as well, and values above 2,147,483,647 do not fit in an
-        /// int.
-        /// </summary>
-        public int Tel
+        public string Tel
         {
             get
             {
