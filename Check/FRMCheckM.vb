@@ -638,9 +638,8 @@ Partial Public Class FRMCheck
         Dim x As Integer = 0
         Dim SanadNO As Integer = 0
 
-        ' An empty voucher id clears the label and stops here. This needs a current row, so the
-        ' grid must not be empty.
-        If DGCheckSH(DGCheckSHIDSanad.Index, DGCheckSH.CurrentRow.Index).Value.ToString() <> "" Then
+        ' An empty grid or voucher id clears the label and stops here.
+        If DGCheckSH.RowCount > 0 AndAlso DGCheckSH(DGCheckSHIDSanad.Index, DGCheckSH.CurrentRow.Index).Value.ToString() <> "" Then
             x = DGCheckSH(DGCheckSHIDSanad.Index, DGCheckSH.CurrentRow.Index).Value
         Else
             LBLSanadNO.Text = ""
