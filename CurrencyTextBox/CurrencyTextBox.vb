@@ -340,11 +340,12 @@ Public Class CurrencyTextBox
             End If
         Catch ex As Exception
         End Try
-        ' Left and Right pass unhandled, so the box itself moves the caret one place.
+        ' Left and Right pass unhandled, so the box itself moves the caret one place, and Delete,
+        ' so the box removes the character after the caret.
 
-        ' With HandleKeydown set, every key except Left and Right is marked handled.
+        ' With HandleKeydown set, every key except Left, Right and Delete is marked handled.
         If _HandleKeydown Then
-            If e.KeyCode <> Keys.Left AndAlso e.KeyCode <> Keys.Right Then
+            If e.KeyCode <> Keys.Left AndAlso e.KeyCode <> Keys.Right AndAlso e.KeyCode <> Keys.Delete Then
                 e.Handled = True
             End If
         End If
@@ -402,9 +403,10 @@ Public Class CurrencyTextBox
     Private Sub ShowToolTip()
         ' A value of zero, or an empty one, clears the text, so a typed leading 0 does not stay.
         If Val(Value) = 0 Then TT.RemoveAll() : MyBase.Text = String.Empty
-        ' Assigning the text moves the caret, so its position is saved here and restored after
-        ' reformatting.
+        ' Assigning the text moves the caret, so its position and the text's length are saved
+        ' here, and after reformatting the caret is put back as far from the end as it was.
         Dim _SelectionStart As Integer = Me.SelectionStart
+        Dim _TextLength As Integer = MyBase.Text.Length
 
         Dim ToolTipText As String = ""
         TT.BackColor = _BackcolorTooltip
@@ -438,7 +440,7 @@ Public Class CurrencyTextBox
         ' For example, "1234567" becomes "1,234,567", and a zero value becomes an empty string.
         Value = IIf(Val(txt) = 0, "", Format(Val(txt), "N0"))
 
-        Me.SelectionStart = _SelectionStart + 1
+        Me.SelectionStart = _SelectionStart + MyBase.Text.Length - _TextLength
 
 
     End Sub

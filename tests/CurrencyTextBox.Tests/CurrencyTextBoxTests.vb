@@ -13,6 +13,13 @@ Public Class CurrencyTextBoxTests
         Public Sub Press(ByVal Key As Keys)
             OnKeyDown(New KeyEventArgs(Key))
         End Sub
+        ''' <summary>
+        ''' A key as the window gets it, so the box's own editing follows KeyDown.
+        ''' </summary>
+        Public Sub KeyMessage(ByVal Key As Keys)
+            Dim M As Message = Message.Create(Handle, &H100, New IntPtr(Key), IntPtr.Zero)
+            WndProc(M)
+        End Sub
     End Class
 
     ''' <summary>
@@ -47,6 +54,22 @@ Public Class CurrencyTextBoxTests
         ' Another 10^6 passes 10^15, so the amount stays as it was.
         B.Press(Keys.Multiply)
         Assert.Equal("2500000000", B.Value)
+    End Sub
+
+    <Fact>
+    Public Sub EditsInTheMiddleKeepTheCaretAtTheEditedDigit()
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
+        Dim B As New Box
+        B.Text = "1234"
+        ' A 5 typed after the 2 of 1,234 gives 12,534, with the caret after the 5.
+        B.Select(3, 0)
+        B.Paste("5")
+        Assert.Equal("12,534", Shown(B))
+        Assert.Equal(4, B.SelectionStart)
+        ' Delete removes the 3 after the caret, which stays after the 5.
+        B.KeyMessage(Keys.Delete)
+        Assert.Equal("1,254", Shown(B))
+        Assert.Equal(4, B.SelectionStart)
     End Sub
 
 End Class
