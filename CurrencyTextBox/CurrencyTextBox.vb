@@ -300,7 +300,7 @@ Public Class CurrencyTextBox
             ElseIf e.KeyCode = Keys.Down Then
                 If _SendShiftTabAfterDown Then SendKeys.Send("{Tab}")
             ElseIf e.KeyCode = Keys.Enter Then
-                If _SendShiftTabAfterEnter Then
+                If _SendTabAfterEnter Then
                     ' With a zero or empty amount and AllowEmpty False, Enter keeps focus here.
                     If Val(Value) <> 0 Or _AllowEnpty Then
                         SendKeys.Send("{Tab}")
